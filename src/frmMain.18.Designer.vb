@@ -1,0 +1,66 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkTransitSubsidyCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents txtImplementTripReductionProgramPercentEmployee As System.Windows.Forms.TextBox
+    Friend WithEvents Button160 As System.Windows.Forms.Button
+    Friend WithEvents Button163 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtCommuteMitigationRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents SubModuleAreaMitigation As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtAreaMitigationRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkUseLowVOCCleaningSuppliesCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkNoHearthCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHearthOnlyNaturalGasHearthCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtUseLowVOCPaintNonresidentialExteriorValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtUseLowVOCPaintNonresidentialInteriorValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtUseLowVOCPaintResidentialExteriorValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtUseLowVOCPaintResidentialInteriorValue As System.Windows.Forms.TextBox
+    Friend WithEvents chkUseLowVOCPaintNonresidentialExteriorCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUseLowVOCPaintNonresidentialInteriorCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUseLowVOCPaintResidentialExteriorCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUseLowVOCPaintResidentialInteriorCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtLandscapeChainsawPercentElectric As System.Windows.Forms.TextBox
+    Friend WithEvents chkLandscapeChainsawCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents txtLandscapeLeafblowerPercentElectric As System.Windows.Forms.TextBox
+    Friend WithEvents chkLandscapeLeafblowerCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents txtLandscapeLawnmowerPercentElectric As System.Windows.Forms.TextBox
+    Friend WithEvents chkLandscapeLawnmowerCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents Button164 As System.Windows.Forms.Button
+    Friend WithEvents Button165 As System.Windows.Forms.Button
+    Friend WithEvents SubModuleEnergyMitigation As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkPercentOfElectricityUseGeneratedCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPercentOfElectricityUseGenerated As System.Windows.Forms.TextBox
+    Friend WithEvents chkKwhGeneratedCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents txtKwhGenerated As System.Windows.Forms.TextBox
+    Friend WithEvents chkOnSiteRenewableEnergyCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridApplianceMitigation As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox43 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txtInstallHighEfficiencyLightingPercentEnergyReduction As System.Windows.Forms.TextBox
+    Friend WithEvents chkInstallHighEfficiencyLightingCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents txtExceedTitle24CheckPercentImprovement As System.Windows.Forms.TextBox
+    Friend WithEvents chkExceedTitle24Check As System.Windows.Forms.CheckBox
+    Friend WithEvents Button171 As System.Windows.Forms.Button
+    Friend WithEvents Button172 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtEnergyMitigationRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents SubModuleWaterMitigation As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtWaterMitigationRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtApplyWaterConservationStrategyPercentReductionOutdoor As System.Windows.Forms.TextBox
+    Friend WithEvents txtApplyWaterConservationStrategyPercentReductionIndoor As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+
+End Class
