@@ -29,8 +29,8 @@ Partial Public Class clsCalculations
         frmMain.Refresh()
         Cursor.Current = Cursors.WaitCursor
 
-        PhaseFilter = queries.GetPhaseFilter(SubModule, PhaseName)
-        SeasonFilter = queries.GetSeasonFilter(SubModule, Season)
+        PhaseFilter = queries.GetPhaseFilter(SubModule, PhaseName, False)
+        SeasonFilter = queries.GetSeasonFilter(SubModule, Season, False)
         strWhere = ""
         If SubModule.SubModuleID <> 0 Then strWhere = strWhere & "and submoduleid=" & SubModule.SubModuleID & " "
         If SeasonFilter <> "" Then strWhere = strWhere & "and season=" & SeasonFilter & " "
@@ -186,4 +186,8 @@ Partial Public Class clsCalculations
 
     End Sub
 
+
+    Friend Sub CalculateTable(ByVal SubModule As udtSubModuleInfo, ByVal PhaseFilter As String)
+        Throw New NotImplementedException("see issue 10")
+    End Sub
 End Class

@@ -1441,4 +1441,12 @@ Partial Public Class clsDataGridHandling
             End If
         End If
     End Sub
+
+    Friend Sub ReloadGrid(ByVal SubModule As udtSubModuleInfo, ByVal row As DataGridViewRow)
+        Throw New NotImplementedException("see issue 6")
+    End Sub
+
+    Friend Sub ReloadFormBasedFields(ByVal SubModule As udtSubModuleInfo)
+        Throw New NotImplementedException("see issue 6")
+    End Sub
 End Class

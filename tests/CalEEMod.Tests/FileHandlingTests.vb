@@ -1,0 +1,16 @@
+Public Class FileHandlingTests
+
+    <Fact>
+    Public Sub ProcessLineSplitsOnTabsAndUnquotesFields()
+        Dim fields() As String = Nothing
+        Assert.True(New clsFileHandling().ProcessLine("1" & vbTab & """a""""b""" & vbTab & "c", fields))
+        Assert.Equal(New String() {"1", "a""b", "c"}, fields)
+    End Sub
+
+    <Fact>
+    Public Sub ProcessLineFallsBackToCommasWithoutTabs()
+        Dim fields() As String = Nothing
+        Assert.True(New clsFileHandling().ProcessLine("x,2.5,", fields))
+        Assert.Equal(New String() {"x", "2.5", ""}, fields)
+    End Sub
+End Class
