@@ -501,6 +501,75 @@ Partial Public Class CalEEModDataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptCommentsRowChangeEventHandler(ByVal sender As Object, ByVal e As rptCommentsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptLandUseRowChangeEventHandler(ByVal sender As Object, ByVal e As rptLandUseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptReportMainRowChangeEventHandler(ByVal sender As Object, ByVal e As rptReportMainRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptTripSummaryRowChangeEventHandler(ByVal sender As Object, ByVal e As rptTripSummaryRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptTripTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As rptTripTypeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptReportGenericEmissionsRowChangeEventHandler(ByVal sender As Object, ByVal e As rptReportGenericEmissionsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptConstructionPhaseRowChangeEventHandler(ByVal sender As Object, ByVal e As rptConstructionPhaseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptOffRoadEquipmentRowChangeEventHandler(ByVal sender As Object, ByVal e As rptOffRoadEquipmentRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptTripsAndVMTRowChangeEventHandler(ByVal sender As Object, ByVal e As rptTripsAndVMTRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptDemolitionRowChangeEventHandler(ByVal sender As Object, ByVal e As rptDemolitionRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblVehicleEFRowChangeEventHandler(ByVal sender As Object, ByVal e As tblVehicleEFRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblOperationalOffRoadEquipmentRowChangeEventHandler(ByVal sender As Object, ByVal e As tblOperationalOffRoadEquipmentRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblConstEquipMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblConstEquipMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblAreaMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblAreaMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblApplianceMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblApplianceMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblWaterMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblWaterMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblLandUseMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblLandUseMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblCommuteMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblCommuteMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblConstDustMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblConstDustMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblEnergyMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblEnergyMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblWasteMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblWasteMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub rptFugitiveDustMitigationRowChangeEventHandler(ByVal sender As Object, ByVal e As rptFugitiveDustMitigationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblDefaultValuesRowChangeEventHandler(ByVal sender As Object, ByVal e As tblDefaultValuesRowChangeEvent)
+    
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class rptCommentsDataTable

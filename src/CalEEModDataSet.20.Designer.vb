@@ -433,6 +433,70 @@ Partial Public Class CalEEModDataSet
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PhaseNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhaseName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSource
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PM10FUGUnmitigatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPM10FUGUnmitigated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PM25FUGUnmitigatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPM25FUGUnmitigated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PM10FUGMitigatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPM10FUGMitigated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PM25FUGMitigatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPM25FUGMitigated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PM10ReductionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPM10Reduction
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PM25ReductionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPM25Reduction
+            End Get
+        End Property
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event rptFugitiveDustMitigationRowChanging As rptFugitiveDustMitigationRowChangeEventHandler
         
@@ -444,6 +508,40 @@ Partial Public Class CalEEModDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event rptFugitiveDustMitigationRowDeleted As rptFugitiveDustMitigationRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnPhaseName = MyBase.Columns("PhaseName")
+            Me.columnSource = MyBase.Columns("Source")
+            Me.columnPM10FUGUnmitigated = MyBase.Columns("PM10FUGUnmitigated")
+            Me.columnPM25FUGUnmitigated = MyBase.Columns("PM25FUGUnmitigated")
+            Me.columnPM10FUGMitigated = MyBase.Columns("PM10FUGMitigated")
+            Me.columnPM25FUGMitigated = MyBase.Columns("PM25FUGMitigated")
+            Me.columnPM10Reduction = MyBase.Columns("PM10Reduction")
+            Me.columnPM25Reduction = MyBase.Columns("PM25Reduction")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnPhaseName = New Global.System.Data.DataColumn("PhaseName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPhaseName)
+            Me.columnSource = New Global.System.Data.DataColumn("Source", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSource)
+            Me.columnPM10FUGUnmitigated = New Global.System.Data.DataColumn("PM10FUGUnmitigated", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPM10FUGUnmitigated)
+            Me.columnPM25FUGUnmitigated = New Global.System.Data.DataColumn("PM25FUGUnmitigated", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPM25FUGUnmitigated)
+            Me.columnPM10FUGMitigated = New Global.System.Data.DataColumn("PM10FUGMitigated", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPM10FUGMitigated)
+            Me.columnPM25FUGMitigated = New Global.System.Data.DataColumn("PM25FUGMitigated", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPM25FUGMitigated)
+            Me.columnPM10Reduction = New Global.System.Data.DataColumn("PM10Reduction", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPM10Reduction)
+            Me.columnPM25Reduction = New Global.System.Data.DataColumn("PM25Reduction", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPM25Reduction)
+        End Sub
         
     End Class
     

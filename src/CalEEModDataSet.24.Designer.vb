@@ -13,6 +13,13 @@ Partial Public Class CalEEModDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblLandUseMitigation = CType(Me.Table,tblLandUseMitigationDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ImproveDestinationAccessibilityCheck() As Boolean
             Get
                 Return CType(Me(Me.tabletblLandUseMitigation.ImproveDestinationAccessibilityCheckColumn),Boolean)

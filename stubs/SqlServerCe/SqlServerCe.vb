@@ -40,6 +40,8 @@ Namespace Global.System.Data.SqlServerCe
         Public Property Connection As SqlCeConnection
         Public Property CommandText As String
         Public Property CommandType As CommandType
+        Public Property Transaction As SqlCeTransaction
+        Public ReadOnly Property Parameters As New List(Of SqlCeParameter)
         Public Function ExecuteNonQuery() As Integer
             Throw New NotImplementedException("see issue 3")
         End Function
@@ -52,9 +54,29 @@ Namespace Global.System.Data.SqlServerCe
 
     Public Class SqlCeDataAdapter
         Public Property SelectCommand As SqlCeCommand
+        Public Property InsertCommand As SqlCeCommand
+        Public Property UpdateCommand As SqlCeCommand
+        Public Property DeleteCommand As SqlCeCommand
+        Public ReadOnly Property TableMappings As New Common.DataTableMappingCollection
         Public Function Fill(ByVal table As DataTable) As Integer
             Throw New NotImplementedException("see issue 3")
         End Function
+        Public Function Update(ByVal table As DataTable) As Integer
+            Throw New NotImplementedException("see issue 3")
+        End Function
+        Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
+            Throw New NotImplementedException("see issue 3")
+        End Function
+        Public Function Update(ByVal rows() As DataRow) As Integer
+            Throw New NotImplementedException("see issue 3")
+        End Function
+    End Class
+
+    Public Class SqlCeParameter
+        Public Property Value As Object
+        Public Sub New(ByVal parameterName As String, ByVal dbType As SqlDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
+            Throw New NotImplementedException("see issue 3")
+        End Sub
     End Class
 
     Public Class SqlCeResultSet
