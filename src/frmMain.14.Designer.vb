@@ -234,7 +234,7 @@ Partial Class frmMain
         '
         'SaveFileDialog
         '
-        Me.SaveFileDialog.CheckFileExists = True
+        Me.SaveFileDialog.CheckFileExists = False
         Me.SaveFileDialog.ShowHelp = True
         '
         'NewToolStripMenuItem

@@ -218,7 +218,7 @@ Partial Public Class frmMain
     ''' Starts an empty project after confirmation. The tables are cleared, the globals are reset,
     ''' and defaults are recalculated with cascading on.
     ''' </summary>
-    Private Sub NewProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewProjectToolStripMenuItem.Click
         Dim Msg As String, Style As MsgBoxStyle, Response As Integer, i As Long
 
         'Put user-defined prompt in message. 
@@ -301,7 +301,7 @@ Partial Public Class frmMain
     ''' Loads a project from a spreadsheet. The current tables are cleared before the file dialog is
     ''' shown.
     ''' </summary>
-    Private Sub OpenProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenProjectToolStripMenuItem.Click
         Dim aFiles() As String
         Dim Msg As String, Style As MsgBoxStyle, Response As Integer, i As Long
 
@@ -361,7 +361,7 @@ Partial Public Class frmMain
     ''' Handles both Save and Save As, told apart by the sender's name. Save falls back to Save As
     ''' when no project file is set.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, SaveAsToolStripMenuItem.Click
         Dim aFiles() As String
         Dim iResponse As Integer
 
@@ -413,7 +413,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
 
     End Sub
