@@ -28,7 +28,13 @@ Partial Public Class frmMain
         LandscapeEquipmentToolStripMenuItem.Click, VehicleEFToolStripMenuItem.Click, LandUseMitigationToolStripMenuItem.Click,
         CommuteMitigationToolStripMenuItem.Click, EnergyMitigationToolStripMenuItem.Click, WaterMitigationToolStripMenuItem.Click,
         WasteMitigationToolStripMenuItem.Click, LandUseChangeToolStripMenuItem.Click, SequestrationToolStripMenuItem.Click,
-        OperationalOffRoadEquipmentToolStripMenuItem.Click
+        OperationalOffRoadEquipmentToolStripMenuItem.Click, ProjectCharacteristicsToolStripMenuItem.Click, LandUseToolStripMenuItem.Click,
+        ConstructionPhaseToolStripMenuItem.Click, OffRoadEquipmentToolStripMenuItem.Click, GradingToolStripMenuItem.Click,
+        DemolitionToolStripMenuItem.Click, TripsAndVMTToolStripMenuItem.Click, OnRoadDustToolStripMenuItem.Click,
+        ArchitecturalCoatingToolStripMenuItem.Click, VehicleTripsToolStripMenuItem.Click, RoadDustToolStripMenuItem.Click,
+        WoodstovesToolStripMenuItem.Click, ConsumerProductsToolStripMenuItem.Click, AreaCoatingToolStripMenuItem.Click,
+        EnergyUseToolStripMenuItem.Click, WaterToolStripMenuItem.Click, SolidWasteToolStripMenuItem.Click,
+        ConstEquipMitigationToolStripMenuItem.Click, AreaMitigationToolStripMenuItem.Click, ReportingToolStripMenuItem.Click
         ' Menu item names map to data tables. For example, "SequestrationToolStripMenuItem"
         ' becomes "Sequestration", and ChangeToSubModule then looks for "tblSequestration".
         ' Renaming a menu item breaks that lookup.
@@ -38,7 +44,7 @@ Partial Public Class frmMain
     Private Sub Tab_Selecting(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.TabControlCancelEventArgs) _
         Handles TabVegetation.Selecting, TabMitigation.Selecting, TabTraffic.Selecting, _
-        TabConstruction.Selecting, TabMobile.Selecting, TabVehicleEF.Selecting, TabArea.Selecting
+        TabConstruction.Selecting, TabMobile.Selecting, TabVehicleEF.Selecting, TabArea.Selecting, Tab.Selecting
 
         'show something if main page tab selected changes
         'CASCADE all the way down the hierarchy and show the first page in each control displayed
@@ -56,6 +62,9 @@ Partial Public Class frmMain
                 objTabControl = CType(objTabPage.Controls("Tab" & strTemp), TabControl)
                 objTabPage = objTabControl.SelectedTab
                 strTemp = Replace(objTabPage.Name, "SubModule", "")
+            ' The Help page has no submodule: nothing to save or load.
+            Case "Help"
+                Exit Sub
         End Select
 
         'see if other page inside pagecontrol
@@ -362,7 +371,7 @@ Partial Public Class frmMain
                                                                                                   Button5.Click,
                                                                                                   Button43.Click,
                                                                                                   Button28.Click,
-                                                                                                  Button86.Click, Button77.Click, Button76.Click, Button89.Click, Button88.Click, Button90.Click, Button100.Click, Button105.Click, Button95.Click, Button110.Click, Button115.Click, Button162.Click, Button155.Click, Button67.Click,
+                                                                                                  Button86.Click, Button76.Click, Button89.Click, Button88.Click, Button90.Click, Button100.Click, Button105.Click, Button95.Click, Button110.Click, Button115.Click, Button162.Click, Button155.Click, Button67.Click,
                  Button81.Click, Button80.Click, Button75.Click, Button82.Click
         Dim tablplist() As String, i As Long, id As Integer, strSQL As String
 
