@@ -13,10 +13,10 @@ Namespace Global.Microsoft.Reporting.WinForms
     Public Class LocalReport
         Public ReadOnly Property DataSources As New List(Of ReportDataSource)
         Public Event SubreportProcessing(ByVal sender As Object, ByVal e As SubreportProcessingEventArgs)
-        Public Sub LoadReportDefinition(ByVal definition As IO.Stream)
+        Public Sub LoadReportDefinition(ByVal definition As Global.System.IO.Stream)
             Throw New NotImplementedException("see issue 11")
         End Sub
-        Public Sub LoadSubreportDefinition(ByVal reportName As String, ByVal definition As IO.Stream)
+        Public Sub LoadSubreportDefinition(ByVal reportName As String, ByVal definition As Global.System.IO.Stream)
             Throw New NotImplementedException("see issue 11")
         End Sub
         Public Sub SetParameters(ByVal parameters As IEnumerable(Of ReportParameter))
