@@ -1,0 +1,84 @@
+Imports System.Data.SqlServerCe
+Imports System.IO
+
+' The program's SQL through queries.RunQuery on a real database file (the SQLite-backed stand-in).
+Public Class SqlCeTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "sqlce" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(dir)
+        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        conn.ConnectionString = "Data Source=|DataDirectory|\CalEEMod.sdf"
+        Dim engine As New SqlCeEngine With {.LocalConnectionString = conn.ConnectionString}
+        engine.CreateDatabase()
+        conn.Open()
+        queries = New clsQueries
+        reports = New clsReporting
+        ' tblConstructionPhase as GetCreateTableQueryString writes it from field definitions
+        Dim f(6) As udtFieldDef
+        Dim defs = {"LineID|int", "PhaseName|nvarchar(50)", "PhaseStartDate|datetime", "PhaseEndDate|datetime", "NumDaysWeek|int", "NumDaysPhase|float", "Mitigated|bit"}
+        For i = 1 To 7
+            f(i - 1) = New udtFieldDef With {.fieldname = defs(i - 1).Split("|"c)(0), .fielddatatype = defs(i - 1).Split("|"c)(1), .allownull = i > 1, .primarykey = i = 1}
+        Next
+        f(6).allownull = False : f(6).defaultvalue = "0"
+        Run(queries.GetCreateTableQueryString("tblConstructionPhase", {New udtFieldDef}.Concat(f).ToArray()))
+        Run("insert into tblConstructionPhase (LineID,PhaseName,PhaseStartDate,PhaseEndDate,NumDaysWeek,NumDaysPhase,Mitigated) values (1,'Grading','2020/01/15','1/21/2020 12:00:00 AM',5,'5','True')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        conn.Close()
+        Directory.Delete(dir, True)
+    End Sub
+
+    Private Shared Function Run(sql As String) As DataTable
+        Dim t As New DataTable
+        If sql.TrimStart().StartsWith("select", StringComparison.OrdinalIgnoreCase) Then queries.RunQuery(sql, t) Else queries.RunQuery(sql)
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub PhaseWorkingDaysEndDateAndTypesReadBack()
+        Dim r = Run("select PhaseStartDate, Mitigated, " & WeekdaySensitiveNumDaysCalcString & " as NumDays, " &
+                    WeekdaySensitiveEndDateCalcString & " as PhaseEndDate from tblConstructionPhase").Rows(0)
+        Assert.Equal(New DateTime(2020, 1, 15), r("PhaseStartDate"))
+        Assert.Equal(True, r("Mitigated"))
+        Assert.Equal(5, CInt(r("NumDays")))  ' Wednesday to the next Tuesday, 5 days a week
+        Assert.Equal(New DateTime(2020, 1, 21), r("PhaseEndDate"))
+    End Sub
+
+    <Fact>
+    Public Sub DisplayFormatsBuiltWithPlusAndCast()
+        Dim r = Run("select " & queries.FormatForSQLQuery("NumDaysPhase*2469", "S2") & " as s, " & queries.FormatForSQLQuery("PhaseStartDate", "X") &
+                    " as x, " & queries.FormatForSQLQuery("NumDaysWeek", "BN") & " as b, 'Default'+PhaseName+cast(datepart(Year,PhaseStartDate) as nvarchar) as k," &
+                    " len(PhaseName+'  ')+7/2+7%3 as n from tblConstructionPhase where NumDaysWeek=5" & "order by LineID").Rows(0)
+        Assert.Equal("1.23E+04", r("s"))
+        Assert.Equal("01/15/2020", r("x"))
+        Assert.Equal(True, r("b"))
+        Assert.Equal("DefaultGrading2020", r("k"))
+        Assert.Equal(11, CInt(r("n")))
+    End Sub
+
+    <Fact>
+    Public Sub TextComparesIgnoreCaseInJoinsAndNames()
+        Run("create table [tblNames] ([name] nvarchar(20) NULL)")
+        Run("insert into tblnames ([NAME]) values ('GRADING')")
+        Dim t = Run("select p.[phasename] from TBLCONSTRUCTIONPHASE as p inner join tblNames as n on p.PhaseName=n.Name where n.name in ('grading')")
+        Assert.Equal("Grading", t.Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub ClearAllReportTablesEmptiesOnlyRptTables()
+        Run("create table rptDemolition (PhaseName nvarchar(50) NULL)")
+        Run("insert into rptDemolition (PhaseName) select PhaseName from tblConstructionPhase")
+        reports.ClearAllReportTables()
+        Assert.Equal(0, Run("select * from rptDemolition").Rows.Count)
+        Assert.Equal(1, Run("select * from tblConstructionPhase").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicateKeyArrivesAsSqlCeException()
+        Assert.Throws(Of SqlCeException)(Sub() Run("insert into tblConstructionPhase (LineID) select 1"))
+    End Sub
+End Class
