@@ -18,13 +18,6 @@ Namespace Global.System.Data.SqlServerCe
             TsqlFunctions.RegisterAll()
         End Sub
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(connectionString As String)
-            connString = connectionString
-        End Sub
-
         Public Overrides Property ConnectionString As String
             Get
                 Return connString
@@ -92,6 +85,7 @@ Namespace Global.System.Data.SqlServerCe
             Dim r As TsqlTranslator.Result = Nothing
             If translations.TryGetValue(sql, r) Then Return r
             r = New TsqlTranslator(AddressOf ColumnType).Translate(sql)
+            If translations.Count > 2000 Then translations.Clear()
             If Not r.IsDdl Then translations(sql) = r
             Return r
         End Function
@@ -104,7 +98,8 @@ Namespace Global.System.Data.SqlServerCe
         ' Type class (S, I, F, B, D; U when unknown or declared differently in two tables) of a column name.
         Private Function ColumnType(name As String) As Char
             If types Is Nothing Then
-                types = New Dictionary(Of String, Char)(StringComparer.OrdinalIgnoreCase)
+                ' the integer columns of the information_schema views (their other columns are text)
+                types = New Dictionary(Of String, Char)(StringComparer.OrdinalIgnoreCase) From {{"ORDINAL_POSITION", "I"c}, {"CHARACTER_MAXIMUM_LENGTH", "I"c}}
                 Using cmd = Sqlite.CreateCommand()
                     cmd.CommandText = "SELECT p.name, p.type FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type='table'"
                     Using rd = cmd.ExecuteReader()
@@ -118,10 +113,6 @@ Namespace Global.System.Data.SqlServerCe
             End If
             Dim c As Char
             Return If(types.TryGetValue(name, c), c, "U"c)
-        End Function
-
-        Public Shadows Function BeginTransaction() As SqlCeTransaction
-            Return CType(BeginDbTransaction(IsolationLevel.Unspecified), SqlCeTransaction)
         End Function
 
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As Common.DbTransaction
