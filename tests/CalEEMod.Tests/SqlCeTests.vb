@@ -1,14 +1,13 @@
 Imports System.Data.SqlServerCe
-Imports System.IO
 
 ' The program's SQL through queries.RunQuery on a real database file (the SQLite-backed stand-in).
 Public Class SqlCeTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "sqlce" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "sqlce" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
-        Directory.CreateDirectory(dir)
+        IO.Directory.CreateDirectory(dir)
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         conn.ConnectionString = "Data Source=|DataDirectory|\CalEEMod.sdf"
         Dim engine As New SqlCeEngine With {.LocalConnectionString = conn.ConnectionString}
@@ -17,19 +16,19 @@ Public Class SqlCeTests
         queries = New clsQueries
         reports = New clsReporting
         ' tblConstructionPhase as GetCreateTableQueryString writes it from field definitions
-        Dim f(6) As udtFieldDef
-        Dim defs = {"LineID|int", "PhaseName|nvarchar(50)", "PhaseStartDate|datetime", "PhaseEndDate|datetime", "NumDaysWeek|int", "NumDaysPhase|float", "Mitigated|bit"}
+        Dim defs = {"", "LineID int", "PhaseName nvarchar(50)", "PhaseStartDate datetime", "PhaseEndDate datetime", "NumDaysWeek int", "NumDaysPhase float", "Mitigated bit"}
+        Dim f(7) As udtFieldDef
         For i = 1 To 7
-            f(i - 1) = New udtFieldDef With {.fieldname = defs(i - 1).Split("|"c)(0), .fielddatatype = defs(i - 1).Split("|"c)(1), .allownull = i > 1, .primarykey = i = 1}
+            f(i) = New udtFieldDef With {.fieldname = defs(i).Split(" "c)(0), .fielddatatype = defs(i).Split(" "c)(1), .allownull = i > 1 And i < 7, .primarykey = i = 1}
         Next
-        f(6).allownull = False : f(6).defaultvalue = "0"
-        Run(queries.GetCreateTableQueryString("tblConstructionPhase", {New udtFieldDef}.Concat(f).ToArray()))
+        f(7).defaultvalue = "0"
+        Run(queries.GetCreateTableQueryString("tblConstructionPhase", f))
         Run("insert into tblConstructionPhase (LineID,PhaseName,PhaseStartDate,PhaseEndDate,NumDaysWeek,NumDaysPhase,Mitigated) values (1,'Grading','2020/01/15','1/21/2020 12:00:00 AM',5,'5','True')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         conn.Close()
-        Directory.Delete(dir, True)
+        IO.Directory.Delete(dir, True)
     End Sub
 
     Private Shared Function Run(sql As String) As DataTable
