@@ -31,7 +31,7 @@ Public Class ExcelTests
         Assert.Contains("not in the expected format", shown(0))
     End Sub
 
-    <Fact(Skip:="needs the SQL Server Compact stand-in of issue 3")>
+    <Fact>
     Public Sub CreateExcelFileWritesAWorkbookThatGetExcelTablesReadsBack()
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
         IO.Directory.CreateDirectory(folder)
