@@ -24,6 +24,7 @@ Public Class HelpTests
             f.Tab.SelectedTab = f.ModuleReporting
             Assert.Equal("/n /A page=31&pagemode=bookmarks " & gDataDirectory & "\HelpFileCalEEMod.pdf", RunHelp(f, dir))
         Finally
+            gLastCellFocus = Nothing
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Adobe\Acrobat Reader\999.0")
             IO.Directory.Delete(dir, True)
         End Try
