@@ -17,6 +17,7 @@ Friend Module TestDatabase
     ''' <summary>Picks the button for a message (text, buttons); by default OK, else No, else Cancel.</summary>
     Friend Answer As Func(Of String, MessageBoxButtons, DialogResult) = AddressOf DefaultAnswer
     Private sharedFolder As String
+    Private sharedConnection As System.Data.SqlServerCe.SqlCeConnection
 
     ''' <summary>Builds the shared database on first use and connects the program to it.</summary>
     Friend Function Open() As String
@@ -24,8 +25,12 @@ Friend Module TestDatabase
             Dim folder As String = NewDataFolder()
             If Not Build(ShippedWorkbook, folder) Then Throw New InvalidOperationException("The design document did not build: " & String.Join(" | ", Messages))
             sharedFolder = folder
+            sharedConnection = conn
             SharedBuildMessages = Messages.ToArray()
-        ElseIf gDataDirectory <> sharedFolder Then
+        ElseIf conn IsNot sharedConnection OrElse gDataDirectory <> sharedFolder OrElse CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) <> sharedFolder Then
+            ' Another test moved the program to another database: connect it back.
+            conn.Close()
+            conn = sharedConnection
             Connect(sharedFolder)
             InitializeGlobals()
         End If
