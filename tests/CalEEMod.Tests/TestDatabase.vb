@@ -27,7 +27,7 @@ Friend Module TestDatabase
             sharedFolder = folder
             sharedConnection = conn
             SharedBuildMessages = Messages.ToArray()
-        ElseIf conn IsNot sharedConnection OrElse gDataDirectory <> sharedFolder OrElse CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) <> sharedFolder Then
+        ElseIf conn IsNot sharedConnection OrElse conn.State <> ConnectionState.Open OrElse gDataDirectory <> sharedFolder OrElse CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) <> sharedFolder Then
             ' Another test moved the program to another database: connect it back.
             conn.Close()
             conn = sharedConnection
