@@ -6,6 +6,7 @@ Public Class DesignDocumentTests
     <Fact>
     Public Sub ShippedWorkbookBuildsTheDatabase()
         TestDatabase.Open()
+        InitializeGlobals()
         Dim success As New DataTable
         queries.RunQuery("select Success from sysSuccessfullyCreated", success)
         Assert.Equal(1, CInt(success.Rows(0)("Success")))

@@ -9,7 +9,7 @@ Imports System.Reflection
 ''' in Messages; a modal window under Xvfb would otherwise wait for ever.
 ''' </summary>
 Friend Module TestDatabase
-    Friend ReadOnly ShippedWorkbook As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DesignDocument.xls")
+    Friend ReadOnly ShippedWorkbook As String = Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "DesignDocument.xls")
     ''' <summary>Every message the program showed during the last Build, in order.</summary>
     Friend ReadOnly Messages As New List(Of String)
     ''' <summary>The messages of the shared database's build.</summary>
