@@ -187,7 +187,263 @@ Partial Public Class clsCalculations
     End Sub
 
 
+    ' The eight road-dust factor columns of clcEmissionsScratchTable, in the order of the factor
+    ' expressions of DustRoad_Const and DustRoad_Op, which append "_EF" to each name: paved and
+    ' unpaved, PM2.5 before PM10, the annual (wet-day reduced) factor before the daily one.
+    Private Const RoadDustFactors As String = "[PavedPM25],[PavedPM10],[PavedPM25Daily],[PavedPM10Daily],[UnpavedPM25],[UnpavedPM10],[UnpavedPM25Daily],[UnpavedPM10Daily]"
+
+    ''' <summary>
+    ''' Adds one submodule's rows to clcEmissionsDetail: unmitigated rows (MitigationFlag null) and
+    ''' mitigated ones ('M'), annual ('A', tons/yr) and summer and winter ('S', 'W', lb/day).
+    ''' PhaseFilter "0" means every phase, anything else a PhaseNumber. Vehicle exhaust (12) and
+    ''' road dust (7, 14) have builders of their own; every other source follows PlainRuleCalcs.
+    ''' </summary>
     Friend Sub CalculateTable(ByVal SubModule As udtSubModuleInfo, ByVal PhaseFilter As String)
-        Throw New NotImplementedException("see issue 10")
+        Dim ChemList() As String
+        Dim Flag As String
+        Dim Season As String
+        Dim TripType As String
+        Dim Part As String
+        Dim Vmt As String
+        Dim strQuery As String
+        Dim dt As New DataTable
+        Dim i As Long
+
+        queries.GetActiveChemicalNames(SubModule, ChemList)
+
+        Select Case SubModule.SubModuleID
+            Case 12
+                ' The report's trip summary fills clcEmissionsScratchTable with each land use's
+                ' trips, VMT and mitigated VMT (VMTm); the builders read the trips and the VMT.
+                reports.GetReportTripSummaryQueryString()
+                For Each Flag In New String() {"", "M"}
+                    ' The mitigated builders read the VMT columns, so the mitigated VMT go there.
+                    If Flag = "M" Then queries.RunQuery("update clcEmissionsScratchTable set " & TripColumnList("{0}_VMT={0}_VMTm", ",", "WkDy", "SatDy", "SunDy"))
+                    For i = 1 To UBound(ChemList)
+                        Select Case UCase(ChemList(i))
+                            Case "ROG", "TOG"
+                                queries.RunQuery(If(Flag = "M", EmfactAnnualCalcsTOGROGMitigated(ChemList(i)), EmfactAnnualCalcsTOGROG(ChemList(i))))
+                                For Each Season In New String() {"S", "W"}
+                                    queries.RunQuery(If(Flag = "M", EmFactCalcsTOGROGMitigated(Season, ChemList(i)), EmFactCalcsTOGROG(Season, ChemList(i))))
+                                Next
+                            Case "PM10_FUG", "PM25_FUG", "CO2E"
+                                ' Fugitive dust is road dust (submodule 14); the report works out CO2E.
+                            Case Else
+                                ' Particulate exhaust goes to PM10_EX and PM25_EX, whose factors the
+                                ' builders read as PM10_IDLEX, PM25_IDLEX and so on.
+                                Part = If(UCase(ChemList(i)) = "PM10", "PM10_EX", If(UCase(ChemList(i)) = "PM2_5", "PM25_EX", ChemList(i)))
+                                queries.RunQuery(If(Flag = "M", EmfactAnnualCalcsMitigated(Part), EmfactAnnualCalcs(Part)))
+                                For Each Season In New String() {"S", "W"}
+                                    queries.RunQuery(If(Flag = "M", EmfactCalcsMitigated(Season, Part), EmfactCalcs(Season, Part)))
+                                Next
+                        End Select
+                    Next
+                Next
+
+            Case 14
+                ' Operational road dust: DustRoad_Op's factors (lb/VMT) for each vehicle-trip row,
+                ' times that row's VMT; mitigated rows take the mitigated VMT.
+                reports.GetReportTripSummaryQueryString()
+                queries.RunQuery("select PrecipitationFrequency from tblProjectCharacteristics", dt)
+                strQuery = "INSERT INTO clcEmissionsScratchTable (SubModuleID,LineID,LandUseSubType," & Replace(RoadDustFactors, "]", "_EF]") & ") " & _
+                    "SELECT 14,d.LineID,d.VehicleTripsLandUseSubType" & DustRoad_Op(SubModule.DataTableName, If(dt.Rows.Count = 0, 0, Val(dt.Rows(0)("PrecipitationFrequency") & "")))
+                queries.RunQuery(strQuery)
+                For Each Flag In New String() {"", "M"}
+                    Vmt = If(Flag = "M", "_VMTm", "_VMT")
+                    For Each Season In New String() {"A", "S", "W"}
+                        ' Annual VMT is (5 * weekday + Saturday + Sunday) * 52, as in the builders;
+                        ' the daily VMT is that of the busiest day.
+                        Part = String.Format(If(Season = "A", "((5*{0}+{1}+{2})*52)", "(case when {0}>={1} and {0}>={2} then {0} when {1}>={2} then {1} else {2} end)"), _
+                            "(" & TripColumnList("v.{0}" & Vmt, "+", "WkDy") & ")", "(" & TripColumnList("v.{0}" & Vmt, "+", "SatDy") & ")", "(" & TripColumnList("v.{0}" & Vmt, "+", "SunDy") & ")")
+                        strQuery = "INSERT INTO clcEmissionsDetail (SubModuleID,LineID,Season,LandUseSubType" & If(Flag = "M", ",MitigationFlag", "") & ",PM10_FUG,PM25_FUG) " & _
+                            "SELECT 14,f.LineID,'" & Season & "',f.LandUseSubType" & If(Flag = "M", ",'M'", "")
+                        For Each TripType In New String() {"PM10", "PM25"}
+                            strQuery &= ",CAST(1 as float)*" & Part & "*(CAST(coalesce(r.RoadPercentPave,0) as float)/100*f.Paved" & TripType & If(Season = "A", "", "Daily") & "_EF" & _
+                                "+(1-CAST(coalesce(r.RoadPercentPave,0) as float)/100)*f.Unpaved" & TripType & If(Season = "A", "", "Daily") & "_EF)" & If(Season = "A", "/2000", "")
+                        Next
+                        strQuery &= " FROM " & SubModule.DataTableName & " as r, clcEmissionsScratchTable as f " & _
+                            "INNER JOIN clcEmissionsScratchTable as v ON v.SubModuleID=12 AND v.LineID=f.LineID WHERE f.SubModuleID=14"
+                        queries.RunQuery(strQuery)
+                    Next
+                Next
+
+            Case 7
+                ' Construction road dust: DustRoad_Const's factors (lb/VMT) for each phase and year,
+                ' times the phase's daily worker, vendor and hauling VMT. Mitigated rows clean the
+                ' paved part by the dust mitigation page's percentage.
+                queries.RunQuery("delete from clcEmissionsScratchTable")
+                queries.RunQuery(DustRoad_Const(RoadDustFactors, 7, SubModule.DataTableName))
+                For Each Flag In New String() {"", "M"}
+                    For Each TripType In New String() {"Worker", "Vendor", "Hauling"}
+                        For Each Season In New String() {"A", "S", "W"}
+                            strQuery = "INSERT INTO clcEmissionsDetail (SubModuleID,LineID,PhaseName,EmissionsYear,Season,TripType" & If(Flag = "M", ",MitigationFlag", "") & ",PM10_FUG,PM25_FUG) " & _
+                                "SELECT 7,s.LineID,s.PhaseName,s.EmissionsYear,'" & Season & "','" & TripType & "'" & If(Flag = "M", ",'M'", "")
+                            For Each Part In New String() {"PM10", "PM25"}
+                                strQuery &= ",CAST(1 as float)*coalesce(t." & TripType & "TripNumber,0)*coalesce(t." & TripType & "TripLength,0)" & _
+                                    "*(CAST(s." & TripType & "PercentPave as float)/100*s.Paved" & Part & If(Season = "A", "", "Daily") & "_EF" & _
+                                    If(Flag = "M", "*" & PercentReductions("CleanPavedRoadCheck:CleanPavedRoadPercentReduction"), "") & _
+                                    "+(1-CAST(s." & TripType & "PercentPave as float)/100)*s.Unpaved" & Part & If(Season = "A", "", "Daily") & "_EF)" & _
+                                    If(Season = "A", "*z.NumberOfDaysAnnual/2000", "")
+                            Next
+                            strQuery &= " FROM clcEmissionsScratchTable as s INNER JOIN tblTripsAndVMT as t ON t.PhaseName=s.PhaseName " & _
+                                "INNER JOIN clcPhaseYearBreakdown as z ON z.PhaseName=s.PhaseName AND z.EmissionsYear=s.EmissionsYear " & _
+                                If(Flag = "M", "LEFT JOIN tblConstDustMitigation as m ON 1=1 ", "") & _
+                                "WHERE s.SubModuleID=7" & If(Season = "S", " AND z.NumberOfDaysSummer>0", If(Season = "W", " AND z.NumberOfDaysWinter>0", ""))
+                            queries.RunQuery(strQuery)
+                        Next
+                    Next
+                Next
+
+            Case 5
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a.OffRoadEquipmentType", "a.OffRoadEquipmentUnitAmount*a.UsageHours*a.HorsePower*a.LoadFactor", ",EquipmentType", ",a.OffRoadEquipmentType", "", "1")
+            Case 6
+                For Each TripType In New String() {"Worker", "Vendor", "Hauling"}
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & TripType & "'", "a." & TripType & "TripNumber*a." & TripType & "TripLength", ",TripType", ",'" & TripType & "'", "", "1")
+                Next
+            Case 8, 9
+                ' Mitigation reduces only the fugitive dust; {0} is PM10 or PM25.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, If(SubModule.SubModuleID = 8, "'Grading'", "'Demolition'"), If(SubModule.SubModuleID = 8, "a.AcresOfGrading", "a.DemolitionUnitAmount"), "", "", "tblConstDustMitigation", _
+                    PercentReductions("SoilStabilizerCheck:SoilStabilizer{0}PercentReduction,ReplaceGroundCoverCheck:ReplaceGroundCover{0}PercentReduction,WaterExposedAreaCheck:WaterExposedArea{0}PercentReduction"), True)
+            Case 10
+                For Each Part In New String() {"Residential_Interior", "Residential_Exterior", "Nonresidential_Interior", "Nonresidential_Exterior"}
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.ConstArea_" & Part, "", "", "", "1", True)
+                Next
+            Case 15, 16
+                ' Hearths per dwelling unit of the land use.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Mid(SubModule.DataTableName, 4) & "'", "y.LandUseUnitAmount", ",LandUseSubType", ",y.LandUseSubType", "", "1", False, _
+                    "INNER JOIN tblLandUse as y ON y.LandUseSubType=a." & Mid(SubModule.DataTableName, 4) & "LandUseSubType ")
+            Case 17
+                ' Consumer products per square foot of every land use.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'ConsumerProducts'", "y.LandUseSquareFeet", ",LandUseSubType", ",y.LandUseSubType", "", "1", False, "INNER JOIN tblLandUse as y ON 1=1 ")
+            Case 18
+                ' Square feet repainted a year.
+                For Each Part In New String() {"Residential_Interior", "Residential_Exterior", "Nonresidential_Interior", "Nonresidential_Exterior"}
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.Area_" & Part & "*CAST(a.ReapplicationRatePercent as float)/100", "", "", "", "1")
+                Next
+            Case 19
+                ' Days of use a year, for each kind of equipment.
+                For Each Part In New String() {"Lawnmower", "Leafblower", "Chainsaw"}
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.NumberSummerDays", "", "", "tblAreaMitigation", PercentReductions("Landscape" & Part & "Check:Landscape" & Part & "PercentElectric"))
+                Next
+            Case 20
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Electricity'", "a.ElectricityUse", ",LandUseSubType,EnergyUseType,ElectricityUse,NaturalGasUse", ",a.EnergyUseLandUseSubType,'Electricity',a.ElectricityUse,a.NaturalGasUse", "tblEnergyMitigation", _
+                    PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement,InstallHighEfficiencyLightingCheck:InstallHighEfficiencyLightingPercentEnergyReduction,PercentOfElectricityUseGeneratedCheck:PercentOfElectricityUseGenerated"))
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'NaturalGas'", "a.NaturalGasUse", ",LandUseSubType,EnergyUseType,ElectricityUse,NaturalGasUse", ",a.EnergyUseLandUseSubType,'NaturalGas',a.ElectricityUse,a.NaturalGasUse", "tblEnergyMitigation", _
+                    PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement"))
+            Case 21
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Indoor'", "a.IndoorWaterUse", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUse,a.OutdoorWaterUse", "tblWaterMitigation", _
+                    PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionIndoor,UseReclaimedWaterCheck:PercentIndoorReclaimedWaterUse,UseGreyWaterCheck:PercentIndoorGreyWaterUse," & _
+                        "InstallLowFlowBathroomFaucetCheck:PercentReductionInFlowBathroomFaucet,InstallLowFlowKitchenFaucetCheck:PercentReductionInFlowKitchenFaucet,InstallLowFlowToiletCheck:PercentReductionInFlowToilet,InstallLowFlowShowerCheck:PercentReductionInFlowShower"))
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Outdoor'", "a.OutdoorWaterUse", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUse,a.OutdoorWaterUse", "tblWaterMitigation", _
+                    PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionOutdoor,UseReclaimedWaterCheck:PercentOutdoorReclaimedWaterUse,UseGreyWaterCheck:PercentOutdoorGreyWaterUse," & _
+                        "TurfReductionCheck:TurfReductionPercentReduction,UseWaterEfficientIrrigationSystemCheck:UseWaterEfficientIrrigationSystemPercentReduction"))
+            Case 22
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'SolidWaste'", "a.SolidWasteGenerationRate", ",LandUseSubType,SolidWasteGenerationRate", ",a.SolidWasteLandUseSubType,a.SolidWasteGenerationRate", "tblWasteMitigation", _
+                    PercentReductions("InstituteRecyclingAndCompostingServicesCheck:InstituteRecyclingAndCompostingServicesWastePercentReduction"))
+            Case 23
+                ' Vegetation is a one-time change in tons, with no mitigated rows: the report keys
+                ' both flags of section 10 alike.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a.VegetationLandUseType", "(a.AcresBegin-a.AcresEnd)", ",VegetationLandUseSubType,AcresBegin,AcresEnd", ",a.VegetationLandUseSubType,a.AcresBegin,a.AcresEnd", "", "")
+            Case 24
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a.BroadSpeciesClass", "a.NumberOfNewTrees", ",BroadSpeciesClass,NumberOfNewTrees", ",a.BroadSpeciesClass,a.NumberOfNewTrees", "", "")
+            Case 34
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a.OperOffRoadEquipmentType", "a.OperOffRoadEquipmentNumber*a.OperHoursPerDay*a.OperDaysPerYear*a.OperHorsePower*a.OperLoadFactor", ",EquipmentType", ",a.OperOffRoadEquipmentType", "", "1")
+        End Select
+
     End Sub
+
+    ''' <summary>
+    ''' The plain rule for the sources that have no formula of their own: each row of the
+    ''' submodule's table (alias a) gives an activity (ActivityExpr) and a type (TypeExpr), and
+    ''' each pollutant that lkpSampleEmissionFactors lists for the table and type adds a row of
+    ''' activity times EmissionFactor (lb per unit of activity).
+    ''' - Construction (4 to 11): the activity is per work day, or with PerPhase a phase total
+    '''   spread evenly over the phase's NumDays. Each clcPhaseYearBreakdown year of the phase gives
+    '''   an annual row over that year's work days in tons, and a summer and a winter row in lb/day
+    '''   when the year has work days in that season.
+    ''' - Operational: the activity is per year; annual rows in tons/yr, summer and winter rows a
+    '''   365th of it in lb/day, all in the project's OperationalYear.
+    ''' Mitigated rows multiply by Reduction (over alias m, the row of MitigationTable); "1" makes
+    ''' them equal to the unmitigated rows and "" leaves them out, along with the daily rows.
+    ''' </summary>
+    Private Sub PlainRuleCalcs(ByVal SubModule As udtSubModuleInfo, ByVal PhaseFilter As String, ByVal ChemList() As String, ByVal TypeExpr As String, ByVal ActivityExpr As String, _
+                               ByVal DescColumns As String, ByVal DescValues As String, ByVal MitigationTable As String, ByVal Reduction As String, _
+                               Optional ByVal PerPhase As Boolean = False, Optional ByVal ExtraJoin As String = "")
+        Dim Construction As Boolean = SubModule.SubModuleID >= 4 And SubModule.SubModuleID <= 11
+        Dim TableName As String = Replace(SubModule.DataTableName, "'", "''")
+        Dim dtFactors As New DataTable
+        Dim Chems As New List(Of String)
+        Dim Chem As String
+        Dim Flag As String
+        Dim Season As String
+        Dim strQuery As String
+        Dim i As Long
+
+        ' The selected pollutants, each with its exhaust column for PM10 and PM2.5, that the lookup
+        ' has factors for.
+        queries.RunQuery("select distinct EFPollutant from lkpSampleEmissionFactors where EFSourceTable='" & TableName & "'", dtFactors)
+        For i = 1 To UBound(ChemList)
+            For Each Chem In New String() {ChemList(i), If(UCase(ChemList(i)) = "PM10", "PM10_EX", If(UCase(ChemList(i)) = "PM2_5", "PM25_EX", ""))}
+                For Each dr As DataRow In dtFactors.Rows
+                    If Chem <> "" AndAlso StrComp(dr("EFPollutant") & "", Chem, CompareMethod.Text) = 0 Then Chems.Add(Chem)
+                Next
+            Next
+        Next
+
+        For Each Chem In Chems
+            For Each Flag In New String() {"", "M"}
+                If Flag = "M" And Reduction = "" Then Exit For
+                For Each Season In New String() {"A", "S", "W"}
+                    If Season <> "A" And Reduction = "" Then Exit For
+                    strQuery = "INSERT INTO clcEmissionsDetail (SubModuleID,LineID,Season" & If(Flag = "M", ",MitigationFlag", "") & If(Construction, ",PhaseName", "") & ",EmissionsYear" & DescColumns & ",[" & Chem & "]) " & _
+                        "SELECT " & SubModule.SubModuleID & "," & If(SubModule.HasLineID, "a.LineID", "0") & ",'" & Season & "'" & If(Flag = "M", ",'M'", "") & _
+                        If(Construction, ",a.PhaseName,z.EmissionsYear", ",c.OperationalYear") & DescValues & _
+                        ",CAST(1 as float)*(" & ActivityExpr & ")" & If(PerPhase, "/nullif(p.NumDays,0)", "") & "*f.EmissionFactor" & _
+                        If(Construction, If(Season = "A", "*z.NumberOfDaysAnnual/2000", ""), If(Season = "A", "/2000", "/365"))
+                    ' A Reduction with {0} applies to fugitive dust only, with PM10 or PM25 in its field names.
+                    If Flag = "M" And Reduction <> "1" Then
+                        If InStr(Reduction, "{0}") = 0 Then
+                            strQuery &= "*" & Reduction
+                        ElseIf UCase(Chem) = "PM10_FUG" Or UCase(Chem) = "PM25_FUG" Then
+                            strQuery &= "*" & String.Format(Reduction, Left(Chem, 4))
+                        End If
+                    End If
+                    strQuery &= " FROM " & SubModule.DataTableName & " as a " & ExtraJoin & _
+                        "INNER JOIN lkpSampleEmissionFactors as f ON f.EFSourceTable='" & TableName & "' AND f.EFSourceType=" & TypeExpr & " AND f.EFPollutant='" & Chem & "' " & _
+                        If(Construction, "INNER JOIN clcPhaseYearBreakdown as z ON z.PhaseName=a.PhaseName ", "LEFT JOIN tblProjectCharacteristics as c ON 1=1 ") & _
+                        If(PerPhase, "INNER JOIN tblConstructionPhase as p ON p.PhaseName=a.PhaseName ", "") & _
+                        If(Flag = "M" And MitigationTable <> "", "LEFT JOIN " & MitigationTable & " as m ON 1=1 ", "") & _
+                        "WHERE 1=1" & If(Construction And Season = "S", " AND z.NumberOfDaysSummer>0", "") & If(Construction And Season = "W", " AND z.NumberOfDaysWinter>0", "") & _
+                        If(Construction And PhaseFilter <> "0", " AND a.PhaseName in(select PhaseName from tblConstructionPhase where PhaseNumber=" & Val(PhaseFilter) & ")", "")
+                    queries.RunQuery(strQuery)
+                Next
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The product of (1 - percent/100) over the checked measures of the mitigation row (alias
+    ''' m), given as "CheckField:PercentField" pairs separated by commas.
+    ''' </summary>
+    Private Shared Function PercentReductions(ByVal pairs As String) As String
+        Dim retvalue As String = "1"
+        For Each pair As String In Split(pairs, ",")
+            retvalue &= "*(1-case when m." & Split(pair, ":")(0) & "=1 then CAST(coalesce(m." & Split(pair, ":")(1) & ",0) as float)/100 else 0 end)"
+        Next
+        Return retvalue
+    End Function
+
+    ''' <summary>
+    ''' Joins template, with {0} replaced by each trip column prefix (WkDy_HW … SunDy_CNW) of the
+    ''' given days, using separator.
+    ''' </summary>
+    Private Shared Function TripColumnList(ByVal template As String, ByVal separator As String, ByVal ParamArray days() As String) As String
+        Dim items As New List(Of String)
+        For Each d As String In days
+            For Each p As String In New String() {"HW", "HS", "HO", "CC", "CW", "CNW"}
+                items.Add(String.Format(template, d & "_" & p))
+            Next
+        Next
+        Return String.Join(separator, items)
+    End Function
 End Class
