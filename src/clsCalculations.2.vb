@@ -187,10 +187,11 @@ Partial Public Class clsCalculations
     End Sub
 
 
-    ' The eight road-dust factor columns of clcEmissionsScratchTable, in the order of the factor
-    ' expressions of DustRoad_Const and DustRoad_Op, which append "_EF" to each name: paved and
-    ' unpaved, PM2.5 before PM10, the annual (wet-day reduced) factor before the daily one.
-    Private Const RoadDustFactors As String = "[PavedPM25],[PavedPM10],[PavedPM25Daily],[PavedPM10Daily],[UnpavedPM25],[UnpavedPM10],[UnpavedPM25Daily],[UnpavedPM10Daily]"
+    ' The eight road-dust factor columns of clcEmissionsScratchTable (lb/VMT), in the order of the
+    ' factor expressions of DustRoad_Const and DustRoad_Op, which append "_EF" to each name: paved
+    ' then unpaved, PM2.5 before PM10, the annual factor (reduced for wet days) before the daily
+    ' one (NoPrecip).
+    Private Const RoadDustFactors As String = "[PM25_Paved],[PM10_Paved],[PM25_PavedNoPrecip],[PM10_PavedNoPrecip],[PM25_Unpaved],[PM10_Unpaved],[PM25_UnpavedNoPrecip],[PM10_UnpavedNoPrecip]"
 
     ''' <summary>
     ''' Adds one submodule's rows to clcEmissionsDetail: unmitigated rows (MitigationFlag null) and
@@ -203,6 +204,7 @@ Partial Public Class clsCalculations
         Dim Flag As String
         Dim Season As String
         Dim TripType As String
+        Dim Pm As String
         Dim Part As String
         Dim Vmt As String
         Dim strQuery As String
@@ -257,9 +259,9 @@ Partial Public Class clsCalculations
                             "(" & TripColumnList("v.{0}" & Vmt, "+", "WkDy") & ")", "(" & TripColumnList("v.{0}" & Vmt, "+", "SatDy") & ")", "(" & TripColumnList("v.{0}" & Vmt, "+", "SunDy") & ")")
                         strQuery = "INSERT INTO clcEmissionsDetail (SubModuleID,LineID,Season,LandUseSubType" & If(Flag = "M", ",MitigationFlag", "") & ",PM10_FUG,PM25_FUG) " & _
                             "SELECT 14,f.LineID,'" & Season & "',f.LandUseSubType" & If(Flag = "M", ",'M'", "")
-                        For Each TripType In New String() {"PM10", "PM25"}
-                            strQuery &= ",CAST(1 as float)*" & Part & "*(CAST(coalesce(r.RoadPercentPave,0) as float)/100*f.Paved" & TripType & If(Season = "A", "", "Daily") & "_EF" & _
-                                "+(1-CAST(coalesce(r.RoadPercentPave,0) as float)/100)*f.Unpaved" & TripType & If(Season = "A", "", "Daily") & "_EF)" & If(Season = "A", "/2000", "")
+                        For Each Pm In New String() {"PM10", "PM25"}
+                            strQuery &= ",CAST(1 as float)*" & Part & "*(CAST(coalesce(r.RoadPercentPave,0) as float)/100*f." & Pm & "_Paved" & If(Season = "A", "", "NoPrecip") & "_EF" & _
+                                "+(1-CAST(coalesce(r.RoadPercentPave,0) as float)/100)*f." & Pm & "_Unpaved" & If(Season = "A", "", "NoPrecip") & "_EF)" & If(Season = "A", "/2000", "")
                         Next
                         strQuery &= " FROM " & SubModule.DataTableName & " as r, clcEmissionsScratchTable as f " & _
                             "INNER JOIN clcEmissionsScratchTable as v ON v.SubModuleID=12 AND v.LineID=f.LineID WHERE f.SubModuleID=14"
@@ -278,11 +280,11 @@ Partial Public Class clsCalculations
                         For Each Season In New String() {"A", "S", "W"}
                             strQuery = "INSERT INTO clcEmissionsDetail (SubModuleID,LineID,PhaseName,EmissionsYear,Season,TripType" & If(Flag = "M", ",MitigationFlag", "") & ",PM10_FUG,PM25_FUG) " & _
                                 "SELECT 7,s.LineID,s.PhaseName,s.EmissionsYear,'" & Season & "','" & TripType & "'" & If(Flag = "M", ",'M'", "")
-                            For Each Part In New String() {"PM10", "PM25"}
+                            For Each Pm In New String() {"PM10", "PM25"}
                                 strQuery &= ",CAST(1 as float)*coalesce(t." & TripType & "TripNumber,0)*coalesce(t." & TripType & "TripLength,0)" & _
-                                    "*(CAST(s." & TripType & "PercentPave as float)/100*s.Paved" & Part & If(Season = "A", "", "Daily") & "_EF" & _
+                                    "*(CAST(s." & TripType & "PercentPave as float)/100*s." & Pm & "_Paved" & If(Season = "A", "", "NoPrecip") & "_EF" & _
                                     If(Flag = "M", "*" & PercentReductions("CleanPavedRoadCheck:CleanPavedRoadPercentReduction"), "") & _
-                                    "+(1-CAST(s." & TripType & "PercentPave as float)/100)*s.Unpaved" & Part & If(Season = "A", "", "Daily") & "_EF)" & _
+                                    "+(1-CAST(s." & TripType & "PercentPave as float)/100)*s." & Pm & "_Unpaved" & If(Season = "A", "", "NoPrecip") & "_EF)" & _
                                     If(Season = "A", "*z.NumberOfDaysAnnual/2000", "")
                             Next
                             strQuery &= " FROM clcEmissionsScratchTable as s INNER JOIN tblTripsAndVMT as t ON t.PhaseName=s.PhaseName " & _
@@ -308,10 +310,12 @@ Partial Public Class clsCalculations
                 For Each Part In New String() {"Residential_Interior", "Residential_Exterior", "Nonresidential_Interior", "Nonresidential_Exterior"}
                     PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.ConstArea_" & Part, "", "", "", "1", True)
                 Next
-            Case 15, 16
-                ' Hearths per dwelling unit of the land use.
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Mid(SubModule.DataTableName, 4) & "'", "y.LandUseUnitAmount", ",LandUseSubType", ",y.LandUseSubType", "", "1", False, _
-                    "INNER JOIN tblLandUse as y ON y.LandUseSubType=a." & Mid(SubModule.DataTableName, 4) & "LandUseSubType ")
+            Case 15
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Woodstoves'", "a.NumberWoodstoves", ",LandUseSubType", ",a.WoodstovesLandUseSubType", "", "1")
+            Case 16
+                For Each Part In New String() {"Gas", "Wood"}
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "Fireplaces'", "a.Number" & Part & "Fireplaces", ",LandUseSubType", ",a.FireplacesLandUseSubType", "", "1")
+                Next
             Case 17
                 ' Consumer products per square foot of every land use.
                 PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'ConsumerProducts'", "y.LandUseSquareFeet", ",LandUseSubType", ",y.LandUseSubType", "", "1", False, "INNER JOIN tblLandUse as y ON 1=1 ")
@@ -326,15 +330,19 @@ Partial Public Class clsCalculations
                     PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.NumberSummerDays", "", "", "tblAreaMitigation", PercentReductions("Landscape" & Part & "Check:Landscape" & Part & "PercentElectric"))
                 Next
             Case 20
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Electricity'", "a.ElectricityUse", ",LandUseSubType,EnergyUseType,ElectricityUse,NaturalGasUse", ",a.EnergyUseLandUseSubType,'Electricity',a.ElectricityUse,a.NaturalGasUse", "tblEnergyMitigation", _
-                    PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement,InstallHighEfficiencyLightingCheck:InstallHighEfficiencyLightingPercentEnergyReduction,PercentOfElectricityUseGeneratedCheck:PercentOfElectricityUseGenerated"))
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'NaturalGas'", "a.NaturalGasUse", ",LandUseSubType,EnergyUseType,ElectricityUse,NaturalGasUse", ",a.EnergyUseLandUseSubType,'NaturalGas',a.ElectricityUse,a.NaturalGasUse", "tblEnergyMitigation", _
-                    PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement"))
+                ' The use rates are per unit of the land use's size.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Electricity'", "a.ElectricityUseRate*y.LandUseUnitAmount", ",LandUseSubType,EnergyUseType,ElectricityUse,NaturalGasUse", _
+                    ",a.EnergyUseLandUseSubType,'Electricity',a.ElectricityUseRate*y.LandUseUnitAmount,a.NaturalGasUseRate*y.LandUseUnitAmount", "tblEnergyMitigation", _
+                    PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement,InstallHighEfficiencyLightingCheck:InstallHighEfficiencyLightingPercentEnergyReduction,PercentOfElectricityUseGeneratedCheck:PercentOfElectricityUseGenerated"), _
+                    False, "INNER JOIN tblLandUse as y ON y.LandUseSubType=a.EnergyUseLandUseSubType ")
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'NaturalGas'", "a.NaturalGasUseRate*y.LandUseUnitAmount", ",LandUseSubType,EnergyUseType,ElectricityUse,NaturalGasUse", _
+                    ",a.EnergyUseLandUseSubType,'NaturalGas',a.ElectricityUseRate*y.LandUseUnitAmount,a.NaturalGasUseRate*y.LandUseUnitAmount", "tblEnergyMitigation", _
+                    PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement"), False, "INNER JOIN tblLandUse as y ON y.LandUseSubType=a.EnergyUseLandUseSubType ")
             Case 21
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Indoor'", "a.IndoorWaterUse", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUse,a.OutdoorWaterUse", "tblWaterMitigation", _
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Indoor'", "a.IndoorWaterUseRate", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUseRate,a.OutdoorWaterUseRate", "tblWaterMitigation", _
                     PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionIndoor,UseReclaimedWaterCheck:PercentIndoorReclaimedWaterUse,UseGreyWaterCheck:PercentIndoorGreyWaterUse," & _
                         "InstallLowFlowBathroomFaucetCheck:PercentReductionInFlowBathroomFaucet,InstallLowFlowKitchenFaucetCheck:PercentReductionInFlowKitchenFaucet,InstallLowFlowToiletCheck:PercentReductionInFlowToilet,InstallLowFlowShowerCheck:PercentReductionInFlowShower"))
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Outdoor'", "a.OutdoorWaterUse", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUse,a.OutdoorWaterUse", "tblWaterMitigation", _
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Outdoor'", "a.OutdoorWaterUseRate", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUseRate,a.OutdoorWaterUseRate", "tblWaterMitigation", _
                     PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionOutdoor,UseReclaimedWaterCheck:PercentOutdoorReclaimedWaterUse,UseGreyWaterCheck:PercentOutdoorGreyWaterUse," & _
                         "TurfReductionCheck:TurfReductionPercentReduction,UseWaterEfficientIrrigationSystemCheck:UseWaterEfficientIrrigationSystemPercentReduction"))
             Case 22
