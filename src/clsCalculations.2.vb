@@ -325,9 +325,10 @@ Partial Public Class clsCalculations
                     PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.Area_" & Part & "*CAST(a.ReapplicationRatePercent as float)/100", "", "", "", "1")
                 Next
             Case 19
-                ' Days of use a year, for each kind of equipment.
+                ' Acre-days a year of each land use's lot, for each kind of equipment.
                 For Each Part In New String() {"Lawnmower", "Leafblower", "Chainsaw"}
-                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.NumberSummerDays", "", "", "tblAreaMitigation", PercentReductions("Landscape" & Part & "Check:Landscape" & Part & "PercentElectric"))
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.NumberSummerDays*y.LotAcreage", ",LandUseSubType", ",y.LandUseSubType", "tblAreaMitigation", _
+                        PercentReductions("Landscape" & Part & "Check:Landscape" & Part & "PercentElectric"), False, "INNER JOIN tblLandUse as y ON 1=1 ")
                 Next
             Case 20
                 ' The use rates are per unit of the land use's size.
@@ -364,7 +365,7 @@ Partial Public Class clsCalculations
     ''' The plain rule for the sources that have no formula of their own: each row of the
     ''' submodule's table (alias a) gives an activity (ActivityExpr) and a type (TypeExpr), and
     ''' each pollutant that lkpSampleEmissionFactors lists for the table and type adds a row of
-    ''' activity times EmissionFactor (lb per unit of activity).
+    ''' activity times EmissionFactor (lb per unit of activity); a row with no activity adds none.
     ''' - Construction (4 to 11): the activity is per work day, or with PerPhase a phase total
     '''   spread evenly over the phase's NumDays. Each clcPhaseYearBreakdown year of the phase gives
     '''   an annual row over that year's work days in tons, and a summer and a winter row in lb/day
@@ -421,7 +422,7 @@ Partial Public Class clsCalculations
                         If(Construction, "INNER JOIN clcPhaseYearBreakdown as z ON z.PhaseName=a.PhaseName ", "LEFT JOIN tblProjectCharacteristics as c ON 1=1 ") & _
                         If(PerPhase, "INNER JOIN tblConstructionPhase as p ON p.PhaseName=a.PhaseName ", "") & _
                         If(Flag = "M" And MitigationTable <> "", "LEFT JOIN " & MitigationTable & " as m ON 1=1 ", "") & _
-                        "WHERE 1=1" & If(Construction And Season = "S", " AND z.NumberOfDaysSummer>0", "") & If(Construction And Season = "W", " AND z.NumberOfDaysWinter>0", "") & _
+                        "WHERE (" & ActivityExpr & ")<>0" & If(Construction And Season = "S", " AND z.NumberOfDaysSummer>0", "") & If(Construction And Season = "W", " AND z.NumberOfDaysWinter>0", "") & _
                         If(Construction And PhaseFilter <> "0", " AND a.PhaseName in(select PhaseName from tblConstructionPhase where PhaseNumber=" & Val(PhaseFilter) & ")", "")
                     queries.RunQuery(strQuery)
                 Next
