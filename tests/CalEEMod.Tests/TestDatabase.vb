@@ -5,8 +5,8 @@ Imports System.Reflection
 ''' The database the tests share: built once per test run from the shipped design document
 ''' (DesignDocument.xls, copied beside the test assembly) through the steps InitializeDB takes for a
 ''' missing database, in a temporary data folder. While the program's code runs, a timer answers
-''' its file dialog with the workbook and its message boxes through Answer, and keeps each message
-''' in Messages; a modal window under Xvfb would otherwise wait for ever.
+''' its open and save dialogs with the given file and its message boxes through Answer, and keeps
+''' each message in Messages; a modal window under Xvfb would otherwise wait for ever.
 ''' </summary>
 Friend Module TestDatabase
     Friend ReadOnly ShippedWorkbook As String = Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "DesignDocument.xls")
@@ -17,6 +17,7 @@ Friend Module TestDatabase
     ''' <summary>Picks the button for a message (text, buttons); by default OK, else No, else Cancel.</summary>
     Friend Answer As Func(Of String, MessageBoxButtons, DialogResult) = AddressOf DefaultAnswer
     Private sharedFolder As String
+    Private fileAnswers As Integer, clickPending As Boolean
     Private sharedConnection As System.Data.SqlServerCe.SqlCeConnection
 
     ''' <summary>Builds the shared database on first use and connects the program to it.</summary>
@@ -78,6 +79,8 @@ Friend Module TestDatabase
     ''' <summary>Runs action on this thread while a timer answers the program's dialogs.</summary>
     Friend Function Answering(Of T)(workbook As String, action As Func(Of T)) As T
         Messages.Clear()
+        fileAnswers = 0
+        clickPending = False
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub() AnswerOpenDialogs(workbook)
         timer.Start()
@@ -91,7 +94,7 @@ Friend Module TestDatabase
 
     ' Mono's MessageBox is an internal MessageBoxForm (text in msgbox_text, buttons in
     ' msgbox_buttons); its FileDialog shows an internal form with a file-name combo box and an
-    ' Open button (fields form, fileNameComboBox, openSaveButton).
+    ' Open or Save button (fields form, fileNameComboBox, openSaveButton, cancelButton).
     Private Sub AnswerOpenDialogs(workbook As String)
         Const hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -102,12 +105,21 @@ Friend Module TestDatabase
                 f.DialogResult = Answer(text, buttons)
             End If
         Next
-        Dim dialog As FileDialog = Global.CalEEMod.My.MyProject.Forms.frmMain.OpenFileDialog
-        Dim dialogForm As Form = GetType(FileDialog).GetField("form", hidden).GetValue(dialog)
-        If dialogForm IsNot Nothing AndAlso dialogForm.Visible Then
-            CType(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = workbook
-            CType(GetType(FileDialog).GetField("openSaveButton", hidden).GetValue(dialog), Button).PerformClick()
-        End If
+        For Each dialog As FileDialog In {Global.CalEEMod.My.MyProject.Forms.frmMain.OpenFileDialog, Global.CalEEMod.My.MyProject.Forms.frmMain.SaveFileDialog}
+            Dim dialogForm As Form = GetType(FileDialog).GetField("form", hidden).GetValue(dialog)
+            If dialogForm IsNot Nothing AndAlso dialogForm.Visible AndAlso dialogForm.IsHandleCreated AndAlso Not clickPending Then
+                ' A name the dialog keeps refusing ends in its Cancel button.
+                If fileAnswers < 10 Then CType(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = workbook
+                Dim button As Button = GetType(FileDialog).GetField(If(fileAnswers < 10, "openSaveButton", "cancelButton"), hidden).GetValue(dialog)
+                clickPending = True
+                ' Clicked after this tick, so that a message the click raises is answered by the next.
+                dialogForm.BeginInvoke(New Action(Sub()
+                                                      fileAnswers += 1
+                                                      button.PerformClick()
+                                                      clickPending = False
+                                                  End Sub))
+            End If
+        Next
     End Sub
 
     Friend Function DefaultAnswer(text As String, buttons As MessageBoxButtons) As DialogResult
