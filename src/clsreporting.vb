@@ -1093,6 +1093,33 @@ Public Class clsReporting
         ' of Educational land uses in the mitigated VMT.
         AnnualVMT_Institutional = 1 - (1 - VehicleMilesTraveled_SuburbanAdjustment_Recreational) * (1 - AnnualTripWork) * (1 - HourlyTripGen_HS)
 
+        ' The mitigation report shows these reductions as its parameters.
+        gIncreaseDensityFractionReduction = LUMaxPercentIncrease
+        gIncreaseDiversityFractionReduction = InstitutionalTripPercentReduceHigh
+        gImproveWalkabilityDesignFractionReduction = LUPercentReduceCombined
+        gImproveDestinationAccessibilityFractionReduction = LUPercentReduceCombinedMaxAllowed
+        gIncreaseTransitAccessibilityFractionReduction = TransitCoveragePercentIncrease
+        gIntegrateBelowMarketRateHousingFractionReduction = IncTransitFreqPercentReduction
+        gLandUseTotalFractionReduction = HourlyTripGen_CNW
+        gImplementNEVNetworkFractionReduction = SingleFamilyDetached_CommuteMitigations_PercentReduce
+        gImprovePedestrianNetworkTotalFractionReduction = SaturdayTripGen_CNW
+        gLimitParkingSupplySpaceFractionReduction = SundayTripGen_CNW
+        gUnbundleParkingCostFractionReduction = IndustrialLUCommuteMitigations_PercentReduce
+        gOnStreetMarketPricingPriceFractionReduction = VehicleMilesTraveled_SuburbanAdjustment_Industrial
+        gLimitParkingSupplyTotalFractionReduction = AnnualTripVMT
+        gProvideBRTSystemFractionReduction = VMTGen_HW
+        gExpandTransitNetworkFractionReduction = HourlyVMTGen_CC
+        gIncreaseTransitFrequencyFractionReduction = IncTransitFreqPercentIncrease
+        gTransitImprovementTotalFractionReduction = AnnualVMT
+        gLandUseNSiteEnhancementTotalFractionReduction = VehicleMilesTraveled_SuburbanAdjustment_Recreational
+        gEncourageTelecommutingPercentReduction = TELECOM_PERCENT_REDUCTION
+        gMarketCommuteTripReductionOptionFractionReduction = CommuteMitigationVMTReduction
+        gEmployeeVanpoolFractionReduction = SingleFamilyDetachedVMTReduction
+        gCommuteVMTReduction = AnnualTripWork
+        gImplementSchoolBusProgramFractionReduction = HourlyTripGen_HS
+        gTotalVMTReduction = AnnualVMT_Commercial
+        gLandUseIndex = VehicleMilesTraveled_SuburbanAdjustment
+
         'clear out scratch table
         strQuery = "DELETE FROM clcEmissionsScratchTable"
         ' The scratch table is emptied and refilled while this query string is being built, not
