@@ -1442,11 +1442,200 @@ Partial Public Class clsDataGridHandling
         End If
     End Sub
 
-    Friend Sub ReloadGrid(ByVal SubModule As udtSubModuleInfo, ByVal row As DataGridViewRow)
-        Throw New NotImplementedException("see issue 6")
+    Friend Sub ReloadGrid(ByRef SubModule As udtSubModuleInfo, ByVal row As DataGridViewRow) 'row Is Nothing rebuilds the grid from the database, otherwise only that row's dropdowns (and a new row's defaults)
+        Dim DataGridViewIdx As Long = IIf(SubModule.RequiresSeason = True, IIf(gSeason = "A", 1, IIf(gSeason = "S", 2, 3)), 1)
+        Dim dg As DataGridView = SubModule.DataGrid(DataGridViewIdx)
+        Dim ParamTable As New DataTable
+        Dim FillTable As New DataTable
+        Dim FieldInfoTable As New DataTable
+        Dim tblDefaultPossibilities As New DataTable
+        Dim RowsToBuild As New List(Of DataGridViewRow)
+        Dim SavedDirtyFieldList As String = SubModule.DirtyFieldList
+        Dim LookupValues() As String
+        Dim ListLookupValues() As String
+        Dim DropDownValue As String
+        Dim TextField As String
+        Dim ValueField As String
+        Dim NewDataCell As DataGridViewCell
+        Dim NewComboBox As Control
+        Dim ColumnIndex As Integer
+        Dim I As Long
+
+        If dg Is Nothing Then Exit Sub
+        queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), ParamTable)
+        gDisableFieldChanges = True
+        If row Is Nothing Then
+            dg.Rows.Clear()
+            dg.Columns.Clear()
+            ReDim SubModule.ForceComboboxColumns(ParamTable.Rows.Count - 1)
+            For Each ParamRow As DataRow In ParamTable.Rows 'one column per field, then the hidden default and helper columns, in display order
+                Dim NewColumn As DataGridViewColumn
+                If ForceBoolean(ParamRow("IsCheckBox")) Then
+                    NewColumn = New DataGridViewCheckBoxColumn
+                ElseIf ForceBoolean(ParamRow("IsDateField")) Then
+                    NewColumn = New CalendarColumn
+                Else
+                    NewColumn = New DataGridViewTextBoxColumn 'dropdown cells are put in row by row, since each row's list depends on the row
+                End If
+                NewColumn.Name = ParamRow("DataFieldName") & ""
+                NewColumn.Tag = ParamRow("DataFieldName") & ""
+                NewColumn.HeaderText = ParamRow("GridColumnHeader") & ""
+                NewColumn.Visible = ForceBoolean(ParamRow("IsVisible"))
+                If Val(ParamRow("GridFieldWidth") & "") > 0 Then NewColumn.Width = Val(ParamRow("GridFieldWidth") & "")
+                SubModule.ForceComboboxColumns(dg.Columns.Add(NewColumn)) = (ParamRow("DropDownTypeName") & "" <> "") Or ForceBoolean(ParamRow("IsDateField"))
+            Next ParamRow
+
+            queries.RunQuery(queries.GetGridFillQueryString(SubModule), FillTable)
+            ReDim SubModule.OriginalLineIDs(FillTable.Rows.Count)
+            ReDim SubModule.OriginalPhaseNumbers(FillTable.Rows.Count)
+            ReDim SubModule.OriginalPhaseNames(FillTable.Rows.Count)
+            I = 0
+            For Each FillRow As DataRow In FillTable.Rows
+                I += 1
+                Dim NewRow As DataGridViewRow = dg.Rows(dg.Rows.Add())
+                For Each col As DataGridViewColumn In dg.Columns
+                    If FillTable.Columns.Contains(col.Tag) Then NewRow.Cells(col.Index).Value = FillRow(col.Tag)
+                Next col
+                SubModule.OriginalLineIDs(I) = Val(FillRow("LineID") & "") 'what is deleted on save is what is missing from this list
+                If SubModule.DataTableName = "tblConstructionPhase" Then 'renamed phases are found on save by their numbers
+                    SubModule.OriginalPhaseNumbers(I) = FillRow("PhaseNumber") & ""
+                    SubModule.OriginalPhaseNames(I) = FillRow("PhaseName") & ""
+                End If
+                RowsToBuild.Add(NewRow)
+            Next FillRow
+            SubModule.SuccessfullyLoadedGrid(DataGridViewIdx) = False
+        Else
+            RowsToBuild.Add(row)
+        End If
+
+        ColumnIndex = 0
+        For Each ParamRow As DataRow In ParamTable.Rows 'dropdown cells for every row, default values for a new row
+            If ParamRow("DropDownTypeName") & "" <> "" Or (row IsNot Nothing AndAlso row.IsNewRow And ParamRow("DefaultMethodName") & "" <> "") Then
+                queries.RunQuery(queries.GetFieldsAffectedByDropDownQueryString(SubModule, ParamRow("DataFieldName") & "", "", True), FieldInfoTable)
+                For Each GridRow As DataGridViewRow In RowsToBuild
+                    GridRow.Tag = SubModule.DataTableName
+                    ListLookupValues = Nothing
+                    DropDownValue = Nothing
+                    For Each FieldInfoRow As DataRow In FieldInfoTable.Rows
+                        If Val(FieldInfoRow("SubModuleID") & "") = SubModule.SubModuleID Then
+                            queries.GetLookupValuesForDefaultOrDropDown(FieldInfoRow, GridRow.Cells(ColumnIndex), GridRow, False, LookupValues)
+                            If ForceBoolean(FieldInfoRow("IsDropDown")) Then ListLookupValues = LookupValues
+                            If GridRow.IsNewRow And FieldInfoRow("dropdowntypename") & "" = ParamRow("DefaultMethodName") & "" Then
+                                Try
+                                    queries.RunQuery(queries.GetDropDownQueryString(FieldInfoRow("dropdowntypename") & "", True, LookupValues, TextField, ValueField), tblDefaultPossibilities)
+                                    If tblDefaultPossibilities.Rows.Count = 1 Then DropDownValue = tblDefaultPossibilities.Rows(0)("ValueField") & ""
+                                Catch e As Exception
+                                End Try
+                            End If
+                        End If
+                    Next FieldInfoRow
+                    If ParamRow("DropDownTypeName") & "" <> "" And Not TypeOf GridRow.Cells(ColumnIndex) Is DataGridViewComboBoxCell Then 'PutValueInCell fills combo cells only
+                        Dim CellValue As Object = GridRow.Cells(ColumnIndex).Value
+                        GridRow.Cells(ColumnIndex) = New DataGridViewComboBoxCell
+                        GridRow.Cells(ColumnIndex).Value = CellValue
+                    End If
+                    PutValueInCell(SubModule, Val(dg.Tag), True, GridRow.Cells(ColumnIndex), GridRow, Nothing, ParamRow("DropDownTypeName") & "", ListLookupValues, ParamRow("DataFieldName") & "", "", ForceBoolean(ParamRow("UserCanOverride")), DropDownValue, False, NewDataCell, NewComboBox)
+                    gDisableFieldChanges = True
+                Next GridRow
+            End If
+            ColumnIndex += 1
+        Next ParamRow
+
+        For Each GridRow As DataGridViewRow In RowsToBuild
+            For Each col As DataGridViewColumn In dg.Columns
+                If InStr(1, col.Tag, "Default") = 0 Then
+                    CheckHighlight(GridRow.Cells(col.Index), Nothing)
+                End If
+            Next col
+        Next GridRow
+        SubModule.DirtyFieldList = SavedDirtyFieldList 'loading is not an edit
+        gDisableFieldChanges = False
+        If row Is Nothing Then
+            frmMain.Timer1.Enabled = True 'Timer1_Tick checks the dropdown cells once the grid is shown
+        End If
     End Sub
 
     Friend Sub ReloadFormBasedFields(ByVal SubModule As udtSubModuleInfo)
-        Throw New NotImplementedException("see issue 6")
+        Dim ParamTable As New DataTable
+        Dim FillTable As New DataTable
+        Dim FieldInfoTable As New DataTable
+        Dim LookupValues() As String
+        Dim TextField As String
+        Dim ValueField As String
+        Dim FieldValue As Object
+        Dim CountIndex As Long
+        Dim I As Long
+
+        For I = 1 To UBound(gSubModule)
+            If gSubModule(I).SubModuleID = SubModule.SubModuleID Then
+                CountIndex = I
+                Exit For
+            End If
+        Next I
+        queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), ParamTable)
+        queries.RunQuery(queries.GetGridFillQueryString(SubModule), FillTable)
+
+        For Each ParamRow As DataRow In ParamTable.Rows
+            Dim FieldName As String = ParamRow("DataFieldName") & ""
+            Dim ctl As Control = frmMain.GetControlByName(IIf(ForceBoolean(ParamRow("IsCheckBox")), "chk", IIf(ParamRow("DropDownTypeName") & "" <> "", "cbx", "txt")) & FieldName)
+            Dim DefaultControl As Control = frmMain.GetControlByName(IIf(ForceBoolean(ParamRow("IsCheckBox")), "chk", "txt") & "Default" & FieldName)
+            If Val(ParamRow("HasDefaultValue") & "") Mod 2 = 0 And Val(ParamRow("HasDefaultValue") & "") < 3 And ctl IsNot Nothing Then 'fields only, not their Default rows
+                gDisableFieldChanges = True
+                If DefaultControl IsNot Nothing And FillTable.Columns.Contains("Default" & FieldName) Then 'the default first, since txtDefaultLocation copies itself into txtLocation
+                    FieldValue = If(FillTable.Rows.Count > 0, FillTable.Rows(0)("Default" & FieldName), DBNull.Value)
+                    If TypeOf DefaultControl Is CheckBox Then
+                        DirectCast(DefaultControl, CheckBox).Checked = ForceBoolean(FieldValue)
+                    Else
+                        DefaultControl.Text = FieldValue & ""
+                    End If
+                End If
+                FieldValue = If(FillTable.Rows.Count > 0, FillTable.Rows(0)(FieldName), DBNull.Value)
+                If TypeOf ctl Is CheckBox Then
+                    DirectCast(ctl, CheckBox).Checked = ForceBoolean(FieldValue)
+                ElseIf TypeOf ctl Is ComboBox Then
+                    Dim cbx As ComboBox = ctl
+                    Dim ListTable As New DataTable
+                    LookupValues = Nothing
+                    queries.RunQuery(queries.GetFieldsAffectedByDropDownQueryString(SubModule, FieldName, "", True), FieldInfoTable)
+                    For Each FieldInfoRow As DataRow In FieldInfoTable.Rows
+                        If ForceBoolean(FieldInfoRow("IsDropDown")) And Val(FieldInfoRow("SubModuleID") & "") = SubModule.SubModuleID Then
+                            queries.GetLookupValuesForDefaultOrDropDown(FieldInfoRow, Nothing, Nothing, False, LookupValues)
+                        End If
+                    Next FieldInfoRow
+                    queries.RunQuery(queries.GetDropDownQueryString(ParamRow("DropDownTypeName") & "", False, LookupValues, TextField, ValueField), ListTable)
+                    If ForceBoolean(ParamRow("UserCanOverride")) Then
+                        cbx.Items.Clear()
+                        FillComboManually(cbx, ListTable, TextField, ValueField)
+                        ExpandComboToIncludeValue(cbx, FieldValue & "")
+                        cbx.Text = FieldValue & ""
+                    Else
+                        cbx.DisplayMember = TextField
+                        cbx.ValueMember = ValueField
+                        cbx.DataSource = ListTable
+                        If ComboContains(cbx, FieldValue & "") = True Then
+                            cbx.SelectedValue = FieldValue & ""
+                        Else
+                            cbx.SelectedIndex = -1
+                        End If
+                    End If
+                Else
+                    ctl.Text = FieldValue & ""
+                End If
+                gDisableFieldChanges = False
+
+                If ctl.Tag Is Nothing Then 'first fill: hook the change and focus handlers once
+                    If TypeOf ctl Is CheckBox Then
+                        AddHandler DirectCast(ctl, CheckBox).CheckedChanged, AddressOf frmMain.Field_Change
+                    ElseIf TypeOf ctl Is ComboBox Then
+                        AddHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
+                    Else
+                        AddHandler ctl.TextChanged, AddressOf frmMain.Field_Change
+                    End If
+                    AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
+                End If
+                ctl.Tag = CountIndex
+                CheckHighlight(Nothing, ctl)
+            End If
+        Next ParamRow
     End Sub
 End Class

@@ -393,6 +393,7 @@ Partial Public Class frmMain
             ' btnClearAllPollutants_Click.
             Row.Cells(iValueColumn).Value = 1
         Next
+        If InStr(1, gSubModule(Val(GridControl.Tag)).DirtyFieldList & ",", ",PollutantSelection,") = 0 And gSubModule(Val(GridControl.Tag)).DirtyFieldList <> "All" Then gSubModule(Val(GridControl.Tag)).DirtyFieldList &= ",PollutantSelection" 'set in code, so no CellValidating marks it changed
     End Sub
 
     Private Sub btnClearAllPollutants_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearAllPollutants.Click
@@ -407,6 +408,7 @@ Partial Public Class frmMain
         For Each Row As DataGridViewRow In GridControl.Rows
             Row.Cells(iValueColumn).Value = 0
         Next
+        If InStr(1, gSubModule(Val(GridControl.Tag)).DirtyFieldList & ",", ",PollutantSelection,") = 0 And gSubModule(Val(GridControl.Tag)).DirtyFieldList <> "All" Then gSubModule(Val(GridControl.Tag)).DirtyFieldList &= ",PollutantSelection" 'set in code, so no CellValidating marks it changed
     End Sub
 
     Public Sub Field_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -170,9 +170,9 @@ Partial Public Class frmMain
     Private Sub CascadeDefaultsCheckbox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CascadeDefaultsCheckbox.CheckedChanged
         If CascadeDefaultsCheckbox.Checked = True Then
             If Not gSubModule Is Nothing Then
-                ' Marks the submodule whose index equals the selected tab's index. The Nothing
-                ' check covers the period before submodules are loaded.
-                gSubModule(Tab.SelectedIndex).DirtyFieldList = "All"
+                ' Marks the submodule of the page on screen, so its next save cascades. The
+                ' Nothing check covers the period before submodules are loaded.
+                gSubModule(gMainSubmoduleOnPage).DirtyFieldList = "All"
             End If
         End If
     End Sub
