@@ -1612,11 +1612,10 @@ Partial Public Class clsDataGridHandling
                         cbx.DisplayMember = TextField
                         cbx.ValueMember = ValueField
                         cbx.DataSource = ListTable
-                        If ComboContains(cbx, FieldValue & "") = True Then
-                            cbx.SelectedValue = FieldValue & ""
-                        Else
-                            cbx.SelectedIndex = -1
-                        End If
+                        cbx.SelectedIndex = -1
+                        For I = 1 To cbx.Items.Count 'matched as text, since the stored and the listed value may differ in type
+                            If cbx.Items(I - 1)("ValueField").ToString = FieldValue & "" Then cbx.SelectedIndex = I - 1
+                        Next I
                     End If
                 Else
                     ctl.Text = FieldValue & ""
