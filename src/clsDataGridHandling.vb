@@ -1202,6 +1202,7 @@ Partial Public Class clsDataGridHandling
                 gDisableFieldChanges = True
                 Try
                     rowgrid.Cells(ColNum) = NewDataCell
+                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then rowgrid.Cells.RemoveAt(ColNum + 1) 'Mono's cell setter inserts the cell rather than replacing it
                 Catch
                 End Try
                 gDisableFieldChanges = False
@@ -1532,6 +1533,7 @@ Partial Public Class clsDataGridHandling
                     If ParamRow("DropDownTypeName") & "" <> "" And Not TypeOf GridRow.Cells(ColumnIndex) Is DataGridViewComboBoxCell Then 'PutValueInCell fills combo cells only
                         Dim CellValue As Object = GridRow.Cells(ColumnIndex).Value
                         GridRow.Cells(ColumnIndex) = New DataGridViewComboBoxCell
+                        If GridRow.Cells.Count > dg.Columns.Count Then GridRow.Cells.RemoveAt(ColumnIndex + 1) 'Mono's cell setter inserts the cell rather than replacing it
                         GridRow.Cells(ColumnIndex).Value = CellValue
                     End If
                     PutValueInCell(SubModule, Val(dg.Tag), True, GridRow.Cells(ColumnIndex), GridRow, Nothing, ParamRow("DropDownTypeName") & "", ListLookupValues, ParamRow("DataFieldName") & "", "", ForceBoolean(ParamRow("UserCanOverride")), DropDownValue, False, NewDataCell, NewComboBox)
@@ -1623,12 +1625,10 @@ Partial Public Class clsDataGridHandling
                 gDisableFieldChanges = False
 
                 If ctl.Tag Is Nothing Then 'first fill: hook the change and focus handlers once
-                    If TypeOf ctl Is CheckBox Then
-                        AddHandler DirectCast(ctl, CheckBox).CheckedChanged, AddressOf frmMain.Field_Change
-                    ElseIf TypeOf ctl Is ComboBox Then
-                        AddHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
+                    If TypeOf ctl Is ComboBox Then
+                        AddHandler DirectCast(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change 'PutValueInCell sets gDisableFieldChanges around its own combo changes
                     Else
-                        AddHandler ctl.TextChanged, AddressOf frmMain.Field_Change
+                        AddHandler ctl.Validated, AddressOf frmMain.Field_Change 'on leaving the field, like a grid cell: a cascade that writes a text or check box must not start another
                     End If
                     AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
                 End If

@@ -9,6 +9,7 @@ Public Class SqlCeTests
     Public Sub New()
         IO.Directory.CreateDirectory(dir)
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        conn.Close() ' another test class may have left the program connected to its database
         conn.ConnectionString = "Data Source=|DataDirectory|\CalEEMod.sdf"
         Dim engine As New SqlCeEngine With {.LocalConnectionString = conn.ConnectionString}
         engine.CreateDatabase()

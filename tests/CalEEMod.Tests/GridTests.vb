@@ -1,0 +1,216 @@
+Imports System.ComponentModel
+Imports System.Reflection
+
+''' <summary>
+''' The program as a user finds it after the first start on the shipped design document: a
+''' database of its own, built and defaulted, and the main form shown on Project Characteristics.
+''' frmMain_Load would look for a database beside the test runner, so its handler is taken off and
+''' its steps (and those of the first Paint) are done here.
+''' </summary>
+Public Class StartedProgram
+    Implements IDisposable
+    Friend ReadOnly Main As frmMain = Global.CalEEMod.My.MyProject.Forms.frmMain
+
+    Public Sub New()
+        Dim folder As String = TestDatabase.NewDataFolder()
+        If Not TestDatabase.Build(TestDatabase.ShippedWorkbook, folder) Then Throw New InvalidOperationException(String.Join(" | ", TestDatabase.Messages))
+        Dim events As EventHandlerList = GetType(Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Main)
+        Dim loadKey As Object = GetType(Form).GetField("LoadEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        events.RemoveHandler(loadKey, events(loadKey))
+        Main.Show()
+        gIinitializing = False
+        Run(Sub()
+                Main.ChangeToSubModule("ProjectCharacteristics")
+                datagridhandling.ReloadEMFACEmissionsTables()
+                datagridhandling.RecalcAllDefaults(True)
+                datagridhandling.ReloadPage()
+                datagridhandling.ReloadPhaseCombos()
+            End Sub)
+        ' A location and a climate zone, without which Project Characteristics cannot be left.
+        Run(Sub()
+                Main.cbxLocationScope.SelectedIndex = 0
+                Main.cbxEMFAC_ID.SelectedIndex = 0
+                Main.cbxClimateZone.SelectedIndex = 0
+            End Sub)
+        ' Remarks for the pages the tests leave, so that a default overridden on the way does not hold them.
+        Main.txtProjectCharacteristicsRemarks.Text = "Grid tests"
+        Visit("LandUse")
+        Main.txtLandUseRemarks.Text = "Grid tests"
+        Visit("ProjectCharacteristics")
+    End Sub
+
+    ''' <summary>Runs a step of the program, answering its message boxes, then lets the form catch up.</summary>
+    Friend Function Run(Of T)(action As Func(Of T)) As T
+        Run = TestDatabase.Answering(Nothing, action)
+        Application.DoEvents()
+    End Function
+
+    Friend Sub Run(action As Action)
+        Run(Function()
+                action()
+                Return True
+            End Function)
+    End Sub
+
+    Friend Function Visit(page As String) As Boolean
+        Return Run(Function() Main.ChangeToSubModule(page))
+    End Function
+
+    ''' <summary>Types into a field and leaves it, as a user does.</summary>
+    Friend Sub Enter(box As Control, text As String)
+        box.Focus()
+        box.Text = text
+        Run(Sub() Main.txtProjectCharacteristicsRemarks.Focus())
+    End Sub
+
+    Friend Function Scalar(sql As String) As Object
+        Dim table As New DataTable
+        queries.RunQuery(sql, table)
+        Return table.Rows(0)(0)
+    End Function
+
+    Friend Shared Function Cell(row As DataGridViewRow, field As String) As DataGridViewCell
+        Return row.Cells.Cast(Of DataGridViewCell).First(Function(c) c.OwningColumn.Tag = field)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.Hide()
+        conn.Close()
+    End Sub
+End Class
+
+Public Class GridTests
+    Implements IClassFixture(Of StartedProgram)
+    Private ReadOnly P As StartedProgram
+    Private ReadOnly F As frmMain
+
+    Public Sub New(program As StartedProgram)
+        P = program
+        F = program.Main
+        P.Visit("ProjectCharacteristics")
+    End Sub
+
+    <Fact>
+    Public Sub ProjectCharacteristicsAreFilledAndCheckedOnLeaving()
+        Assert.Equal("2.2", F.txtWindSpeed.Text)
+        Assert.Equal("Urban", F.cbxUrbanizationLevel.SelectedValue)
+        Dim zone As Integer = F.cbxClimateZone.SelectedIndex
+        F.cbxClimateZone.SelectedIndex = -1
+        Assert.False(P.Visit("LandUse"))
+        Assert.Equal({"You must enter a Climate Zone"}, TestDatabase.Messages.ToArray())
+        F.cbxClimateZone.SelectedIndex = zone
+        P.Enter(F.txtProjectName, "Grid test")
+        Assert.True(P.Visit("LandUse"))
+        Assert.Equal("Grid test", P.Scalar("select ProjectName from tblProjectCharacteristics"))
+    End Sub
+
+    <Fact>
+    Public Sub GridRowsAreAddedSavedAndDeletedOnLeavingThePage()
+        Assert.True(P.Visit("LandUse"))
+        Dim grid As DataGridView = F.DataGridLandUse
+        Dim count As Integer = grid.Rows.Count
+        Dim row As DataGridViewRow = grid.Rows(grid.Rows.Add())
+        StartedProgram.Cell(row, "LandUseType").Value = "Residential"
+        StartedProgram.Cell(row, "LandUseSubType").Value = "Apartments Low Rise"
+        StartedProgram.Cell(row, "LandUseUnitAmount").Value = "12"
+        gSubModule(Val(grid.Tag)).DirtyFieldList = "All" ' as DataGrid_DefaultValuesNeeded marks a new row
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        Assert.True(P.Visit("LandUse"))
+        Assert.Equal(count + 1, grid.Rows.Count)
+        row = grid.Rows(count - 1)
+        Assert.Equal("Apartments Low Rise", StartedProgram.Cell(row, "LandUseSubType").Value)
+        Assert.IsType(Of DataGridViewComboBoxCell)(StartedProgram.Cell(row, "LandUseSubType"))
+        grid.Rows.Remove(row)
+        gSubModule(Val(grid.Tag)).DirtyFieldList = "All" ' as DataGrid_UserDeletedRow does
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        Assert.True(P.Visit("LandUse"))
+        Assert.Equal(count, grid.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingAnInputCascadesIntoTheFieldsThatDependOnIt()
+        P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "Sample Municipal Utility")
+        Assert.Equal("1,000", F.txtCO2IntensityFactor.Text)
+        P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "Sample Electric Company")
+        Assert.Equal("700", F.txtCO2IntensityFactor.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AnOverriddenDefaultIsYellowAndNeedsARemarkToLeave()
+        F.txtProjectCharacteristicsRemarks.Text = ""
+        P.Enter(F.txtPrecipitationFrequency, "45")
+        Assert.Equal(System.Drawing.Color.Yellow, F.txtPrecipitationFrequency.BackColor)
+        Assert.False(P.Visit("LandUse"))
+        Assert.StartsWith("You have entered a non-default value", TestDatabase.Messages.Single())
+        F.txtProjectCharacteristicsRemarks.Text = "Measured on site"
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        Assert.Equal("45", F.txtPrecipitationFrequency.Text)
+        Assert.Equal(System.Drawing.Color.Yellow, F.txtPrecipitationFrequency.BackColor)
+        P.Enter(F.txtPrecipitationFrequency, "30")
+        Assert.True(P.Visit("ProjectCharacteristics"))
+    End Sub
+
+    <Fact>
+    Public Sub DefaultPutsBackTheFieldAndUndoTheSavedRows()
+        P.Enter(F.txtWindSpeed, "9")
+        TestDatabase.Answer = Function(text, buttons) DialogResult.No ' No: only the last field
+        Try
+            P.Run(Sub() F.Button68.PerformClick())
+        Finally
+            TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
+        End Try
+        Assert.Equal("2.2", F.txtWindSpeed.Text)
+        Assert.Equal(System.Drawing.Color.White, F.txtWindSpeed.BackColor)
+
+        Assert.True(P.Visit("LandUse"))
+        Dim count As Integer = F.DataGridLandUse.Rows.Count
+        F.DataGridLandUse.Rows.Add()
+        P.Run(Sub() F.Button166.PerformClick())
+        Assert.Equal(count, F.DataGridLandUse.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub NextAndPreviousPhaseShowEachPhaseOffRoadEquipment()
+        Assert.True(P.Visit("OffRoadEquipment"))
+        Dim grid As DataGridView = F.DataGridOffRoadEquipment
+        P.Run(Sub()
+                  F.cbxPhaseNameOffRoadEquipment.SelectedIndex = -1
+                  F.cbxPhaseNameOffRoadEquipment.SelectedIndex = 0
+              End Sub)
+        Dim first As String = gPhaseName
+        P.Run(Sub() F.Button62.PerformClick())
+        Dim second As String = gPhaseName
+        Assert.NotEqual(first, second)
+        Assert.Equal(second, F.cbxPhaseNameOffRoadEquipment.Text)
+        Dim count As Integer = grid.Rows.Count
+        StartedProgram.Cell(grid.Rows(grid.Rows.Add()), "OffRoadEquipmentType").Value = "Graders"
+        gSubModule(Val(grid.Tag)).DirtyFieldList = "All"
+        P.Run(Sub() F.Button63.PerformClick())
+        Assert.Equal(first, gPhaseName)
+        Assert.Equal(first, F.cbxPhaseNameOffRoadEquipment.Text)
+        Assert.DoesNotContain(grid.Rows.Cast(Of DataGridViewRow), Function(r) StartedProgram.Cell(r, "PhaseName").Value & "" = second)
+        P.Run(Sub() F.Button62.PerformClick())
+        Assert.Equal(count + 1, grid.Rows.Count)
+        Assert.Equal(second, StartedProgram.Cell(grid.Rows(count - 1), "PhaseName").Value)
+    End Sub
+
+    <Fact>
+    Public Sub ClearAllAndSelectAllPollutantsAreSaved()
+        For Each selectAll As Boolean In {False, True}
+            P.Run(Sub() F.Button156.PerformClick()) ' Undo: nothing else on the page is left to save
+            If selectAll Then F.btnSelectAllPollutants.PerformClick() Else F.btnClearAllPollutants.PerformClick()
+            Assert.True(P.Visit("LandUse"))
+            Assert.Equal(0L, CLng(P.Scalar("select count(*) from tblPollutants where PollutantSelection=" & If(selectAll, 0, 1))))
+            Assert.True(P.Visit("ProjectCharacteristics"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CascadeDefaultsMarksThePageOnScreen()
+        Assert.True(P.Visit("LandUse"))
+        F.CascadeDefaultsCheckbox.Checked = False
+        F.CascadeDefaultsCheckbox.Checked = True
+        Assert.Equal("All", gSubModule(gMainSubmoduleOnPage).DirtyFieldList)
+        Assert.Equal("tblLandUse", gSubModule(gMainSubmoduleOnPage).DataTableName)
+    End Sub
+End Class
