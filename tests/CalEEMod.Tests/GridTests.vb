@@ -74,8 +74,10 @@ Public Class StartedProgram
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Main.Timer1.Enabled = False
         Main.Hide()
         conn.Close()
+        gMainSubmoduleOnPage = 0
     End Sub
 End Class
 
