@@ -1581,7 +1581,7 @@ Partial Public Class clsDataGridHandling
             Dim FieldName As String = ParamRow("DataFieldName") & ""
             Dim ctl As Control = frmMain.GetControlByName(IIf(ForceBoolean(ParamRow("IsCheckBox")), "chk", IIf(ParamRow("DropDownTypeName") & "" <> "", "cbx", "txt")) & FieldName)
             Dim DefaultControl As Control = frmMain.GetControlByName(IIf(ForceBoolean(ParamRow("IsCheckBox")), "chk", "txt") & "Default" & FieldName)
-            If Val(ParamRow("HasDefaultValue") & "") Mod 2 = 0 And Val(ParamRow("HasDefaultValue") & "") < 3 And ctl IsNot Nothing Then 'fields only, not their Default rows
+            If (Val(ParamRow("HasDefaultValue") & "") = 0 Or Val(ParamRow("HasDefaultValue") & "") = 2) And ctl IsNot Nothing Then 'fields only, not their Default rows
                 gDisableFieldChanges = True
                 If DefaultControl IsNot Nothing And FillTable.Columns.Contains("Default" & FieldName) Then 'the default first, since txtDefaultLocation copies itself into txtLocation
                     FieldValue = If(FillTable.Rows.Count > 0, FillTable.Rows(0)("Default" & FieldName), DBNull.Value)
