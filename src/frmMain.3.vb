@@ -30,7 +30,7 @@ Partial Public Class frmMain
         oCellPointer = oRowPointer.Rows(e.RowIndex).Cells(e.ColumnIndex)
 
         ' set pointer to whether value changed 
-        oUpdateStuff = oRowPointer.IsCurrentCellDirty
+        oUpdateStuff = oRowPointer.IsCurrentCellDirty Or oRowPointer.IsCurrentCellInEditMode And oCellPointer.Value & "" <> e.FormattedValue & "" 'Mono's grid never reports its current cell dirty
 
         ' apply code to flag columns as edited in the dirty field string
 
@@ -38,6 +38,7 @@ Partial Public Class frmMain
             ' if new value is exact same as old value don't mark it as dirty
             gSubModule(Val(sender.tag)).DirtyFieldList &= "," & oCellPointer.OwningColumn.Tag
         End If
+        If oUpdateStuff And Not oRowPointer.IsCurrentCellDirty Then oCellPointer.Value = e.FormattedValue 'so the triggers below read the new value, as CommitEdit gives it elsewhere
 
         ' catch changes to fields and throw to calc engine
         If Not CBool(gDisableFieldChanges) Then

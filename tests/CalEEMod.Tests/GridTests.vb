@@ -135,6 +135,17 @@ Public Class GridTests
         Assert.Equal("1,000", F.txtCO2IntensityFactor.Text)
         P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "Sample Electric Company")
         Assert.Equal("700", F.txtCO2IntensityFactor.Text)
+
+        Assert.True(P.Visit("LandUse")) ' and in a grid: a new subtype brings its size metric
+        Dim grid As DataGridView = F.DataGridLandUse
+        Dim row As DataGridViewRow = grid.Rows(0)
+        StartedProgram.Cell(row, "LandUseType").Value = "Recreational"
+        grid.CurrentCell = StartedProgram.Cell(row, "LandUseSubType")
+        grid.BeginEdit(True)
+        Dim editor As ComboBox = grid.EditingControl
+        editor.SelectedIndex = editor.FindStringExact("City Park")
+        P.Run(Sub() grid.CurrentCell = StartedProgram.Cell(row, "LandUseUnitAmount"))
+        Assert.Equal("Acre", StartedProgram.Cell(row, "LandUseSizeMetric").Value)
     End Sub
 
     <Fact>
