@@ -33,6 +33,8 @@ Friend Module TestDatabase
             conn = sharedConnection
             Connect(sharedFolder)
             InitializeGlobals()
+        Else
+            InitializeGlobals() ' another test may have replaced the globals (gSubModule) on the same connection
         End If
         Return sharedFolder
     End Function
