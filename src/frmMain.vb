@@ -21,8 +21,10 @@ Partial Public Class frmMain
     Friend WithEvents txtDefaultCleanPavedRoadPercentReduction As System.Windows.Forms.TextBox
     Friend WithEvents Label180 As System.Windows.Forms.Label
 
-    Friend frmMainCtlList() As Windows.Forms.Control
-    Dim searchname As String
+    ' Shared, not in the form: Mono 6.8's GC can miss a new object stored in the last 512 bytes of an
+    ' object over 8000 bytes (this form), leaving the field pointing at freed memory.
+    Friend Shared frmMainCtlList() As Windows.Forms.Control
+    Shared searchname As String
 
     Private Sub ModulesMenuBar_Click(sender As Object, e As System.EventArgs) Handles _
         LandscapeEquipmentToolStripMenuItem.Click, VehicleEFToolStripMenuItem.Click, LandUseMitigationToolStripMenuItem.Click,
