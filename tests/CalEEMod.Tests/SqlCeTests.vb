@@ -8,6 +8,7 @@ Public Class SqlCeTests
 
     Public Sub New()
         IO.Directory.CreateDirectory(dir)
+        conn.Close() ' a class run before may have left the program connected to the shared database
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         conn.Close()
         conn.ConnectionString = "Data Source=|DataDirectory|\CalEEMod.sdf"
