@@ -10,7 +10,6 @@ Public Class SqlCeTests
         IO.Directory.CreateDirectory(dir)
         conn.Close() ' a class run before may have left the program connected to the shared database
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-        conn.Close()
         conn.ConnectionString = "Data Source=|DataDirectory|\CalEEMod.sdf"
         Dim engine As New SqlCeEngine With {.LocalConnectionString = conn.ConnectionString}
         engine.CreateDatabase()
