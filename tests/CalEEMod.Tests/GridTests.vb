@@ -138,7 +138,9 @@ Public Class GridTests
 
         Assert.True(P.Visit("LandUse")) ' and in a grid: a new subtype brings its size metric
         Dim grid As DataGridView = F.DataGridLandUse
-        Dim row As DataGridViewRow = grid.Rows(0)
+        Dim row As DataGridViewRow = grid.Rows(grid.Rows.Add())
+        Dim click As MethodInfo = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        P.Run(Sub() click.Invoke(grid, {New DataGridViewCellEventArgs(StartedProgram.Cell(row, "LandUseSubType").ColumnIndex, row.Index)})) ' a click gives the new row its lists
         StartedProgram.Cell(row, "LandUseType").Value = "Recreational"
         grid.CurrentCell = StartedProgram.Cell(row, "LandUseSubType")
         grid.BeginEdit(True)
