@@ -12,7 +12,8 @@ Public Class CalendarCell
 
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
         MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
-        Dim ctl As CalendarEditingControl = CType(DataGridView.EditingControl, CalendarEditingControl)
+        Dim ctl As CalendarEditingControl = TryCast(DataGridView.EditingControl, CalendarEditingControl)
+        If ctl Is Nothing Then Return ' Mono's grid edits the cell with its own text box
         If IsDate(Me.Value) Then
             ctl.Value = CDate(Me.Value)
         Else

@@ -23,6 +23,7 @@ Partial Public Class frmMain
         Dim oCalcTargetCell As DataGridViewCell
         Dim sCalcString As String
         Dim oModuleInfo As udtSubModuleInfo
+        Static bCommittingEdit As Boolean
 
 
         oRowPointer = DirectCast(sender, System.Windows.Forms.DataGridView)
@@ -89,8 +90,13 @@ Partial Public Class frmMain
                     oCalcTargetCell.Value = oDummyTable.Rows(0)("calcresult")
 
                     ' The edit is committed so the bound data holds the recalculated value before
-                    ' triggers read it.
-                    oRowPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+                    ' triggers read it. Mono's CommitEdit validates the cell again: the flag keeps
+                    ' that from recursing.
+                    If Not bCommittingEdit Then
+                        bCommittingEdit = True
+                        oRowPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+                        bCommittingEdit = False
+                    End If
 
                     ' Dependent fields cascade from the recalculated cell, not from the cell the
                     ' user typed in.
