@@ -21,10 +21,16 @@ Partial Public Class frmMain
     Friend WithEvents txtDefaultCleanPavedRoadPercentReduction As System.Windows.Forms.TextBox
     Friend WithEvents Label180 As System.Windows.Forms.Label
 
-    ' Shared, not in the form: Mono 6.8's GC can miss a new object stored in the last 512 bytes of an
-    ' object over 8000 bytes (this form), leaving the field pointing at freed memory.
-    Friend Shared frmMainCtlList() As Windows.Forms.Control
-    Shared searchname As String
+    Friend frmMainCtlList() As Windows.Forms.Control
+    Dim searchname As String
+
+    ' Mono 6.8's GC can miss a new object stored in the last 512 bytes of an object over 8000 bytes
+    ' (this form), leaving the field pointing at freed memory; Mono lays this value after every
+    ' reference field, so those bytes hold none.
+    Private ReferenceFreeTail As ReferenceFreeBytes
+    Private Structure ReferenceFreeBytes
+        Dim D0, D1, D2, D3, D4, D5, D6, D7, D8, D9, D10, D11, D12, D13, D14, D15, D16, D17, D18, D19, D20, D21, D22, D23, D24, D25, D26, D27, D28, D29, D30, D31 As Decimal
+    End Structure
 
     Private Sub ModulesMenuBar_Click(sender As Object, e As System.EventArgs) Handles _
         LandscapeEquipmentToolStripMenuItem.Click, VehicleEFToolStripMenuItem.Click, LandUseMitigationToolStripMenuItem.Click,
