@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft.Reporting.WinForms (the report viewer control and its local report), a
 ' renderer of .rdlc layouts that can't run here. Only the members the program calls. It keeps what
-' the program hands it (the layout and subreport layouts as text, the data sources, the parameters)
+' the program hands it (the layout's file name, the subreport names, the data sources, the parameters)
 ' and, on RefreshReport, raises SubreportProcessing once for each subreport, then shows the
 ' parameters and every data table it was given, one tab each under the data source's name, so the
 ' numbers can be read. It does not evaluate the layouts.
@@ -50,18 +50,15 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public ReadOnly Property DataSources As New List(Of ReportDataSource)
         Public Event SubreportProcessing(ByVal sender As Object, ByVal e As SubreportProcessingEventArgs)
         Friend ReportName As String = ""
-        Friend Definition As String = ""
-        Friend ReadOnly Subreports As New List(Of KeyValuePair(Of String, String))
+        Friend ReadOnly Subreports As New List(Of String)
         Friend ReadOnly Parameters As New List(Of ReportParameter)
 
-        ' The caller closes the stream right after, so the layout is read here.
         Public Sub LoadReportDefinition(ByVal definition As Global.System.IO.Stream)
             ReportName = If(TypeOf definition Is Global.System.IO.FileStream, Global.System.IO.Path.GetFileName(CType(definition, Global.System.IO.FileStream).Name.Replace("\", "/")), "")
-            Me.Definition = New Global.System.IO.StreamReader(definition).ReadToEnd()
         End Sub
 
         Public Sub LoadSubreportDefinition(ByVal reportName As String, ByVal definition As Global.System.IO.Stream)
-            Subreports.Add(New KeyValuePair(Of String, String)(reportName, New Global.System.IO.StreamReader(definition).ReadToEnd()))
+            Subreports.Add(reportName)
         End Sub
 
         Public Sub SetParameters(ByVal parameters As IEnumerable(Of ReportParameter))
@@ -75,7 +72,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         Friend Function ProcessSubreports() As List(Of SubreportProcessingEventArgs)
             ProcessSubreports = New List(Of SubreportProcessingEventArgs)
             For Each subreport In Subreports
-                Dim e As New SubreportProcessingEventArgs(subreport.Key)
+                Dim e As New SubreportProcessingEventArgs(subreport)
                 RaiseEvent SubreportProcessing(Me, e)
                 ProcessSubreports.Add(e)
             Next

@@ -34,6 +34,12 @@ Public Class ProjectFileTests
         End Try
         Assert.Equal(saved, AllRows())
         Assert.Equal("Saved project", F.txtProjectName.Text)
+        ' A file that is no workbook: GetExcelTables shows the provider's error, and nothing is loaded.
+        IO.File.WriteAllText(file, "ProjectName" & vbTab & "Saved project")
+        Click(F.OpenProjectToolStripMenuItem, file)
+        Assert.Equal(2, TestDatabase.Messages.Count) ' the Open prompt, then the error; no missing-table warnings
+        Assert.Equal(0L, CLng(P.Scalar("select count(*) from tblWater")))
+        Assert.Equal("", F.txtProjectName.Text)
     End Sub
 
     <Fact>

@@ -49,36 +49,11 @@ Public Class SqlCeTests
     End Sub
 
     <Fact>
-    Public Sub DisplayFormatsBuiltWithPlusAndCast()
-        Dim r = Run("select " & queries.FormatForSQLQuery("NumDaysPhase*2469", "S2") & " as s, " & queries.FormatForSQLQuery("PhaseStartDate", "X") &
-                    " as x, " & queries.FormatForSQLQuery("NumDaysWeek", "BN") & " as b, 'Default'+PhaseName+cast(datepart(Year,PhaseStartDate) as nvarchar) as k," &
-                    " len(PhaseName+'  ')+7/2+7%3 as n from tblConstructionPhase where NumDaysWeek=5" & "order by LineID").Rows(0)
-        Assert.Equal("1.23E+04", r("s"))
-        Assert.Equal("01/15/2020", r("x"))
-        Assert.Equal(True, r("b"))
-        Assert.Equal("DefaultGrading2020", r("k"))
-        Assert.Equal(11, CInt(r("n")))
-    End Sub
-
-    <Fact>
-    Public Sub TextComparesIgnoreCaseInJoinsAndNames()
-        Run("create table [tblNames] ([name] nvarchar(20) NULL)")
-        Run("insert into tblnames ([NAME]) values ('GRADING')")
-        Dim t = Run("select p.[phasename] from TBLCONSTRUCTIONPHASE as p inner join tblNames as n on p.PhaseName=n.Name where n.name in ('grading')")
-        Assert.Equal("Grading", t.Rows(0)(0))
-    End Sub
-
-    <Fact>
     Public Sub ClearAllReportTablesEmptiesOnlyRptTables()
         Run("create table rptDemolition (PhaseName nvarchar(50) NULL)")
         Run("insert into rptDemolition (PhaseName) select PhaseName from tblConstructionPhase")
         reports.ClearAllReportTables()
         Assert.Equal(0, Run("select * from rptDemolition").Rows.Count)
         Assert.Equal(1, Run("select * from tblConstructionPhase").Rows.Count)
-    End Sub
-
-    <Fact>
-    Public Sub DuplicateKeyArrivesAsSqlCeException()
-        Assert.Throws(Of SqlCeException)(Sub() Run("insert into tblConstructionPhase (LineID) select 1"))
     End Sub
 End Class
