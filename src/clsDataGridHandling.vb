@@ -1307,7 +1307,9 @@ Partial Public Class clsDataGridHandling
                         If defaultvalue Is Nothing = False Then
 
                             If ComboContains(NewComboBox, defaultvalue & "") = True Then
-                                NewComboBox.SelectedValue = defaultvalue & ""
+                                For I As Integer = 1 To NewComboBox.Items.Count 'matched as text, since the listed value may be a number (Mono matches SelectedValue by type)
+                                    If NewComboBox.Items(I - 1)("ValueField").ToString = defaultvalue & "" Then NewComboBox.SelectedIndex = I - 1
+                                Next I
                             ElseIf NewComboBox.Items.Count = 1 Then
                                 NewComboBox.SelectedValue = NewComboBox.Items(0)("ValueField")
                             Else
@@ -1566,6 +1568,7 @@ Partial Public Class clsDataGridHandling
         Dim ValueField As String
         Dim FieldValue As Object
         Dim CountIndex As Long
+        Dim NotShowingList As String = ""
         Dim I As Long
 
         For I = 1 To UBound(gSubModule)
@@ -1576,6 +1579,9 @@ Partial Public Class clsDataGridHandling
         Next I
         queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), ParamTable)
         queries.RunQuery(queries.GetGridFillQueryString(SubModule), FillTable)
+        For I = 1 To UBound(gActiveSubModules) 'the fields of this submodule that the page does not show (Land Use and Energy Use load all of Project Characteristics)
+            NotShowingList &= gSubModule(gActiveSubModules(I)).NotActuallyShowingList
+        Next I
 
         For Each ParamRow As DataRow In ParamTable.Rows
             Dim FieldName As String = ParamRow("DataFieldName") & ""
@@ -1633,7 +1639,7 @@ Partial Public Class clsDataGridHandling
                     AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
                 End If
                 ctl.Tag = CountIndex
-                CheckHighlight(Nothing, ctl)
+                If InStr(1, NotShowingList & ",", "," & FieldName & ",") = 0 Then CheckHighlight(Nothing, ctl) 'a field the page does not show asks for no remark on it
             End If
         Next ParamRow
     End Sub

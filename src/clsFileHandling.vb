@@ -154,7 +154,7 @@ Public Class clsFileHandling
         Next
         If tempstring <> "" Then
           yn = 7
-          yn = MsgBox("Warning: The following fields had at least one record where an inappropriate data type was found in the flat file: " & Mid(tempstring, 3) & ".  Continuing with the import will assume these entries are blank.  Do you wish to continue?", MsgBoxStyle.YesNo)
+          yn = MsgBox("Warning: The following fields had at least one record where an inappropriate data type was found in the flat file: " & tempstring & ".  Continuing with the import will assume these entries are blank.  Do you wish to continue?", MsgBoxStyle.YesNo)
           ' MsgBox returns 6 for Yes. Any other answer abandons the import before any statement
           ' runs.
           If yn <> 6 Then Exit Try

@@ -139,7 +139,7 @@ Partial Public Class clsQueries
                                                        ByVal fieldnames() As String, _
                                                        ByVal fielddatatype() As String, _
                                                        ByVal fieldvalues() As String, _
-                                                       ByVal EncounteredDataTypeErrorFieldList As String) As String
+                                                       ByRef EncounteredDataTypeErrorFieldList As String) As String
 
         Dim TESTTABLE As New DataTable
         Dim TableName As String

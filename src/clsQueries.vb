@@ -321,6 +321,7 @@ Partial Public Class clsQueries
         ' pass 2 uses 4-5, and slots 0, 3 and 6 stay Nothing.
         ReDim querystrings(2 * SubModule.DataGrid(currentseasonindex).Rows.Count)
         ReDim lineidstokeep(SubModule.DataGrid(currentseasonindex).Rows.Count)
+        Dim LineIDsBefore(SubModule.DataGrid(currentseasonindex).Rows.Count) As Object 'what Cancel puts back: the LineIDs pass 1 gives are only kept when the rows are written
 
 
         ' Pass 1 reads user fields. Pass 2 reads the Default fields plus LineID, left unprefixed
@@ -380,6 +381,7 @@ Partial Public Class clsQueries
             For Each row As DataGridViewRow In SubModule.DataGrid(currentseasonindex).Rows
                 If row.IsNewRow = False Then
                     debugline = ""
+                    If responseindex = 1 Then LineIDsBefore(rowcounter) = row.Cells(LineIdGridColumn - 1).Value
                     querystrings(rowcounter + SubModule.DataGrid(currentseasonindex).Rows.Count * (responseindex - 1)) = GetFillTableRowFromGridQueryString(responseindex = 2, SubModule, row, gridcolumnheadings, datafields, datatypes, numbercolumns, debugline)
 
                     If debugline = "All (Blank Line)" Then
@@ -393,6 +395,9 @@ Partial Public Class clsQueries
                             ' Cancel leaves one empty slot and returns False, which is the
                             ' function's default value.
                             ReDim querystrings(0)
+                            For j = 1 To rowcounter
+                                SubModule.DataGrid(currentseasonindex).Rows(j - 1).Cells(LineIdGridColumn - 1).Value = LineIDsBefore(j)
+                            Next j
                             Exit Function
                         ElseIf response = vbNo Then
                             ignorewarnings = True

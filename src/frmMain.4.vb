@@ -389,9 +389,9 @@ Partial Public Class frmMain
         Next
 
         For Each Row As DataGridViewRow In GridControl.Rows
-            ' Selection is written to each row's cell as 1 here and 0 in
-            ' btnClearAllPollutants_Click.
-            Row.Cells(iValueColumn).Value = 1
+            ' Selection is written to each row's cell as True here and False in
+            ' btnClearAllPollutants_Click, as the grid is loaded (Mono's check box cell draws only these).
+            Row.Cells(iValueColumn).Value = True
         Next
         If InStr(1, gSubModule(Val(GridControl.Tag)).DirtyFieldList & ",", ",PollutantSelection,") = 0 And gSubModule(Val(GridControl.Tag)).DirtyFieldList <> "All" Then gSubModule(Val(GridControl.Tag)).DirtyFieldList &= ",PollutantSelection" 'set in code, so no CellValidating marks it changed
     End Sub
@@ -406,7 +406,7 @@ Partial Public Class frmMain
         Next
 
         For Each Row As DataGridViewRow In GridControl.Rows
-            Row.Cells(iValueColumn).Value = 0
+            Row.Cells(iValueColumn).Value = False
         Next
         If InStr(1, gSubModule(Val(GridControl.Tag)).DirtyFieldList & ",", ",PollutantSelection,") = 0 And gSubModule(Val(GridControl.Tag)).DirtyFieldList <> "All" Then gSubModule(Val(GridControl.Tag)).DirtyFieldList &= ",PollutantSelection" 'set in code, so no CellValidating marks it changed
     End Sub

@@ -481,6 +481,7 @@ Partial Class frmMain
         Me.txtDefaultMaterialMoistureContent.Name = "txtDefaultMaterialMoistureContent"
         Me.txtDefaultMaterialMoistureContent.Size = New System.Drawing.Size(119, 24)
         Me.txtDefaultMaterialMoistureContent.TabIndex = 126
+        Me.txtDefaultMaterialMoistureContent.Visible = False
         '
         'txtDefaultMeanVehicleSpeed
         '

@@ -693,6 +693,7 @@ Partial Class frmMain
         Me.txtDefaultNumberSummerDays.Name = "txtDefaultNumberSummerDays"
         Me.txtDefaultNumberSummerDays.Size = New System.Drawing.Size(160, 24)
         Me.txtDefaultNumberSummerDays.TabIndex = 84
+        Me.txtDefaultNumberSummerDays.Visible = False
         '
         'txtDefaultNumberSnowDays
         '
@@ -701,6 +702,7 @@ Partial Class frmMain
         Me.txtDefaultNumberSnowDays.Name = "txtDefaultNumberSnowDays"
         Me.txtDefaultNumberSnowDays.Size = New System.Drawing.Size(160, 24)
         Me.txtDefaultNumberSnowDays.TabIndex = 83
+        Me.txtDefaultNumberSnowDays.Visible = False
         '
         'Label19
         '

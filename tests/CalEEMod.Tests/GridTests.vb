@@ -161,6 +161,12 @@ Public Class GridTests
         Assert.True(P.Visit("ProjectCharacteristics"))
         Assert.Equal("45", F.txtPrecipitationFrequency.Text)
         Assert.Equal(System.Drawing.Color.Yellow, F.txtPrecipitationFrequency.BackColor)
+        Assert.True(P.Visit("LandUse")) ' Land Use loads these fields too, but their yellow asks no remark there
+        F.txtLandUseRemarks.Text = ""
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        Assert.True(P.Visit("LandUse"))
+        F.txtLandUseRemarks.Text = "Grid tests"
+        Assert.True(P.Visit("ProjectCharacteristics"))
         P.Enter(F.txtPrecipitationFrequency, "30")
         Assert.True(P.Visit("ProjectCharacteristics"))
     End Sub
@@ -168,20 +174,52 @@ Public Class GridTests
     <Fact>
     Public Sub DefaultPutsBackTheFieldAndUndoTheSavedRows()
         P.Enter(F.txtWindSpeed, "9")
-        TestDatabase.Answer = Function(text, buttons) DialogResult.No ' No: only the last field
+        Dim answer As DialogResult = DialogResult.No ' No: only the last field
+        TestDatabase.Answer = Function(text, buttons) answer
         Try
             P.Run(Sub() F.Button68.PerformClick())
+            Assert.Equal("2.2", F.txtWindSpeed.Text)
+            Assert.Equal(System.Drawing.Color.White, F.txtWindSpeed.BackColor)
+            answer = DialogResult.Yes ' Yes: the whole page, its number drop-down too
+            P.Run(Sub() F.Button68.PerformClick())
+            Assert.Equal("2014", F.cbxOperationalYear.SelectedValue & "")
         Finally
             TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
         End Try
-        Assert.Equal("2.2", F.txtWindSpeed.Text)
-        Assert.Equal(System.Drawing.Color.White, F.txtWindSpeed.BackColor)
 
         Assert.True(P.Visit("LandUse"))
         Dim count As Integer = F.DataGridLandUse.Rows.Count
         F.DataGridLandUse.Rows.Add()
         P.Run(Sub() F.Button166.PerformClick())
         Assert.Equal(count, F.DataGridLandUse.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub InvalidDataIsWarnedOnLeavingAndCancelKeepsEveryRow()
+        Dim grid As DataGridView = F.DataGridVehicleTrips
+        Dim count As Long = CLng(P.Scalar("select count(*) from tblVehicleTrips"))
+        Dim bad As DataGridViewRow
+        F.txtProjectCharacteristicsRemarks.Text = "Grid tests"
+        TestDatabase.Answer = Function(text, buttons) DialogResult.Cancel
+        Try
+            P.Enter(F.txtWindSpeed, "abc")
+            Assert.False(P.Visit("LandUse"))
+            Assert.StartsWith("Warning: Invalid data in field(s) Wind Speed", TestDatabase.Messages.Single())
+            P.Enter(F.txtWindSpeed, "2.2")
+            Assert.True(P.Visit("VehicleTrips")) ' and in a grid, where Cancel must not lose a row it numbered
+            bad = grid.Rows(grid.Rows.Add())
+            StartedProgram.Cell(bad, "VehicleTripsLandUseSubType").Value = "City Park"
+            StartedProgram.Cell(bad, "WD_TR").Value = "abc"
+            StartedProgram.Cell(grid.Rows(grid.Rows.Add()), "WD_TR").Value = "7"
+            gSubModule(Val(grid.Tag)).DirtyFieldList = "All"
+            Assert.False(P.Visit("ProjectCharacteristics"))
+            Assert.StartsWith("Warning: Invalid data in grid", TestDatabase.Messages.Single())
+        Finally
+            TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
+        End Try
+        StartedProgram.Cell(bad, "WD_TR").Value = "5"
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        Assert.Equal(count + 2, CLng(P.Scalar("select count(*) from tblVehicleTrips")))
     End Sub
 
     <Fact>
