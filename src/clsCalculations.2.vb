@@ -297,10 +297,22 @@ Partial Public Class clsCalculations
                 Next
 
             Case 5
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a.OffRoadEquipmentType", "a.OffRoadEquipmentUnitAmount*a.UsageHours*a.HorsePower*a.LoadFactor", ",EquipmentType", ",a.OffRoadEquipmentType", "", "1")
+                ' The mitigated share of each equipment type (number mitigated of its total) is
+                ' reduced by its oxidation-catalyst percent and by lkpConstEquipReduction's fractions
+                ' for its tier and DPF level.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a.OffRoadEquipmentType", "a.OffRoadEquipmentUnitAmount*a.UsageHours*a.HorsePower*a.LoadFactor", ",EquipmentType", ",a.OffRoadEquipmentType", "", _
+                    "(1-coalesce((select sum(CAST(m.NumberOfEquipmentMitigated as float)/nullif(m.TotalNumberOfEquipmentMitigated,0)" & _
+                    "*(1-(1-CAST(coalesce(m.OxidationCatalyst,0) as float)/100)*(1-coalesce(t.FractionReduction,0))*(1-coalesce(d.FractionReduction,0)))) " & _
+                    "FROM tblConstEquipMitigation as m LEFT JOIN lkpConstEquipReduction as t ON t.ListName='Tier' AND t.ListValue=m.Tier " & _
+                    "LEFT JOIN lkpConstEquipReduction as d ON d.ListName='DPF' AND d.ListValue=m.DPF WHERE m.ConstMitigationEquipmentType=a.OffRoadEquipmentType),0))")
             Case 6
+                ' Each trip type's vehicle class takes the chosen set's running-exhaust factor of each
+                ' pollutant (PM10_RUNEX for PM10_EX, ROG_RUNEX for ROG), grams per mile as in lkpEMFAC,
+                ' here in pounds.
+                strQuery = "(select '" & SubModule.DataTableName & "' as EFSourceTable,VehicleClass as EFSourceType," & _
+                    "replace(EmissionType,'_RUNEX',case when EmissionType like 'PM%' then '_EX' else '' end) as EFPollutant,EmissionFactor/453.592 as EmissionFactor FROM lkpConstEMFAC)"
                 For Each TripType In New String() {"Worker", "Vendor", "Hauling"}
-                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & TripType & "'", "a." & TripType & "TripNumber*a." & TripType & "TripLength", ",TripType", ",'" & TripType & "'", "", "1")
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "a." & TripType & "VehicleClass", "a." & TripType & "TripNumber*a." & TripType & "TripLength", ",TripType", ",'" & TripType & "'", "", "1", False, "", strQuery)
                 Next
             Case 8, 9
                 ' Mitigation reduces only the fugitive dust; {0} is PM10 or PM25.
@@ -311,18 +323,23 @@ Partial Public Class clsCalculations
                     PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.ConstArea_" & Part, "", "", "", "1", True)
                 Next
             Case 15
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Woodstoves'", "a.NumberWoodstoves", ",LandUseSubType", ",a.WoodstovesLandUseSubType", "", "1")
+                ' "No Hearths" and "Only Natural Gas Hearths" leave no wood burning.
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Woodstoves'", "a.NumberWoodstoves", ",LandUseSubType", ",a.WoodstovesLandUseSubType", "tblAreaMitigation", _
+                    "case when m.NoHearthCheck=1 or m.HearthOnlyNaturalGasHearthCheck=1 then 0 else 1 end")
             Case 16
                 For Each Part In New String() {"Gas", "Wood"}
-                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "Fireplaces'", "a.Number" & Part & "Fireplaces", ",LandUseSubType", ",a.FireplacesLandUseSubType", "", "1")
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "Fireplaces'", "a.Number" & Part & "Fireplaces", ",LandUseSubType", ",a.FireplacesLandUseSubType", "tblAreaMitigation", _
+                        "case when m.NoHearthCheck=1" & If(Part = "Wood", " or m.HearthOnlyNaturalGasHearthCheck=1", "") & " then 0 else 1 end")
                 Next
             Case 17
                 ' Consumer products per square foot of every land use.
                 PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'ConsumerProducts'", "y.LandUseSquareFeet", ",LandUseSubType", ",y.LandUseSubType", "", "1", False, "INNER JOIN tblLandUse as y ON 1=1 ")
             Case 18
-                ' Square feet repainted a year.
+                ' Square feet repainted a year. A low-VOC paint's g/L replaces the part's own g/L
+                ' (Area_EF_) in the mitigated rows.
                 For Each Part In New String() {"Residential_Interior", "Residential_Exterior", "Nonresidential_Interior", "Nonresidential_Exterior"}
-                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.Area_" & Part & "*CAST(a.ReapplicationRatePercent as float)/100", "", "", "", "1")
+                    PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'" & Part & "'", "a.Area_" & Part & "*CAST(a.ReapplicationRatePercent as float)/100", "", "", "tblAreaMitigation", _
+                        "case when m.UseLowVOCPaint" & Replace(Part, "_", "") & "Check=1 then coalesce(CAST(m.UseLowVOCPaint" & Replace(Part, "_", "") & "Value as float)/nullif(a.Area_EF_" & Part & ",0),1) else 1 end")
                 Next
             Case 19
                 ' Acre-days a year of each land use's lot, for each kind of equipment.
@@ -364,8 +381,9 @@ Partial Public Class clsCalculations
     ''' <summary>
     ''' The plain rule for the sources that have no formula of their own: each row of the
     ''' submodule's table (alias a) gives an activity (ActivityExpr) and a type (TypeExpr), and
-    ''' each pollutant that lkpSampleEmissionFactors lists for the table and type adds a row of
-    ''' activity times EmissionFactor (lb per unit of activity); a row with no activity adds none.
+    ''' each pollutant that Factors (lkpSampleEmissionFactors, or a query with its columns) lists
+    ''' for the table and type adds a row of activity times EmissionFactor (lb per unit of
+    ''' activity); a row with no activity adds none.
     ''' - Construction (4 to 11): the activity is per work day, or with PerPhase a phase total
     '''   spread evenly over the phase's NumDays. Each clcPhaseYearBreakdown year of the phase gives
     '''   an annual row over that year's work days in tons, and a summer and a winter row in lb/day
@@ -377,7 +395,7 @@ Partial Public Class clsCalculations
     ''' </summary>
     Private Sub PlainRuleCalcs(ByVal SubModule As udtSubModuleInfo, ByVal PhaseFilter As String, ByVal ChemList() As String, ByVal TypeExpr As String, ByVal ActivityExpr As String, _
                                ByVal DescColumns As String, ByVal DescValues As String, ByVal MitigationTable As String, ByVal Reduction As String, _
-                               Optional ByVal PerPhase As Boolean = False, Optional ByVal ExtraJoin As String = "")
+                               Optional ByVal PerPhase As Boolean = False, Optional ByVal ExtraJoin As String = "", Optional ByVal Factors As String = "lkpSampleEmissionFactors")
         Dim Construction As Boolean = SubModule.SubModuleID >= 4 And SubModule.SubModuleID <= 11
         Dim TableName As String = Replace(SubModule.DataTableName, "'", "''")
         Dim dtFactors As New DataTable
@@ -390,7 +408,7 @@ Partial Public Class clsCalculations
 
         ' The selected pollutants, each with its exhaust column for PM10 and PM2.5, that the lookup
         ' has factors for.
-        queries.RunQuery("select distinct EFPollutant from lkpSampleEmissionFactors where EFSourceTable='" & TableName & "'", dtFactors)
+        queries.RunQuery("select distinct EFPollutant from " & Factors & " as f where EFSourceTable='" & TableName & "'", dtFactors)
         For i = 1 To UBound(ChemList)
             For Each Chem In New String() {ChemList(i), If(UCase(ChemList(i)) = "PM10", "PM10_EX", If(UCase(ChemList(i)) = "PM2_5", "PM25_EX", ""))}
                 For Each dr As DataRow In dtFactors.Rows
@@ -418,7 +436,7 @@ Partial Public Class clsCalculations
                         End If
                     End If
                     strQuery &= " FROM " & SubModule.DataTableName & " as a " & ExtraJoin & _
-                        "INNER JOIN lkpSampleEmissionFactors as f ON f.EFSourceTable='" & TableName & "' AND f.EFSourceType=" & TypeExpr & " AND f.EFPollutant='" & Chem & "' " & _
+                        "INNER JOIN " & Factors & " as f ON f.EFSourceTable='" & TableName & "' AND f.EFSourceType=" & TypeExpr & " AND f.EFPollutant='" & Chem & "' " & _
                         If(Construction, "INNER JOIN clcPhaseYearBreakdown as z ON z.PhaseName=a.PhaseName ", "LEFT JOIN tblProjectCharacteristics as c ON 1=1 ") & _
                         If(PerPhase, "INNER JOIN tblConstructionPhase as p ON p.PhaseName=a.PhaseName ", "") & _
                         If(Flag = "M" And MitigationTable <> "", "LEFT JOIN " & MitigationTable & " as m ON 1=1 ", "") & _
