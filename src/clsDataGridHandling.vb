@@ -469,6 +469,7 @@ Partial Public Class clsDataGridHandling
                         Dim intSum2 As Decimal
 
                         For Each row As DataGridViewRow In SubModule.DataGrid(DataGridViewIdx).Rows
+                            If row.IsNewRow Then Continue For 'the empty row for adding one is no treatment row
 
                             If Not IsDBNull(row.Cells(PhaseFraction).Value) And Not IsDBNull(row.Cells(days).Value) And Not IsDBNull(row.Cells(Phaselength).Value) And Not IsDBNull(row.Cells(usecolonoff).Value) And Not IsDBNull(row.Cells(comm).Value) Then
 

@@ -150,7 +150,9 @@ Partial Public Class frmMain
 
             ' The dirty state was captured on entry, so leaving a cell without editing it fires no
             ' triggers.
-            If oUpdateStuff Then
+            If oUpdateStuff And oCellPointer.OwningRow.IsNewRow Then 'Mono's new row reads blank until its edit ends, so its triggers run after that
+                oRowPointer.BeginInvoke(New MethodInvoker(Sub() datagridhandling.CheckForTriggers(oModuleInfo, True, DirectCast(oCellPointer, DataGridViewCell), Nothing, "")))
+            ElseIf oUpdateStuff Then
                 datagridhandling.CheckForTriggers(oModuleInfo, True, DirectCast(oCellPointer, DataGridViewCell), Nothing, "")
             End If
 

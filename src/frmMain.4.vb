@@ -74,7 +74,7 @@ Partial Public Class frmMain
             ' "78.40". Residential rows use the unit amount; all other rows use square feet.
             Select Case Row.Cells(iLandUseTypeColumn).Value & ""
                 Case "Residential"
-                    If Row.Cells(iLandUseSubTypeColumn).Value & "" = "Single Family House" Then
+                    If Row.Cells(iLandUseSubTypeColumn).Value & "" = "Single Family Housing" Then
                         dCummulative = dCummulative + 0.36 * Val(Row.Cells(iLandUseUnitAmountColumn).Value & "")
                     Else
                         dCummulative = dCummulative + 0.72 * Val(Row.Cells(iLandUseUnitAmountColumn).Value & "")

@@ -136,16 +136,20 @@ Public Class GridTests
         P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "Sample Electric Company")
         Assert.Equal("700", F.txtCO2IntensityFactor.Text)
 
-        Assert.True(P.Visit("LandUse")) ' and in a grid: a new subtype brings its size metric
+        Assert.True(P.Visit("LandUse")) ' and in a grid, typed into the empty row for a new one: a type brings its subtypes, a subtype its size metric
         Dim grid As DataGridView = F.DataGridLandUse
-        Dim row As DataGridViewRow = grid.Rows(grid.Rows.Add())
+        Dim row As DataGridViewRow = grid.Rows(grid.NewRowIndex)
         Dim click As MethodInfo = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-        P.Run(Sub() click.Invoke(grid, {New DataGridViewCellEventArgs(StartedProgram.Cell(row, "LandUseSubType").ColumnIndex, row.Index)})) ' a click gives the new row its lists
-        StartedProgram.Cell(row, "LandUseType").Value = "Recreational"
-        grid.CurrentCell = StartedProgram.Cell(row, "LandUseSubType")
-        grid.BeginEdit(True)
-        Dim editor As ComboBox = grid.EditingControl
-        editor.SelectedIndex = editor.FindStringExact("City Park")
+        P.Run(Sub() click.Invoke(grid, {New DataGridViewCellEventArgs(StartedProgram.Cell(row, "LandUseType").ColumnIndex, row.Index)})) ' a click gives the new row its lists
+        Dim editor As ComboBox
+        For Each field As String() In {({"LandUseType", "Recreational"}), ({"LandUseSubType", "City Park"})}
+            grid.CurrentCell = StartedProgram.Cell(row, field(0))
+            grid.BeginEdit(True)
+            editor = grid.EditingControl
+            editor.SelectedIndex = editor.FindStringExact(field(1))
+            If field(0) = "LandUseType" Then P.Run(Sub() grid.CurrentCell = StartedProgram.Cell(row, "LandUseUnitAmount"))
+        Next
+        Assert.Equal({"City Park", "Golf Course"}, editor.Items.Cast(Of Object).Select(Function(item) editor.GetItemText(item)))
         P.Run(Sub() grid.CurrentCell = StartedProgram.Cell(row, "LandUseUnitAmount"))
         Assert.Equal("Acre", StartedProgram.Cell(row, "LandUseSizeMetric").Value)
     End Sub
@@ -221,11 +225,44 @@ Public Class GridTests
     End Sub
 
     <Fact>
-    Public Sub CascadeDefaultsMarksThePageOnScreen()
+    Public Sub CascadeDefaultsCarriesLandUsesIntoThePagesThatDependOnThem()
         Assert.True(P.Visit("LandUse"))
+        Dim grid As DataGridView = F.DataGridLandUse
+        For Each landUse As String() In {({"Residential", "Single Family Housing", "50"}), ({"Commercial", "General Office Building", "20"})}
+            Dim row As DataGridViewRow = grid.Rows(grid.Rows.Add())
+            StartedProgram.Cell(row, "LandUseType").Value = landUse(0)
+            StartedProgram.Cell(row, "LandUseSubType").Value = landUse(1)
+            StartedProgram.Cell(row, "LandUseUnitAmount").Value = landUse(2)
+        Next
         F.CascadeDefaultsCheckbox.Checked = False
         F.CascadeDefaultsCheckbox.Checked = True
         Assert.Equal("All", gSubModule(gMainSubmoduleOnPage).DirtyFieldList)
         Assert.Equal("tblLandUse", gSubModule(gMainSubmoduleOnPage).DataTableName)
+
+        ' A row per land use with its sample defaults, none of them overridden, so the page saves without a remark.
+        Assert.True(P.Visit("Water"))
+        Dim water As DataGridView = F.DataGridWater
+        Dim indoor As Func(Of String, Object) = Function(subType) StartedProgram.Cell(water.Rows.Cast(Of DataGridViewRow).Single(Function(r) StartedProgram.Cell(r, "WaterLandUseSubType").Value & "" = subType), "IndoorWaterUseRate").Value
+        Assert.Equal("3000000", indoor("Single Family Housing"))
+        Assert.Equal("3400000", indoor("General Office Building"))
+        F.txtWaterRemarks.Text = ""
+        gSubModule(Val(water.Tag)).DirtyFieldList = "All"
+        Assert.True(P.Visit("LandUse"))
+        Assert.Empty(TestDatabase.Messages)
+        Dim house As Func(Of String, DataGridViewCell) = Function(field) StartedProgram.Cell(grid.Rows.Cast(Of DataGridViewRow).First(Function(r) StartedProgram.Cell(r, "LandUseSubType").Value & "" = "Single Family Housing"), field)
+        Assert.Equal("12.5", house("LotAcreage").Value)
+
+        ' A new size reaches the water use with the box checked, and not without it.
+        For Each cascade As Boolean In {True, False}
+            F.CascadeDefaultsCheckbox.Checked = cascade
+            grid.CurrentCell = house("LandUseUnitAmount")
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = If(cascade, "60", "70")
+            P.Run(Sub() grid.CurrentCell = house("LandUseType"))
+            Assert.True(P.Visit("Water"))
+            Assert.Equal("3600000", indoor("Single Family Housing"))
+            Assert.True(P.Visit("LandUse"))
+            Assert.Equal(System.Drawing.Color.White, F.txtTotalLotAcreage.BackColor) ' a total of the land uses is its default
+        Next
     End Sub
 End Class
