@@ -89,6 +89,7 @@ Partial Public Class clsQueries
                             End If
                         End If
                     Else
+                        If fieldnames(ReAllocIndex) = "Season" And SubModule.RequiresSeason Then .Cells(fieldindex(ReAllocIndex) - 1).Value = gSeason 'a row on a season's grid is that season's
                         DataTypeError = ""
                         WriteThisDataField = FormatForDBEntry(CType(.Cells(fieldindex(ReAllocIndex) - 1).Value & "", String), fielddatatype(ReAllocIndex), gridfieldnames(ReAllocIndex), DataTypeError, False)
                         If DataTypeError <> "" Then

@@ -700,7 +700,7 @@ Public Class clsReporting
         ' comes out as 1.
         Call queries.RunQuery(strQuery, tblQuery)
         For Each dr In tblQuery.Rows
-            projectsetting = dr("ProjectSetting")
+            projectsetting = dr("ProjectSetting") & "" 'no setting chosen yet: nothing is capped
             ' A null Mode gives 0, which zeroes the BRT, transit network and frequency terms
             ' below, because each multiplies by mode/100.
             mode = IIf(IsDBNull(dr("Mode")) = True, 0, dr("Mode"))

@@ -133,6 +133,8 @@ Public Class GridTests
     Public Sub ChangingAnInputCascadesIntoTheFieldsThatDependOnIt()
         P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "Sample Municipal Utility")
         Assert.Equal("1,000", F.txtCO2IntensityFactor.Text)
+        P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "User Defined") ' the user gives the intensities
+        Assert.Equal("", F.txtCO2IntensityFactor.Text)
         P.Run(Sub() F.cbxUtilityCompany.SelectedValue = "Sample Electric Company")
         Assert.Equal("700", F.txtCO2IntensityFactor.Text)
 
@@ -198,8 +200,12 @@ Public Class GridTests
         Assert.NotEqual(first, second)
         Assert.Equal(second, F.cbxPhaseNameOffRoadEquipment.Text)
         Dim count As Integer = grid.Rows.Count
+        ' the default phase's equipment list, with each type's horsepower and load factor
+        Assert.Equal(CLng(P.Scalar("select count(*) from lkpEquipList where PhaseType='" & second & "'")), CLng(count - 1))
+        Assert.All(grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow), Sub(r) Assert.True(Val(StartedProgram.Cell(r, "HorsePower").Value & "") * Val(StartedProgram.Cell(r, "LoadFactor").Value & "") > 0))
         StartedProgram.Cell(grid.Rows(grid.Rows.Add()), "OffRoadEquipmentType").Value = "Graders"
         gSubModule(Val(grid.Tag)).DirtyFieldList = "All"
+        F.txtOffRoadEquipmentRemarks.Text = "One more grader" ' an added row is not the phase's default equipment
         P.Run(Sub() F.Button63.PerformClick())
         Assert.Equal(first, gPhaseName)
         Assert.Equal(first, F.cbxPhaseNameOffRoadEquipment.Text)
@@ -207,6 +213,99 @@ Public Class GridTests
         P.Run(Sub() F.Button62.PerformClick())
         Assert.Equal(count + 1, grid.Rows.Count)
         Assert.Equal(second, StartedProgram.Cell(grid.Rows(count - 1), "PhaseName").Value)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultPhasesHaveTheirDaysAndEndAfterTheyStart()
+        Assert.True(P.Visit("ConstructionPhase"))
+        Dim rows As DataGridViewRow() = F.DataGridConstructionPhase.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToArray()
+        Assert.Equal(2, rows.Length)
+        For Each row As DataGridViewRow In rows
+            Assert.True(Val(StartedProgram.Cell(row, "NumDays").Value & "") > 0)
+            Assert.True(CDate(StartedProgram.Cell(row, "PhaseEndDate").Value) > CDate(StartedProgram.Cell(row, "PhaseStartDate").Value))
+            Assert.DoesNotContain(row.Cells.Cast(Of DataGridViewCell), Function(c) c.Style.BackColor = System.Drawing.Color.Yellow)
+        Next
+        Assert.True(CDate(StartedProgram.Cell(rows(1), "PhaseStartDate").Value) > CDate(StartedProgram.Cell(rows(0), "PhaseEndDate").Value))
+    End Sub
+
+    <Fact>
+    Public Sub WorkerTripsFollowThePhaseEquipment()
+        Dim workerTrips = Function() P.Scalar("select WorkerTripNumber from tblTripsAndVMT where PhaseName='" & gPhaseName & "'")
+        Dim units = Function() CDbl(P.Scalar("select sum(OffRoadEquipmentUnitAmount) from tblOffRoadEquipment where PhaseName='" & gPhaseName & "'"))
+        Assert.True(P.Visit("OffRoadEquipment"))
+        Assert.Equal(1.25 * units(), CDbl(workerTrips()))
+        Dim grid As DataGridView = F.DataGridOffRoadEquipment ' one more unit of the first equipment: the page's edit forces the phase's trips
+        Dim amount As Double = Val(StartedProgram.Cell(grid.Rows(0), "OffRoadEquipmentUnitAmount").Value & "") + 1
+        grid.CurrentCell = StartedProgram.Cell(grid.Rows(0), "OffRoadEquipmentUnitAmount")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = CStr(amount)
+        P.Run(Sub() grid.CurrentCell = StartedProgram.Cell(grid.Rows(0), "UsageHours"))
+        F.txtOffRoadEquipmentRemarks.Text = "One more unit"
+        Assert.True(P.Visit("TripsAndVMT"))
+        Assert.Equal(1.25 * units(), CDbl(workerTrips()))
+        Assert.Equal(amount, Val(P.Scalar("select OffRoadEquipmentUnitAmount from tblOffRoadEquipment where LineID=" & StartedProgram.Cell(grid.Rows(0), "LineID").Value)))
+    End Sub
+
+    <Fact>
+    Public Sub OperationalEquipmentTakesTheTypesHorsePowerAndLoadFactor()
+        Assert.True(P.Visit("OperationalOffRoadEquipment"))
+        Dim grid As DataGridView = F.DataGridOperationalOffRoadEquipment
+        Dim row As DataGridViewRow = grid.Rows(grid.Rows.Add())
+        Dim click As MethodInfo = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        P.Run(Sub() click.Invoke(grid, {New DataGridViewCellEventArgs(StartedProgram.Cell(row, "OperOffRoadEquipmentType").ColumnIndex, row.Index)}))
+        grid.CurrentCell = StartedProgram.Cell(row, "OperOffRoadEquipmentType")
+        grid.BeginEdit(True)
+        Dim editor As ComboBox = grid.EditingControl
+        editor.SelectedIndex = editor.FindStringExact("Forklifts")
+        P.Run(Sub() grid.CurrentCell = StartedProgram.Cell(row, "OperHoursPerDay"))
+        Assert.Equal("90", StartedProgram.Cell(row, "OperHorsePower").Value & "")
+        Assert.Equal("0.2", StartedProgram.Cell(row, "OperLoadFactor").Value & "")
+        Assert.Equal("CNG", StartedProgram.Cell(row, "OperFuelType").Value & "")
+    End Sub
+
+    <Fact>
+    Public Sub VehicleEmissionFactorsShowTheChosenSetAndGiveMobileEmissions()
+        P.Run(Sub() datagridhandling.RecalcAllDefaults(True)) ' as Run Report does: the factors of the set chosen on Project Characteristics
+        Assert.True(P.Visit("VehicleEF"))
+        For i As Integer = 0 To 2 ' Annual, Summer, Winter
+            P.Run(Sub() F.TabVehicleEF.SelectedIndex = i)
+            Assert.Equal(CLng(P.Scalar("select count(*) from lkpEMFAC where Season='" & "ASW"(i) & "'")), CLng(gSubModule(13).DataGrid(i + 1).Rows.Count - 1))
+        Next
+        Dim summer As DataGridView = F.DataGridVehicleEFSummer ' a row added on the Summer tab is a summer row
+        P.Run(Sub() F.TabVehicleEF.SelectedIndex = 1)
+        Dim row As DataGridViewRow = summer.Rows(summer.Rows.Add())
+        StartedProgram.Cell(row, "EmissionType").Value = "PM10_PMBW"
+        StartedProgram.Cell(row, "LDA").Value = "0.013"
+        gSubModule(Val(summer.Tag)).DirtyFieldList = "All"
+        F.txtVehicleEFSummerRemarks.Text = "Brake wear"
+        P.Run(Sub() F.TabVehicleEF.SelectedIndex = 2)
+        P.Run(Sub() F.TabVehicleEF.SelectedIndex = 1)
+        Assert.Contains(summer.Rows.Cast(Of DataGridViewRow), Function(r) StartedProgram.Cell(r, "EmissionType").Value & "" = "PM10_PMBW" And StartedProgram.Cell(r, "Season").Value & "" = "S")
+
+        ' the set's factors alone give every exhaust pollutant of ten houses' trips
+        Try
+            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount) values (901, 'Residential', 'Single Family Housing', 10)")
+            queries.RunQuery("insert into tblVehicleTrips (LineID, VehicleTripsLandUseSubType, WD_TR, ST_TR, SU_TR, HW_TL, HW_TTP, PR_TP) values (901, 'Single Family Housing', 9, 9, 8, 10, 100, 100)")
+            queries.RunQuery("delete from clcEmissionsDetail")
+            calcs.CalculateTable(gSubModule(12), "0")
+            For Each pollutant In {"ROG", "TOG", "NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "Pb", "CO2_BIO", "CO2_NBIO", "CO2", "CH4", "N2O"}
+                Assert.True(CDbl(P.Scalar("select sum(" & pollutant & ") from clcEmissionsDetail where SubModuleID=12 and Season='A' and MitigationFlag is null")) > 0, pollutant)
+            Next
+        Finally
+            For Each table In {"tblLandUse", "tblVehicleTrips"}
+                queries.RunQuery("delete from " & table & " where LineID=901")
+            Next
+            queries.RunQuery("delete from clcEmissionsDetail")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LandUseMitigationSavesItsProjectSetting()
+        Assert.True(P.Visit("LandUseMitigation"))
+        P.Run(Sub() F.cbxProjectSetting.SelectedValue = "Urban Center")
+        Assert.True(P.Visit("CommuteMitigation"))
+        Assert.Empty(TestDatabase.Messages)
+        Assert.Equal("Urban Center", P.Scalar("select ProjectSetting from tblLandUseMitigation"))
     End Sub
 
     <Fact>

@@ -55,7 +55,7 @@ Public Class ProjectFileTests
                                          End Function)
     End Sub
 
-    ''' <summary>Every row of every submodule table and of tblRemarks, as text.</summary>
+    ''' <summary>Every row of every submodule table and of tblRemarks, as text, sorted.</summary>
     Private Function AllRows() As String()
         Dim rows As New List(Of String)
         For Each name As String In gSubModule.Skip(1).Select(Function(s) s.DataTableName).Concat({"tblRemarks"})
@@ -64,6 +64,7 @@ Public Class ProjectFileTests
             If table.Columns.Contains("LineID") Then table.Columns.Remove("LineID") ' numbered afresh on opening
             rows.AddRange(table.Rows.Cast(Of DataRow).Select(Function(r) name & ": " & String.Join("|", r.ItemArray)))
         Next
+        rows.Sort() ' saved in each table's sort order, which need not be the order the rows were made in
         Return rows.ToArray()
     End Function
 End Class

@@ -49,6 +49,7 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportTablesHoldTheProjectTotals()
         SmallProject()
+        queries.RunQuery("insert into tblLandUseMitigation (Mode) values (0)") ' the page's constants, no project setting chosen
         Dim report As LocalReport = RunReport("NM")
 
         ' 10 units * 9 trips a weekday; VMT per trip (40*(86*10+11*10/4+3*0.1) + 20*(86*5+11*5/4+0.3)
