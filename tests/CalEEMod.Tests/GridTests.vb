@@ -53,7 +53,12 @@ Public Class StartedProgram
     End Sub
 
     Friend Function Visit(page As String) As Boolean
-        Return Run(Function() Main.ChangeToSubModule(page))
+        Visit = Run(Function() Main.ChangeToSubModule(page))
+        For i As Integer = 1 To 50 ' Timer1's check of a grid just shown, which a user's first edit comes after
+            If Not Main.Timer1.Enabled Then Exit For
+            Threading.Thread.Sleep(20)
+            Application.DoEvents()
+        Next
     End Function
 
     ''' <summary>Types into a field and leaves it, as a user does.</summary>
@@ -401,5 +406,6 @@ Public Class GridTests
             Assert.True(P.Visit("LandUse"))
             Assert.Equal(System.Drawing.Color.White, F.txtTotalLotAcreage.BackColor) ' a total of the land uses is its default
         Next
+        F.CascadeDefaultsCheckbox.Checked = True ' as the other tests find it
     End Sub
 End Class
