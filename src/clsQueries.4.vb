@@ -384,7 +384,14 @@ Partial Public Class clsQueries
         ElseIf datafieldchanging = "ConstantsOnly" Then
             ' "ConstantsOnly" is a marker, not a field name. Its branch must stay ahead of the
             ' generic non-empty branch below, or it would be matched as a field.
-            WhereClause = "where sm.SubModuleID=" & SubModule.SubModuleID & " and substring(smf.DefaultMethodName,1,9)='Constant=' "
+            ' The Project Characteristics fields that the page loads but does not show are not
+            ' reached by its cascade (a land-use change does not reset the wind speed).
+            Dim NotShowingList As String = ""
+            For iRow = 1 To UBound(gActiveSubModules)
+                NotShowingList &= gSubModule(gActiveSubModules(iRow)).NotActuallyShowingList
+            Next iRow
+            WhereClause = "where sm.SubModuleID=" & SubModule.SubModuleID & " and substring(smf.DefaultMethodName,1,9)='Constant=' " & _
+                          "and smf.DataFieldName not in('" & Replace(Mid(NotShowingList, 2), ",", "','") & "') "
         ElseIf Not datafieldchanging = "" And Not JustGettingDataField Then
             WhereClause = ""
             For iRow = 1 To 7

@@ -368,6 +368,15 @@ Public Class GridTests
 
     <Fact>
     Public Sub CascadeDefaultsCarriesLandUsesIntoThePagesThatDependOnThem()
+        ' A land use that the totals do not count yet cascades into them on leaving Land Use, and leaves the wind speed the user gave.
+        queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LotAcreage) values (902, 'Residential', 'Apartments Low Rise', 10, 0.5)")
+        Assert.True(P.Visit("LandUse"))
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        P.Enter(F.txtWindSpeed, "3.6")
+        F.txtProjectCharacteristicsRemarks.Text = "Grid tests"
+        Assert.True(P.Visit("LandUse"))
+        Assert.True(P.Visit("ConstructionPhase"))
+        Assert.Equal(3.6, CDbl(P.Scalar("select WindSpeed from tblProjectCharacteristics")))
         Assert.True(P.Visit("LandUse"))
         Dim grid As DataGridView = F.DataGridLandUse
         For Each landUse As String() In {({"Residential", "Single Family Housing", "50"}), ({"Commercial", "General Office Building", "20"})}
@@ -407,5 +416,7 @@ Public Class GridTests
             Assert.Equal(System.Drawing.Color.White, F.txtTotalLotAcreage.BackColor) ' a total of the land uses is its default
         Next
         F.CascadeDefaultsCheckbox.Checked = True ' as the other tests find it
+        Assert.True(P.Visit("ProjectCharacteristics"))
+        P.Enter(F.txtWindSpeed, "2.2")
     End Sub
 End Class
