@@ -322,11 +322,13 @@ Partial Class frmMain
         Me.txtDefaultTotalPopulation.Name = "txtDefaultTotalPopulation"
         Me.txtDefaultTotalPopulation.Size = New System.Drawing.Size(124, 24)
         Me.txtDefaultTotalPopulation.TabIndex = 46
+        Me.txtDefaultTotalPopulation.Visible = False
         Me.txtDefaultTotalLotAcreage.Location = New System.Drawing.Point(378, 599)
         Me.txtDefaultTotalLotAcreage.Margin = New System.Windows.Forms.Padding(4)
         Me.txtDefaultTotalLotAcreage.Name = "txtDefaultTotalLotAcreage"
         Me.txtDefaultTotalLotAcreage.Size = New System.Drawing.Size(124, 24)
         Me.txtDefaultTotalLotAcreage.TabIndex = 45
+        Me.txtDefaultTotalLotAcreage.Visible = False
         Me.txtDefaultTotalEmployment.Location = New System.Drawing.Point(888, 567)
         Me.txtDefaultTotalEmployment.Margin = New System.Windows.Forms.Padding(4)
         Me.txtDefaultTotalEmployment.Name = "txtDefaultTotalEmployment"
