@@ -1498,7 +1498,7 @@ Partial Public Class clsDataGridHandling
                 I += 1
                 Dim NewRow As DataGridViewRow = dg.Rows(dg.Rows.Add())
                 For Each col As DataGridViewColumn In dg.Columns
-                    If FillTable.Columns.Contains(col.Tag) Then NewRow.Cells(col.Index).Value = FillRow(col.Tag)
+                    If FillTable.Columns.Contains(col.Tag) Then NewRow.Cells(col.Index).Value = If(TypeOf col Is DataGridViewTextBoxColumn And Not IsDBNull(FillRow(col.Tag)), FillRow(col.Tag) & "", FillRow(col.Tag)) 'a number as text, as typed: Mono parses what is typed over a cell into the type of its value
                 Next col
                 SubModule.OriginalLineIDs(I) = Val(FillRow("LineID") & "") 'what is deleted on save is what is missing from this list
                 If SubModule.DataTableName = "tblConstructionPhase" Then 'renamed phases are found on save by their numbers

@@ -231,6 +231,22 @@ Public Class GridTests
         StartedProgram.Cell(bad, "WD_TR").Value = "5"
         Assert.True(P.Visit("ProjectCharacteristics"))
         Assert.Equal(count + 2, CLng(P.Scalar("select count(*) from tblVehicleTrips")))
+        Assert.True(P.Visit("VehicleTrips")) ' letters typed over a loaded number reach the same check
+        grid.CurrentCell = StartedProgram.Cell(grid.Rows(grid.Rows.Count - 3), "WD_TR")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "abc"
+        grid.EndEdit()
+        F.txtVehicleTripsRemarks.Text = "Grid tests"
+        TestDatabase.Answer = Function(text, buttons) DialogResult.Cancel
+        Try
+            Assert.False(P.Visit("ProjectCharacteristics"))
+            Assert.StartsWith("Warning: Invalid data in grid", TestDatabase.Messages.Single())
+        Finally
+            TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
+        End Try
+        Assert.Equal("abc", grid.CurrentCell.Value)
+        grid.CurrentCell.Value = "5"
+        Assert.True(P.Visit("ProjectCharacteristics"))
     End Sub
 
     <Fact>
