@@ -60,7 +60,6 @@ Partial Public Class clsCalculations
         frmMain.lblWaitMessage.Text = "Totaling Emissions by Phase"
         frmMain.lblWaitMessage.Refresh()
 
-        strWhere = "where submoduleid=" & SubModule.SubModuleID & " "
         ' The nested Replace turns "[A],[B]" into "sum([A]),sum([B])".
         MyQuery = "insert into clcEmissionsByPhase (SubModuleID,PhaseName,Season,EmissionsYear," & strChemList & _
                                     ") select SubModuleID,PhaseName,Season,EmissionsYear," & _
@@ -171,6 +170,7 @@ Partial Public Class clsCalculations
 
             '-------- delete old calcs for the subModule being recalculated
             strQuery = "delete from clcEmissionsDetail where subModuleID+';'+LineID in(" & Mid(strInList, 2) & ")"
+            If strInList <> "" Then queries.RunQuery(strQuery)
             frmMain.ProgressBar1.Value += 1
 
             frmMain.lblWaitMessage.Text = "Calculating " & SubModule.SubModuleName & " Emissions"
