@@ -990,7 +990,7 @@ Partial Public Class clsDataGridHandling
                         Dim RecalcOnScreen As String = ""
                         If (gSubModule(gMainSubmoduleOnPage).DataTableName = "tblLandUse" Or gSubModule(gMainSubmoduleOnPage).DataTableName = "tblLandUseChange") And dataGridViewCell IsNot Nothing Then
                             Select Case lookupcolumn("DataFieldName")
-                                Case "LotAcreage", "LandUseSquareFeet", "Population", "Employment", "WorkerTripFactor"
+                                Case "LotAcreage", "LandUseSquareFeet", "Population", "Employment"
                                     RecalcOnScreen = ",LandUseType,LandUseSubType,LandUseSizeMetric,LandUseUnitAmount,"
                                 Case "WorkerTripFactor"
                                     RecalcOnScreen = ",LandUseType,LandUseSubType,LandUseSquareFeet,LandUseUnitAmount,"
