@@ -38,7 +38,7 @@ Public Class clsEncryption
                 queries.RunQuery(s, ReturnTable)
                 For Each ColumnRow As DataRow In ReturnTable.Rows
 
-                    QueryList(i) &= ",[" & row.Item(ColumnRow("column_name")) & "]"
+                    QueryList(i) &= ",[" & ColumnRow("column_name") & "]"
                 Next
                 QueryList(i) = "select " & Mid(QueryList(i), 2) & " from " & TableInfo(i) & " order by [" & row.Item("column_name") & "]"
             Else
@@ -69,19 +69,19 @@ Public Class clsEncryption
         Dim SecurityInfoString As String
         EncryptFile = False
         Try
-            Dim input As New FileStream(filename, FileMode.Open)
-            Dim sec As New FileStream(filename & ".sec", FileMode.OpenOrCreate)
+            Using input As New FileStream(filename, FileMode.Open), sec As New FileStream(filename & ".sec", FileMode.Create)
 
-            ReDim results(input.Length - 1)
-            input.Read(results, 0, input.Length)
-            input.Close()
-            TextToEncrypt.Append(Value.GetString(results, 0, results.Length))
+                ReDim results(input.Length - 1)
+                input.Read(results, 0, input.Length)
+                input.Close()
+                TextToEncrypt.Append(Value.GetString(results, 0, results.Length))
 
-            WriteSecurityInfo(TextToEncrypt, SecurityInfoString)
+                WriteSecurityInfo(TextToEncrypt, SecurityInfoString)
 
-            results = Value.GetBytes(SecurityInfoString)
-            sec.Write(results, 0, results.Length)
-            sec.Close()
+                results = Value.GetBytes(SecurityInfoString)
+                sec.Write(results, 0, results.Length)
+                sec.Close()
+            End Using
 
             EncryptFile = True
         Catch
@@ -95,17 +95,17 @@ Public Class clsEncryption
         Dim SecurityInfoString As String
         CheckFile = False
         Try
-            Dim input As New FileStream(filename, FileMode.Open)
-            Dim sec As New FileStream(filename & ".sec", FileMode.Open)
-            ReDim results(input.Length - 1)
-            input.Read(results, 0, input.Length)
-            input.Close()
-            TextToEncrypt.Append(Value.GetString(results, 0, results.Length))
+            Using input As New FileStream(filename, FileMode.Open), sec As New FileStream(filename & ".sec", FileMode.Open)
+                ReDim results(input.Length - 1)
+                input.Read(results, 0, input.Length)
+                input.Close()
+                TextToEncrypt.Append(Value.GetString(results, 0, results.Length))
 
 
-            ReDim results(sec.Length - 1)
-            sec.Read(results, 0, sec.Length)
-            sec.Close()
+                ReDim results(sec.Length - 1)
+                sec.Read(results, 0, sec.Length)
+                sec.Close()
+            End Using
 
             SecurityInfoString = Value.GetString(results, 0, results.Length)
             CheckFile = SecFileIsValid(TextToEncrypt, SecurityInfoString)
@@ -124,8 +124,10 @@ Public Class clsEncryption
             RetData = SHA256HashFile(TextToEncrypt)
             ReDim Preserve RetData(19)
 
-            Signature = DSASignHash(RetData, Dsa.ExportParameters(True), "SHA1")
-            ReDim Preserve Signature(39)
+            Do
+                Signature = DSASignHash(RetData, Dsa.ExportParameters(True), "SHA1")
+                ReDim Preserve Signature(39)
+            Loop While Value.GetString(Signature, 0, Signature.Length).Contains(ChrW(&HFFFD))
             SecurityInfoString = Value.GetString(Signature, 0, Signature.Length) & Dsa.ToXmlString(False)
             WriteSecurityInfo = True
         Catch ex As System.Exception
