@@ -110,7 +110,9 @@ Public Class clsExcelFileHandling
             MsgBox(ex.Message)
         Finally
             mycreatetablequery = Nothing
-            connxl.Close()
+            If Not connxl Is Nothing Then
+                connxl.Close()
+            End If
         End Try
     End Function
 
@@ -196,6 +198,7 @@ Public Class clsExcelFileHandling
                 Next
             Else : MsgBox("Table " & SubModule.DataTableName & " could not be found in the file: " & filename) : Exit Function
             End If
+        Else : Exit Function
         End If
         FillTableFromExcel = True
     End Function
@@ -232,6 +235,7 @@ Public Class clsExcelFileHandling
                     End If
                 End If
             Next
+        Else : Exit Function
         End If
         FillAllTablesFromExcel = True
     End Function
@@ -289,7 +293,7 @@ Public Class clsExcelFileHandling
             PutAllTablesIntoExcel = CreateExcelFile(filename, TableName, tables)
         Catch ex As Exception
             ' TableName(i) names the table being processed when the error occurred.
-            MsgBox("Error: " & Err.Description & " while processing table " & TableName(i) & ".")
+            MsgBox("Error: " & Err.Description & " while processing table " & If(i <= UBound(TableName), TableName(i), "") & ".")
         End Try
     End Function
 End Class
