@@ -104,7 +104,6 @@ Public Class clsFileHandling
                   ' LineID column and row numbers are dropped.
                   If UCase(tempstring2) = UCase(FieldNumberToFieldNameLink(k)) Then tempstring2 = ""
                 End If
-                Exit For
               End If
             Next
             If FieldNameToFieldTypeLink(i) <> 0 Then
@@ -193,7 +192,7 @@ Public Class clsFileHandling
           Else
             ' A line with more fields than the header stops the read. A line with fewer leaves its
             ' trailing cells Nothing.
-            If UBound(retArray, 2) < UBound(returnarray2) Then
+            If UBound(retArray, 2) < UBound(returnarray2) + 1 Then
               MsgBox("Too many fields " & FileName & " at line " & i + 1)
               Exit Try
             End If
@@ -219,11 +218,14 @@ Public Class clsFileHandling
     Dim retvalue As Boolean
     Dim tempstringarray() As String
     Dim i, j As Long
+    Dim sep As String
     retvalue = False
     Try
+      sep = vbTab
       tempstringarray = Split(linestring, vbTab)
       ' Tab wins. A line with no tab is split on commas instead, so a one-field tab line is
       ' comma-split too.
+      If UBound(tempstringarray) = 0 Then sep = ","
       If UBound(tempstringarray) = 0 Then tempstringarray = Split(linestring, ",")
       ReDim retArray(UBound(tempstringarray))
       i = 0
@@ -236,7 +238,8 @@ Public Class clsFileHandling
           Do While i <= UBound(tempstringarray)
             ' The last character of each piece is kept out of the doubled-quote replacement, so a
             ' closing quote stays visible to the check below.
-            retArray(j) = retArray(j) & Replace(Left(tempstringarray(i), Len(tempstringarray(i)) - 1), """""", """") & Right(tempstringarray(i), 1)
+            If retArray(j) <> "" Then retArray(j) = retArray(j) & sep
+            retArray(j) = retArray(j) & Replace(Left(tempstringarray(i), Math.Max(Len(tempstringarray(i)) - 1, 0)), """""", """") & Right(tempstringarray(i), 1)
             i += 1
             If Right(retArray(j), 1) = """" Then
               retArray(j) = Left(retArray(j), Len(retArray(j)) - 1)
@@ -294,6 +297,8 @@ Public Class clsFileHandling
       returnvalue = True
     Catch ex As Exception
       MsgBox("Error: " & Err.Description)
+    Finally
+      writer.Close()
     End Try
     ExportFlatFileFromTable = returnvalue
   End Function
@@ -488,7 +493,7 @@ Public Class clsFileHandling
           For i = 1 To UBound(DefaultValueGrouping)
             ' Adds one calculated numeric column per chemical, at GridFieldOrder 1 to n, for each
             ' submodule with chemical calculations.
-            SQLString = "insert into sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,UserCanOverride,DefaultMethodName,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) select " & r.Item("submoduleid") & ",'" & DefaultValueGrouping(i) & "','" & AddDefaultValueGrouping(i) & "'," & i & ",50,'N','S4',NULL,0,NULL,0,0,NULL,1,1"
+            SQLString = "insert into sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,UserCanOverride,DefaultMethodName,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) select " & r.Item("submoduleid") & ",'" & Replace(DefaultValueGrouping(i), "'", "''") & "','" & Replace(AddDefaultValueGrouping(i), "'", "''") & "'," & i & ",50,'N','S4',NULL,0,NULL,0,0,NULL,1,1"
             queries.RunQuery(SQLString, Nothing)
           Next
         Next
@@ -508,7 +513,7 @@ Public Class clsFileHandling
       End If
     Catch ex As Exception
       MsgBox(ex.ToString)
-      MsgBox("Error: " & Err.Description & " while parsing row " & i & " in table " & DesignTableNames(j))
+      MsgBox("Error: " & Err.Description & " while parsing row " & i & " in table " & If(j <= UBound(DesignTableNames), DesignTableNames(j), ""))
     End Try
     CreateDBFromDesignDocument = retvalue
   End Function
