@@ -76,7 +76,7 @@ Partial Public Class clsQueries
             End If
         End If
 
-        If sets <> "" Then
+        If sets <> "" And Not DoInsert Then
             If RecordExists Then
                 querystring = "UPDATE " & TableName & " " & "SET " & Mid(sets, 2) & " " & sql
             Else
