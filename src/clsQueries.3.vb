@@ -15,7 +15,7 @@ Partial Public Class clsQueries
                 'CONVERT returns an Exponent value.  This value is the power of 10 to which
                 'we will be using to as the base of the scientific notation
                 ExponentString = "case when " & FieldName & "=0 then 0 " & _
-                    "else floor(log(" & FieldName & ")/log(10)) end"
+                    "else floor(log(abs(" & FieldName & "))/log(10)) end"
                 'Next CONVERT will be used to generate a value between 0 and the                
                 'Significand.  "round" is used to elminate the 000...000 that follows the
                 'e+/-?? when converting to a string
@@ -150,11 +150,13 @@ Partial Public Class clsQueries
                     'text with a length of 1 character.  No error capabilities if the
                     'string is too long for the current length - it is cut back to the
                     'required length.
-                    ReturnString = "'" & Replace(Microsoft.VisualBasic.Left(Trim(fieldvalue), CType(Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Mid(DisplayFormatType, 2)), Integer)), "'", "''") _
+                    Dim TextLength As Integer = CType(Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Mid(DisplayFormatType, 2)), Integer)
+                    If Len(DisplayFormatType) = 1 Then TextLength = 1
+                    ReturnString = "'" & Replace(Microsoft.VisualBasic.Left(Trim(fieldvalue), TextLength), "'", "''") _
                                     & "'"
                     ' The stored value is still the truncated text; this only records the field
                     ' with a "(too long)" note.
-                    If Len(Trim(fieldvalue)) > Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Mid(DisplayFormatType, 2)) Then
+                    If Len(Trim(fieldvalue)) > TextLength Then
                         EncounteredDataTypeErrorFieldList = EncounteredDataTypeErrorFieldList & IIf(EncounteredDataTypeErrorFieldList = "", "", ", ") & FieldName & " (too long)"
                     End If
             End Select
