@@ -34,6 +34,7 @@ Partial Public Class clsQueries
                             'Need to pull this value from the table
                             If Not cell Is Nothing And FieldInfoRow("datafieldname" & i) <> "UsingHistoricalEnergyUseData" Then
                                 'If row has no subtype, look at gridview., unless it is at sheet render
+                                s1 = ""
                                 For Each cellitem In rowgrid.Cells
                                     If cellitem.OwningColumn.Tag = FieldInfoRow("datafieldname" & i) Then
                                         If rowgrid.Index >= 0 Then
@@ -57,13 +58,13 @@ Partial Public Class clsQueries
                         End If
                     Next
                 End If
-                If CalculatedValue = False Then
+                If CalculatedValue = False And lookupvalues(i) Is Nothing Then
                     qrystr = ""
                     For j = 1 To 7
                         If FieldInfoRow("datatablename" & i) & "" = FieldInfoRow("datatablename" & j) & "" Then
-                            ' An earlier slot with the same table already filled this one, so no
-                            ' second query is run.
-                            If j < i Then Exit For
+                            ' An earlier slot with the same table was already handled, so its
+                            ' field is left out of this query.
+                            If j < i Then Continue For
                             qrystr = qrystr & ",[" & FieldInfoRow("datafieldname" & j) & "]"
                         End If
                     Next
@@ -73,7 +74,7 @@ Partial Public Class clsQueries
                         qrystr = "select " & Mid(qrystr, 2) & " from " & FieldInfoRow("datatablename" & i) & " " & "order by " & Mid(qrystr, 2)
                         queries.RunQuery(qrystr, dt)
                         For j = 1 To 7
-                            If FieldInfoRow("datatablename" & i) & "" = FieldInfoRow("datatablename" & j) & "" Then
+                            If FieldInfoRow("datatablename" & i) & "" = FieldInfoRow("datatablename" & j) & "" And j >= i Then
                                 ' A literal value is used only when exactly one row comes back.
                                 ' Otherwise the bracketed field name is left in its place.
                                 If dt.Rows.Count = 1 Then
