@@ -272,6 +272,9 @@ Partial Public Class clsQueries
                     Next
                     If kkkk > UBound(gSubModule) Then
                         MsgBox("error")
+                        varnum = varnum - 1
+                        ReDim Preserve deflookupstrings(varnum)
+                        Continue For
                     End If
 
                     deflookupstrings(varnum).destneedslineid = gSubModule(kkkk).HasLineID
@@ -624,6 +627,7 @@ Partial Public Class clsQueries
                             ReDim Preserve deflookupstrings(varnum)
                         Else
                             MsgBox("bad setup")
+                            deflookupstrings(varnum).lookupgroupbystring = deflookupstrings(varnum).lookupgroupbystring & fldsall
                         End If
                     Else
                         ' The 0/1 need-new-line columns are added to this entry's group-by list.
