@@ -298,7 +298,7 @@ Partial Public Class clsQueries
                 If deflookupstrings(iGrouping).defaultvaluegrouping <> "" Then
                     ' The grouping is removed from the list where it stands between commas, then
                     ' appended at the end. Example: ",B" with grouping A becomes ",B,A".
-                    gCascadeListProcessedGroupings = Replace(gCascadeListProcessedGroupings & ",", "," & deflookupstrings(iGrouping).defaultvaluegrouping & ",", "") & deflookupstrings(iGrouping).defaultvaluegrouping
+                    gCascadeListProcessedGroupings = Replace(gCascadeListProcessedGroupings & ",", "," & deflookupstrings(iGrouping).defaultvaluegrouping & ",", ",") & deflookupstrings(iGrouping).defaultvaluegrouping
                 End If
                 Dim astrFieldNames() As String
                 ' Default field names become main field names. Example: ",[DefaultArea],LineID"
