@@ -95,16 +95,15 @@ Partial Public Class clsQueries
             MsgBox("error")
         End If
 
-        ' Split is zero-based and this loop starts at 1, so the first name in each list is never
-        ' mapped or copied.
-        For i = 1 To UBound(destfields)
+        ' Split is zero-based, so each list is mapped and copied from index 0.
+        For i = 0 To UBound(destfields)
             destordinals(i) = rec.GetOrdinal(destfields(i))
             ' A name that is not in the source table makes this throw.
             sourceordinals(i) = sourcetable.Columns(sourcefields(i)).Ordinal
         Next
 
         For Each row In sourcetable.Rows
-            For i = 1 To UBound(destfields)
+            For i = 0 To UBound(destfields)
                 ' Every value is written as a string. DBNull & "" gives "", so a null writes an
                 ' empty string.
                 rec.SetString(destordinals(i), CStr(row(sourceordinals(i)) & ""))
@@ -112,6 +111,7 @@ Partial Public Class clsQueries
             rs.Insert(rec)
         Next
 
+        rs.Close()
 
         cmd.Dispose()
 
@@ -459,7 +459,7 @@ Partial Public Class clsQueries
                 & "case when DataType='B' then 1 else 0 end as IsCheckBox," _
                 & "case when coalesce(DropDownTypeName,'')='' then 0 else 1 end as IsDropDown" _
                 & " from sysSubModuleFields left join sysSubModule on sysSubModuleFields.SubModuleID=sysSubModule.SubModuleID where sysSubModuleFields.SubModuleID=" & SubModule.SubModuleID & " and IsCalculatedField=0" _
-                & "order by GridFieldOrder;"
+                & " order by GridFieldOrder;"
             Else
                 'we're filling some of the new row in the table with default values first
                 querystringsQuery = "select 'Default'+DataFieldName as DataFieldName,GridColumnHeader,DataType," _

@@ -783,6 +783,10 @@ Namespace Global.System.Data.SqlServerCe
             ins.CommandText = "INSERT INTO [" & table & "] (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", vals) & ")"
             ins.ExecuteNonQuery()
         End Sub
+
+        ' Each Insert runs its own command, so nothing stays open to release.
+        Public Sub Close()
+        End Sub
     End Class
 
     Public Class SqlCeUpdatableRecord
