@@ -113,7 +113,7 @@ Partial Public Class frmMain
             'the last other module selected on the form.  get information
             'about default fields from this sub module
             If btn.Parent.Name = tab.Name Then 'we trust that the sender here is a button that is on the same tab as the last text box
-                SubModuleTitle = Replace(Replace(tab.Name, "SubModule", ""), "Module", "")  'get name of tab for the submodule - this should have a name exactly equal to the datatable name with "tbl" replaced with "SubModule"
+                SubModuleTitle = Replace(Replace(Replace(Replace(Replace(tab.Name, "SubModule", ""), "Module", ""), "Annual", ""), "Summer", ""), "Winter", "")  'get name of tab for the submodule - this should have a name exactly equal to the datatable name with "tbl" replaced with "SubModule"
                 ' The active submodule list is walked from index 1, so element 0 is never used.
                 For lastModuleIndex = 1 To UBound(gActiveSubModules)
                     'go through and find the matching tab name to the sub module  driving the default button.  get information for that submodule
@@ -121,7 +121,7 @@ Partial Public Class frmMain
                         SelectionChanged = True
                     End If
                     If Not dgv Is Nothing Then
-                        If Replace(gSubModule(gActiveSubModules(lastModuleIndex)).DataTableName, "tbl", "") = Replace(dgv.Name, "DataGrid", "") Then 'go with the last selected datagridview over the name of the tab sometimes
+                        If Replace(gSubModule(gActiveSubModules(lastModuleIndex)).DataTableName, "tbl", "") = Replace(Replace(Replace(Replace(dgv.Name, "DataGrid", ""), "Annual", ""), "Summer", ""), "Winter", "") Then 'go with the last selected datagridview over the name of the tab sometimes
                             ' Only a grid match sets LastModuleSet. After a text box selection it
                             ' stays 0, and the grid branch below then acts only in a full reset.
                             LastModuleSet = lastModuleIndex
@@ -298,9 +298,10 @@ Partial Public Class frmMain
                 ' still go ahead.
                 If datagridhandling.SavePage(0, 0, True) Then 'All values set in datagrids were evaluated
                     If sender.name = "SaveAsToolStripMenuItem" Or gProjectFileName = "" Then
-                        ' Returning here leaves e.Cancel unset, so the form still closes and the
+                        ' Returning here cancels the close, so the form stays open and the
                         ' reset below is skipped.
                         If Not filehandling.PickFileSave(SaveFileDialog, newFileNames, IIf(gProjectFileName = "", gDataDirectory, gProjectFileName), "Select Project File to Save to", "xls", False) Then
+                            e.Cancel = True
                             Exit Sub
                         End If
                     Else
@@ -316,11 +317,12 @@ Partial Public Class frmMain
                                 Kill(newFileNames(0))
                             Catch ex As Exception
                                 MsgBox("Error: " & ex.ToString)
-                                ' The form still closes after this error without saving.
+                                e.Cancel = True
                                 Exit Sub
                             End Try
 
                         Else
+                            e.Cancel = True
                             Exit Sub
                         End If
                     End If
@@ -333,8 +335,11 @@ Partial Public Class frmMain
                     If xl.PutAllTablesIntoExcel(newFileNames(0)) Then
                         Cursor.Current = Cursors.Arrow
                         MsgBox("File was saved successfully.")
+                    Else
+                        Cursor.Current = Cursors.Arrow
+                        e.Cancel = True
+                        Exit Sub
                     End If
-                    ' Restored whether the write succeeded or not.
                     Cursor.Current = Cursors.Arrow
                 End If
             End If
