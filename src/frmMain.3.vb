@@ -359,6 +359,9 @@ Partial Public Class frmMain
                 gImportingDataFromFile = False
                 Cursor.Current = Cursors.Arrow
 
+            Else
+                gImportingDataFromFile = False
+                Cursor.Current = Cursors.Arrow
             End If
 
         End If
