@@ -158,9 +158,11 @@ Partial Public Class frmMain
                     highestnumber = Val(nm)
                 End If
             Next
+            regkey.Close()
             ' The version is formatted with one decimal, so 11 becomes "11.0".
             regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\\Adobe\\Acrobat Reader\\" & Strings.Format(highestnumber, "0.0") & "\\InstallPath", False)
             Dim AcrobatPath As String = regkey.GetValue("")
+            regkey.Close()
             Shell("""" & AcrobatPath & "\acrord32"" /n /A page=" & PageNumber & "&pagemode=bookmarks """ & gDataDirectory & "\HelpFileCalEEMod.pdf""", AppWinStyle.NormalFocus)
         Catch msg As Exception
             MsgBox("Must have Acrobat Reader installed to utilize the help function", MsgBoxStyle.Critical)
