@@ -292,8 +292,8 @@ Partial Public Class frmMain
 
     End Function
     ''' <summary>
-    ''' Same prefixes as GetControlValueByName. Types starting "RT" are not separated here, so every
-    ''' non-"B", non-"DD" field is cast to TextBox.
+    ''' Same prefixes as GetControlValueByName. Types starting "RT" are set on a RichTextBox, and every
+    ''' other non-"B", non-"DD" field is cast to TextBox.
     ''' </summary>
     Friend Sub SetControlValueByName(ByVal fieldname As String, ByVal fieldtype As String, ByVal fieldvalue As String)
         Try
@@ -310,9 +310,15 @@ Partial Public Class frmMain
                     ' SelectedValue.
                     ctlCBX.Text = fieldvalue
                 Case Else
-                    Dim ctltxt As TextBox
-                    ctltxt = GetControlByName("txt" & fieldname)
-                    ctltxt.Text = fieldvalue
+                    If Mid(fieldtype, 1, 2) = "RT" Then
+                        Dim ctlrtxt As RichTextBox
+                        ctlrtxt = GetControlByName("txt" & fieldname)
+                        ctlrtxt.Text = fieldvalue
+                    Else
+                        Dim ctltxt As TextBox
+                        ctltxt = GetControlByName("txt" & fieldname)
+                        ctltxt.Text = fieldvalue
+                    End If
             End Select
         Catch ex As Exception
             MsgBox("Whoops, field " & fieldname & " missing on display")
@@ -391,18 +397,18 @@ Partial Public Class frmMain
             gImportingDataFromFile = True
             'get list of tables to import
             For i = 1 To UBound(gActiveSubModules)
-                ' Tables are emptied before the file dialog opens. If the user cancels the dialog,
-                ' the table stays empty.
-                strSQL = "delete from " & gSubModule(gActiveSubModules(i)).DataTableName
-                queries.RunQuery(strSQL, Nothing)
-                If gSubModule(gActiveSubModules(i)).HasDefaultTable Then
-                    ' The default table name swaps "tbl" for "def". For example,
-                    ' "tblConstructionPhase" gives "defConstructionPhase".
-                    strSQL = "delete from " & Replace(gSubModule(gActiveSubModules(i)).DataTableName, "tbl", "def")
-                    queries.RunQuery(strSQL, Nothing)
-                End If
                 If filehandling.PickFileOpen(OpenFileDialog, tablplist, "", _
                                 "Select File for Importing to " & gSubModule(gActiveSubModules(i)).SubModuleName, "*", False) Then
+                    ' Tables are emptied only after a file is picked. If the user cancels the dialog,
+                    ' the table keeps its data.
+                    strSQL = "delete from " & gSubModule(gActiveSubModules(i)).DataTableName
+                    queries.RunQuery(strSQL, Nothing)
+                    If gSubModule(gActiveSubModules(i)).HasDefaultTable Then
+                        ' The default table name swaps "tbl" for "def". For example,
+                        ' "tblConstructionPhase" gives "defConstructionPhase".
+                        strSQL = "delete from " & Replace(gSubModule(gActiveSubModules(i)).DataTableName, "tbl", "def")
+                        queries.RunQuery(strSQL, Nothing)
+                    End If
 
                     'Fill table and redo form
                     If Mid(tablplist(0), Len(tablplist(0)) - 2) = "xls" Then
