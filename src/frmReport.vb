@@ -901,19 +901,19 @@ Public Class frmReport
                 ' rows start with Mit. When no rows match, Compute gives DBNull, whose string is
                 ' empty, so TryParse fails and leaves 0.
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm10FugUnmitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm10FugUnmitigated)
                 row("PM10FUGUnmitigated") = pm10FugUnmitigated
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm25FugUnmitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm25FugUnmitigated)
                 row("PM25FUGUnmitigated") = pm25FugUnmitigated
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm10FugMitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm10FugMitigated)
                 row("PM10FUGMitigated") = pm10FugMitigated
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm25FugMitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString(), pm25FugMitigated)
                 row("PM25FUGMitigated") = pm25FugMitigated
 
                 ' Fraction: mitigated 0.3 against unmitigated 0.4 gives 0.25. When the unmitigated
@@ -941,19 +941,19 @@ Public Class frmReport
                 row("Source") = "Roads"
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm10FugUnmitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm10FugUnmitigated)
                 row("PM10FUGUnmitigated") = pm10FugUnmitigated
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm25FugUnmitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm25FugUnmitigated)
                 row("PM25FUGUnmitigated") = pm25FugUnmitigated
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm10FugMitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm10FugMitigated)
                 row("PM10FUGMitigated") = pm10FugMitigated
 
                 Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & _
-                                tempFugitiveDustMit(x).Item("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm25FugMitigated)
+                                tempFugitiveDustMit(x).Item("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString(), pm25FugMitigated)
                 row("PM25FUGMitigated") = pm25FugMitigated
 
                 row("PM10Reduction") = CalculatePercentReduction(pm10FugMitigated, pm10FugUnmitigated)
@@ -1047,31 +1047,31 @@ Public Class frmReport
                 ' The filter uses the literal A rather than gSeason, so these sums always read the
                 ' 144A and 144AM rows. When no rows match, DBNull gives an empty string, TryParse
                 ' fails and the value stays 0.
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowROG_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowNOX_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowSO2_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowPM10_EX_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowPM25_EX_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2_BIO_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2_NBIO_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCH4_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowN2O_unmitigated)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2E_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowROG_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowNOX_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowSO2_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowPM10_EX_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowPM25_EX_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2_BIO_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2_NBIO_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCH4_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowN2O_unmitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144A' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2E_unmitigated)
 
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowROG)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowNOX)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowSO2)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowPM10_EX)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowPM25_EX)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2_BIO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2_NBIO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCH4)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowN2O)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString & "'").ToString(), rowCO2E)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowROG)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowNOX)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowSO2)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowPM10_EX)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowPM25_EX)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2_BIO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2_NBIO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCH4)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowN2O)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144AM' AND RowDescription = '" & tempPRRows(x).Item("RowDescription").ToString.Replace("'", "''") & "'").ToString(), rowCO2E)
 
                 ' Fractions, e.g. mitigated 9 against unmitigated 12 gives 0.25; an unmitigated 0
                 ' gives 0.
