@@ -107,7 +107,8 @@ Partial Public Class clsCalculations
     ''' <summary>
     ''' Returns only part of a query: eight factor expressions, each starting with a comma, followed
     ''' by a FROM clause. The caller supplies the INSERT, the leading SELECT columns and any WHERE
-    ''' clause. precipitationFrequency is written into the text as a number, not read from a column.
+    ''' clause. precipitationFrequency is written into the text as a number in the invariant culture,
+    ''' not read from a column.
     ''' </summary>
     Private Shared Function DustRoad_Op(ByVal tableName As String, ByVal precipitationFrequency As Double) As String
         Dim strsql As String
@@ -117,11 +118,11 @@ Partial Public Class clsCalculations
         ' 0 rather than null. The first pair applies 1 - 0.25*P/365; for example, P = 36.5 gives
         ' 0.975.
         strsql = ",case when ((0.00054*POWER(coalesce(a.RoadSiltLoading,0),0.91)*POWER(coalesce(a.MobileAverageVehicleWeight,0),1.02)))" & _
-            "*(1 - (0.25*" & precipitationFrequency & "/365))>0 " & _
-            "then ((0.00054*POWER(coalesce(a.RoadSiltLoading,0),0.91)*POWER(coalesce(a.MobileAverageVehicleWeight,0),1.02)))*(1 - (0.25*" & precipitationFrequency & "/365)) else 0 end"
+            "*(1 - (0.25*" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365))>0 " & _
+            "then ((0.00054*POWER(coalesce(a.RoadSiltLoading,0),0.91)*POWER(coalesce(a.MobileAverageVehicleWeight,0),1.02)))*(1 - (0.25*" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365)) else 0 end"
         strsql &= ",case when ((0.0022*POWER(coalesce(a.RoadSiltLoading,0),0.91)*POWER(coalesce(a.MobileAverageVehicleWeight,0),1.02)))" & _
-            "*(1 - (0.25*" & precipitationFrequency & "/365))>0 " & _
-            "then ((0.0022*POWER(coalesce(a.RoadSiltLoading,0),0.91)*POWER(coalesce(a.MobileAverageVehicleWeight,0),1.02)))*(1 - (0.25*" & precipitationFrequency & "/365)) else 0 end "
+            "*(1 - (0.25*" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365))>0 " & _
+            "then ((0.0022*POWER(coalesce(a.RoadSiltLoading,0),0.91)*POWER(coalesce(a.MobileAverageVehicleWeight,0),1.02)))*(1 - (0.25*" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365)) else 0 end "
 
         ' In this pair the precipitation term is multiplied by 0, so the wet-day reduction is 1
         ' (no reduction).
@@ -137,16 +138,16 @@ Partial Public Class clsCalculations
         ' is clamped to 0.
         strsql &= ",case when (((0.18*0.08333*POWER(coalesce(a.MaterialSiltContent,0),1)*0.18257*POWER(coalesce(a.MeanVehicleSpeed,0),0.5)/" & _
             "(1.1487*POWER((case when a.MaterialMoistureContent>0 then a.MaterialMoistureContent else 1 end),0.2)))-0.00036)" & _
-            "*(1 - (" & precipitationFrequency & "/365)))>0 " & _
+            "*(1 - (" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365)))>0 " & _
             "then (((0.18*0.08333*POWER(coalesce(a.MaterialSiltContent,0),1)*0.18257*POWER(coalesce(a.MeanVehicleSpeed,0),0.5)/" & _
             "(1.1487*POWER((case when a.MaterialMoistureContent>0 then a.MaterialMoistureContent else 1 end),0.2)))-0.00036)" & _
-            "*(1 - (" & precipitationFrequency & "/365))) else 0 end"
+            "*(1 - (" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365))) else 0 end"
         strsql &= ",case when (((1.8*0.08333*POWER(coalesce(a.MaterialSiltContent,0),1)*0.18257*POWER(coalesce(a.MeanVehicleSpeed,0),0.5)/" & _
             "(1.1487*POWER((case when a.MaterialMoistureContent>0 then a.MaterialMoistureContent else 1 end),0.2)))-0.00036)" & _
-            "*(1 - (" & precipitationFrequency & "/365)))>0 " & _
+            "*(1 - (" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365)))>0 " & _
             "then (((1.8*0.08333*POWER(coalesce(a.MaterialSiltContent,0),1)*0.18257*POWER(coalesce(a.MeanVehicleSpeed,0),0.5)/" & _
             "(1.1487*POWER((case when a.MaterialMoistureContent>0 then a.MaterialMoistureContent else 1 end),0.2)))-0.00036)" & _
-            "*(1 - (" & precipitationFrequency & "/365))) else 0 end "
+            "*(1 - (" & precipitationFrequency.ToString(System.Globalization.CultureInfo.InvariantCulture) & "/365))) else 0 end "
 
         ' In the no-precipitation unpaved pair, 0/91 leaves the multiplier at 1.
         strsql &= ",case when (((0.18*0.08333*POWER(coalesce(a.MaterialSiltContent,0),1)*0.18257*POWER(coalesce(a.MeanVehicleSpeed,0),0.5)/" & _
