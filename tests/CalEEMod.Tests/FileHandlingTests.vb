@@ -12,5 +12,8 @@ Public Class FileHandlingTests
         Dim fields() As String = Nothing
         Assert.True(New clsFileHandling().ProcessLine("x,2.5,", fields))
         Assert.Equal(New String() {"x", "2.5", ""}, fields)
+        ' A quoted field keeps the comma inside it.
+        Assert.True(New clsFileHandling().ProcessLine("""Lot A, east"",1.5", fields))
+        Assert.Equal(New String() {"Lot A, east", "1.5"}, fields)
     End Sub
 End Class

@@ -344,6 +344,18 @@ Public Class GridTests
         P.Run(Sub() F.TabVehicleEF.SelectedIndex = 2)
         P.Run(Sub() F.TabVehicleEF.SelectedIndex = 1)
         Assert.Contains(summer.Rows.Cast(Of DataGridViewRow), Function(r) StartedProgram.Cell(r, "EmissionType").Value & "" = "PM10_PMBW" And StartedProgram.Cell(r, "Season").Value & "" = "S")
+        ' Default on the Summer tab, No: the factor of the cell last entered is put back.
+        Dim factor As DataGridViewCell = StartedProgram.Cell(summer.Rows(1), "LDA")
+        Dim shipped As String = factor.Value & ""
+        factor.Value = "0.5"
+        P.Run(Sub() summer.CurrentCell = factor)
+        TestDatabase.Answer = Function(text, buttons) DialogResult.No
+        Try
+            P.Run(Sub() F.Button7.PerformClick())
+        Finally
+            TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
+        End Try
+        Assert.Equal(shipped, factor.Value & "")
 
         ' the set's factors alone give every exhaust pollutant of ten houses' trips
         Try

@@ -53,6 +53,25 @@ Public Class ProjectFileTests
         Assert.Equal("", F.txtProjectName.Text)
     End Sub
 
+    <Fact>
+    Public Sub CancellingTheFileDialogLeavesTheProgramAsItWas()
+        ' Open, then Cancel in its file dialog: the program is out of import mode again.
+        Click(F.OpenProjectToolStripMenuItem, Nothing)
+        Assert.False(gImportingDataFromFile)
+        ' Closing an unnamed project: Yes to saving it, then Cancel in the file dialog keeps the program open.
+        gProjectFileName = ""
+        TestDatabase.Answer = Function(text, buttons) If(buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
+        Try
+            TestDatabase.Answering(Of Boolean)(Nothing, Function()
+                                                            F.Close()
+                                                            Return True
+                                                        End Function)
+        Finally
+            TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
+        End Try
+        Assert.False(F.IsDisposed)
+    End Sub
+
     ''' <summary>Clicks a Home menu item, answering OK to its questions and fileName to its file dialog.</summary>
     Private Sub Click(item As ToolStripMenuItem, fileName As String)
         TestDatabase.Answering(fileName, Function()

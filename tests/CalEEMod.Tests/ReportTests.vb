@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 Public Class ReportTests
     Implements IDisposable
 
-    Private Shared ReadOnly ProjectTables As String() = {"tblLandUse", "tblVehicleTrips", "clcEmissionsDetail", "tblLandUseMitigation", "tblCommuteMitigation"}
+    Private Shared ReadOnly ProjectTables As String() = {"tblLandUse", "tblVehicleTrips", "clcEmissionsDetail", "tblLandUseMitigation", "tblCommuteMitigation", "tblConstEquipMitigation"}
 
     ' One land use of 10 units with its trips, and the mobile rows a recalculation leaves in
     ' clcEmissionsDetail (annual NOx 1.25 + 0.5 unmitigated, 1.0 mitigated). The shipped layouts go
@@ -73,6 +73,8 @@ Public Class ReportTests
         ' 15.2 dwelling units an acre; telecommuting 2 + 1 + 3 percent.
         queries.RunQuery("insert into tblLandUseMitigation (ProjectSetting, IncreaseDensityCheck, IncreaseDensityDUPerAcre) values ('Urban', 1, 15.2)")
         queries.RunQuery("insert into tblCommuteMitigation (EncourageTelecommutingCheck, EncourageTelecommutingPercentEmployee9_80PR, EncourageTelecommutingPercentEmployee4_40PR, EncourageTelecommutingPercentEmployee1_5daysPR) values (1, 2, 1, 3)")
+        ' Cleaner engines with no particulate filter.
+        queries.RunQuery("insert into tblConstEquipMitigation (LineID, ConstMitigationEquipmentType, Tier) values (1, 'Graders', 'Tier 3')")
         Dim report As LocalReport = RunReport("M")
 
         Dim parameter = Function(name As String) CDbl(report.Parameters.Single(Function(p) p.Name = name).Value)
@@ -81,5 +83,8 @@ Public Class ReportTests
         Assert.Equal(6.0, parameter("pEncourageTelecommutingPercentReduction"), 9)
         Assert.Equal(0.06, parameter("pCommuteVMTReduction"), 9)
         Assert.Equal(1 - (1 - 0.0007) * (1 - 0.06), parameter("pTotalVMTReduction"), 9)
+        Dim measures = Source(report, "rptComments").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Comment")))
+        Assert.Contains("Use Cleaner Engines for Construction Equipment", measures)
+        Assert.DoesNotContain("Use DPF for Construction Equipment", measures)
     End Sub
 End Class
