@@ -506,38 +506,38 @@ Public Class clsReporting
         Dim COMMUTE_SCHOOL_PERCENT_FAM_USING As Double
 
         'calculated values
-        Dim LUMaxPercentIncreaseLevel_HW As Double
-        Dim LUMaxPercentIncreaseLevel_HS As Double
-        Dim LUMaxPercentIncrease As Double
-        Dim VehicleMilesTraveled_SuburbanAdjustment As Double
-        Dim VehicleMilesTraveled_SuburbanAdjustment_Institutional As Double
-        Dim InstitutionalTripPercentReduceHigh As Double
-        Dim LUPercentReduceCombined As Double
-        Dim LUPercentReduceCombinedMaxAllowed As Double
-        Dim ModeShareCoverage As Double
-        Dim TransitCoveragePercentIncrease As Double
-        Dim IncTransitFreqPercentReduction As Double
-        Dim HourlyTripGen_CNW As Double
-        Dim SingleFamilyDetached_CommuteMitigations_PercentReduce As Double
-        Dim SaturdayTripGen_CNW As Double
-        Dim SundayTripGen_CNW As Double
-        Dim IndustrialLUCommuteMitigations_PercentReduce As Double
-        Dim VehicleMilesTraveled_SuburbanAdjustment_Industrial As Double
-        Dim AnnualTripVMT As Double
-        Dim VMTGen_HW As Double
-        Dim HourlyVMTGen_CC As Double
-        Dim IncTransitFreqPercentIncreaseLevel As Double
-        Dim IncTransitFreqPercentIncrease As Double
-        Dim AnnualVMT As Double
-        Dim VehicleMilesTraveled_SuburbanAdjustment_Recreational As Double
+        Dim DwellingDensityReduction As Double
+        Dim JobDensityReduction As Double
+        Dim IncreaseDensityFractionReduction As Double
+        Dim LandUseIndex As Double
+        Dim LandUseIndexRatio As Double
+        Dim IncreaseDiversityFractionReduction As Double
+        Dim ImproveWalkabilityDesignFractionReduction As Double
+        Dim ImproveDestinationAccessibilityFractionReduction As Double
+        Dim TransitAccessibilityPercentReduction As Double
+        Dim IncreaseTransitAccessibilityFractionReduction As Double
+        Dim IntegrateBelowMarketRateHousingFractionReduction As Double
+        Dim LandUseTotalFractionReduction As Double
+        Dim ImplementNEVNetworkFractionReduction As Double
+        Dim ImprovePedestrianNetworkTotalFractionReduction As Double
+        Dim LimitParkingSupplySpaceFractionReduction As Double
+        Dim UnbundleParkingCostFractionReduction As Double
+        Dim OnStreetMarketPricingPriceFractionReduction As Double
+        Dim LimitParkingSupplyTotalFractionReduction As Double
+        Dim ProvideBRTSystemFractionReduction As Double
+        Dim ExpandTransitNetworkFractionReduction As Double
+        Dim TransitFrequencyLevelFactor As Double
+        Dim IncreaseTransitFrequencyFractionReduction As Double
+        Dim TransitImprovementTotalFractionReduction As Double
+        Dim LandUseNSiteEnhancementTotalFractionReduction As Double
         Dim TELECOM_PERCENT_REDUCTION As Double
-        Dim CommuteMitigationVMTReduction As Double
-        Dim SingleFamilyDetachedVMTReduction As Double
-        Dim AnnualTripWork As Double
-        Dim HourlyTripGen_HS As Double
-        Dim AnnualVMT_SchoolBus As Double
-        Dim AnnualVMT_Commercial As Double
-        Dim AnnualVMT_Institutional As Double
+        Dim MarketCommuteTripReductionOptionFractionReduction As Double
+        Dim EmployeeVanpoolFractionReduction As Double
+        Dim CommuteVMTReduction As Double
+        Dim ImplementSchoolBusProgramFractionReduction As Double
+        Dim LandUseAndSchoolBusVMTReduction As Double
+        Dim TotalVMTReduction As Double
+        Dim EducationalTotalVMTReduction As Double
 
         Dim strQuery As String
         Dim tblQuery As New DataTable
@@ -750,16 +750,16 @@ Public Class clsReporting
             ' the larger of the two is used. Example: 15.2 DU per acre gives 0.07*(15.2-7.6)/7.6 =
             ' 0.07. Below both baselines the result is negative, since nothing floors it. The
             ' value is capped at 30 and then enters the combined product with a 0.01 scale.
-            LUMaxPercentIncreaseLevel_HW = 0.07 * (DENSITY_DU_ACRE - 7.6) / 7.6
-            LUMaxPercentIncreaseLevel_HS = 0.07 * (DENSITY_JOB_ACRE - 20) / 20
-            If LUMaxPercentIncreaseLevel_HW > LUMaxPercentIncreaseLevel_HS Then
-                LUMaxPercentIncrease = LUMaxPercentIncreaseLevel_HW
+            DwellingDensityReduction = 0.07 * (DENSITY_DU_ACRE - 7.6) / 7.6
+            JobDensityReduction = 0.07 * (DENSITY_JOB_ACRE - 20) / 20
+            If DwellingDensityReduction > JobDensityReduction Then
+                IncreaseDensityFractionReduction = DwellingDensityReduction
             Else
-                LUMaxPercentIncrease = LUMaxPercentIncreaseLevel_HS
+                IncreaseDensityFractionReduction = JobDensityReduction
             End If
-            If LUMaxPercentIncrease > 30 Then LUMaxPercentIncrease = 30
+            If IncreaseDensityFractionReduction > 30 Then IncreaseDensityFractionReduction = 30
         Else
-            LUMaxPercentIncrease = 0
+            IncreaseDensityFractionReduction = 0
         End If
 
         ' Normalised entropy of the six floor-area shares. Dividing by Log(6) makes six equal
@@ -767,59 +767,59 @@ Public Class clsReporting
         ' empty category was given 0.01 above. With every category empty the index is
         ' -(6*0.01*Log(0.01))/Log(6), about 0.154. The shares need not add up to 1, because of
         ' that 0.01 and because land use types outside the six are not counted.
-        VehicleMilesTraveled_SuburbanAdjustment = -(SingleFamilyDetachedPercentOfTotal * Math.Log(SingleFamilyDetachedPercentOfTotal) + SingleFamilyAttachedPercentOfTotal * Math.Log(SingleFamilyAttachedPercentOfTotal) + _
+        LandUseIndex = -(SingleFamilyDetachedPercentOfTotal * Math.Log(SingleFamilyDetachedPercentOfTotal) + SingleFamilyAttachedPercentOfTotal * Math.Log(SingleFamilyAttachedPercentOfTotal) + _
                        CommercialPercentOfTotal * Math.Log(CommercialPercentOfTotal) + IndustrialPercentOfTotal * Math.Log(IndustrialPercentOfTotal) + InstitutionalPercentOfTotal * Math.Log(InstitutionalPercentOfTotal) + RecreationalPercentOfTotal * Math.Log(RecreationalPercentOfTotal)) / Math.Log(6)
         ' Scales the index around 0.15. An index of 1 gives (1-0.15)/0.15 = 5.67, which is cut to
         ' 5 here; the all-empty index of 0.154 gives about 0.028. There is no lower bound, so an
         ' index under 0.15 yields a negative value.
-        VehicleMilesTraveled_SuburbanAdjustment_Institutional = (VehicleMilesTraveled_SuburbanAdjustment - 0.15) / 0.15
-        If VehicleMilesTraveled_SuburbanAdjustment_Institutional > 5 Then VehicleMilesTraveled_SuburbanAdjustment_Institutional = 5
+        LandUseIndexRatio = (LandUseIndex - 0.15) / 0.15
+        If LandUseIndexRatio > 5 Then LandUseIndexRatio = 5
         ' Any index above 0.65 reaches the 0.3 cap, since 5*0.09 = 0.45 would exceed it. The
         ' all-empty case gives about 0.0025.
-        InstitutionalTripPercentReduceHigh = VehicleMilesTraveled_SuburbanAdjustment_Institutional * 0.09
-        If InstitutionalTripPercentReduceHigh > 0.3 Then InstitutionalTripPercentReduceHigh = 0.3
+        IncreaseDiversityFractionReduction = LandUseIndexRatio * 0.09
+        If IncreaseDiversityFractionReduction > 0.3 Then IncreaseDiversityFractionReduction = 0.3
 
         If DESIGN <> 0 Then
             ' Walkability term measured against 36 intersections. 72 gives 0.12*(72-36)/36 = 0.12,
             ' and the 0.6 cap is reached at 216. Fewer than 36 intersections give a negative
             ' value.
-            LUPercentReduceCombined = 0.12 * ((DESIGN_EFFIC - 36) / 36)
+            ImproveWalkabilityDesignFractionReduction = 0.12 * ((DESIGN_EFFIC - 36) / 36)
         Else
-            LUPercentReduceCombined = 0
+            ImproveWalkabilityDesignFractionReduction = 0
         End If
-        If LUPercentReduceCombined > 0.6 Then LUPercentReduceCombined = 0.6
+        If ImproveWalkabilityDesignFractionReduction > 0.6 Then ImproveWalkabilityDesignFractionReduction = 0.6
 
         If DESTINATIONS <> 0 Then
             ' Falls linearly with distance, from 0.2 at distance 0 to 0 at 12; a distance of 6
             ' gives 0.1. A distance beyond 12 gives a negative value, as nothing clamps it.
-            LUPercentReduceCombinedMaxAllowed = 0.2 * ((12 - DESTINATIONS_DIST) / 12)
+            ImproveDestinationAccessibilityFractionReduction = 0.2 * ((12 - DESTINATIONS_DIST) / 12)
         Else
-            LUPercentReduceCombinedMaxAllowed = 0
+            ImproveDestinationAccessibilityFractionReduction = 0
         End If
 
         'reduction in VMT for every % increase in transit accessiblity
         If TOD_RESI <= 0.5 Then
             ' Piecewise in the transit distance. Both pieces give 11.7 at 0.5, so the curve is
             ' continuous there. Example: 0.25 gives -12.5+38-1.3 = 24.2.
-            ModeShareCoverage = -50 * TOD_RESI + 38 - 1.3
+            TransitAccessibilityPercentReduction = -50 * TOD_RESI + 38 - 1.3
         ElseIf TOD_RESI > 0.5 And TOD_RESI <= 3 Then
             ' At 3 this piece gives 0.7; for any larger distance the value drops to 0.
-            ModeShareCoverage = -4.4 * TOD_RESI + 15.2 - 1.3
+            TransitAccessibilityPercentReduction = -4.4 * TOD_RESI + 15.2 - 1.3
         Else
-            ModeShareCoverage = 0
+            TransitAccessibilityPercentReduction = 0
         End If
 
         ' Computed from TOD_RESI whether or not the transit flag is on; the flag only gates it in
         ' the combined product. 24.2 gives 0.162. For distances of 0 or more the result stays at
         ' or below 36.7*0.67/100 = 0.246, so the 0.3 cap matters only for a negative distance.
-        TransitCoveragePercentIncrease = ModeShareCoverage * 0.67 / 100
-        If TransitCoveragePercentIncrease > 0.3 Then TransitCoveragePercentIncrease = 0.3
+        IncreaseTransitAccessibilityFractionReduction = TransitAccessibilityPercentReduction * 0.67 / 100
+        If IncreaseTransitAccessibilityFractionReduction > 0.3 Then IncreaseTransitAccessibilityFractionReduction = 0.3
 
         If AFFORDABLE <> 0 Then
             ' Example: a DU of 50 gives 0.04*50/100 = 0.02.
-            IncTransitFreqPercentReduction = 0.04 * DU / 100
+            IntegrateBelowMarketRateHousingFractionReduction = 0.04 * DU / 100
         Else
-            IncTransitFreqPercentReduction = 0
+            IntegrateBelowMarketRateHousingFractionReduction = 0
         End If
 
 
@@ -827,131 +827,131 @@ Public Class clsReporting
         ' term. A flag of 0 turns its factor into exactly 1, which drops the measure, and a flag
         ' other than 0 or 1 scales its term. The density, design and destination terms carry an
         ' extra 0.01 scale; the diversity, transit and housing terms enter unscaled.
-        HourlyTripGen_CNW = 1 - (1 - -0.01 * TFC * LUMaxPercentIncrease) * (1 - -1 * DIVERSITY * InstitutionalTripPercentReduceHigh) * (1 - -0.01 * DESIGN * LUPercentReduceCombined) * (1 - -0.01 * DESTINATIONS * LUPercentReduceCombinedMaxAllowed) * (1 - -1 * TOD * TransitCoveragePercentIncrease) * (1 - -1 * AFFORDABLE * IncTransitFreqPercentReduction)
+        LandUseTotalFractionReduction = 1 - (1 - -0.01 * TFC * IncreaseDensityFractionReduction) * (1 - -1 * DIVERSITY * IncreaseDiversityFractionReduction) * (1 - -0.01 * DESIGN * ImproveWalkabilityDesignFractionReduction) * (1 - -0.01 * DESTINATIONS * ImproveDestinationAccessibilityFractionReduction) * (1 - -1 * TOD * IncreaseTransitAccessibilityFractionReduction) * (1 - -1 * AFFORDABLE * IntegrateBelowMarketRateHousingFractionReduction)
 
         ' Caps the combined value by project setting. The Case strings must match ProjectSetting
         ' exactly; any other text leaves the value uncapped. The same four settings cap the later
         ' results with wider limits.
         Select Case projectsetting
             Case "Low Density Suburban"
-                If HourlyTripGen_CNW > 0.05 Then
-                    HourlyTripGen_CNW = 0.05
+                If LandUseTotalFractionReduction > 0.05 Then
+                    LandUseTotalFractionReduction = 0.05
                 End If
             Case "Suburban Center"
-                If HourlyTripGen_CNW > 0.1 Then
-                    HourlyTripGen_CNW = 0.1
+                If LandUseTotalFractionReduction > 0.1 Then
+                    LandUseTotalFractionReduction = 0.1
                 End If
             Case "Urban Center"
-                If HourlyTripGen_CNW > 0.3 Then
-                    HourlyTripGen_CNW = 0.3
+                If LandUseTotalFractionReduction > 0.3 Then
+                    LandUseTotalFractionReduction = 0.3
                 End If
             Case "Urban"
-                If HourlyTripGen_CNW > 0.65 Then
-                    HourlyTripGen_CNW = 0.65
+                If LandUseTotalFractionReduction > 0.65 Then
+                    LandUseTotalFractionReduction = 0.65
                 End If
         End Select
 
 
         If WALK_CHECK <> 0 Then
-            SingleFamilyDetached_CommuteMitigations_PercentReduce = 0.005
+            ImplementNEVNetworkFractionReduction = 0.005
         Else
-            SingleFamilyDetached_CommuteMitigations_PercentReduce = 0
+            ImplementNEVNetworkFractionReduction = 0
         End If
 
 
         ' Pedestrian and calming inputs arrive as percentages and are divided by 100 here.
         ' CALM_INTER_PERCENT holds the intersection percentage.
-        SaturdayTripGen_CNW = 1 - (1 - -1 * WALK_CHECK * WALK_NETWORK_REDUCTION / 100) * (1 - -1 * CALM * CALM_INTER_PERCENT / 100) * (1 - -1 * NEV * SingleFamilyDetached_CommuteMitigations_PercentReduce)
+        ImprovePedestrianNetworkTotalFractionReduction = 1 - (1 - -1 * WALK_CHECK * WALK_NETWORK_REDUCTION / 100) * (1 - -1 * CALM * CALM_INTER_PERCENT / 100) * (1 - -1 * NEV * ImplementNEVNetworkFractionReduction)
 
         ' The upper bound depends only on NEV: 0.05 without it and 0.15 with it.
         If NEV = 0 Then
-            If SaturdayTripGen_CNW > 0.05 Then SaturdayTripGen_CNW = 0.05
+            If ImprovePedestrianNetworkTotalFractionReduction > 0.05 Then ImprovePedestrianNetworkTotalFractionReduction = 0.05
         ElseIf NEV <> 0 Then
-            If SaturdayTripGen_CNW > 0.15 Then SaturdayTripGen_CNW = 0.15
+            If ImprovePedestrianNetworkTotalFractionReduction > 0.15 Then ImprovePedestrianNetworkTotalFractionReduction = 0.15
         End If
 
         If PARKING = 0 Then
-            SundayTripGen_CNW = 0
+            LimitParkingSupplySpaceFractionReduction = 0
         Else
             ' Example: 20% fewer spaces gives 0.5*20/100 = 0.1.
-            SundayTripGen_CNW = 0.5 * PARKING_SPACES / 100
+            LimitParkingSupplySpaceFractionReduction = 0.5 * PARKING_SPACES / 100
         End If
 
         If PARKING_COST_UNBUND = 0 Then
-            IndustrialLUCommuteMitigations_PercentReduce = 0
+            UnbundleParkingCostFractionReduction = 0
         Else
             ' Example: a cost of 100 gives 0.34*100*12/4000 = 0.102.
-            IndustrialLUCommuteMitigations_PercentReduce = 0.34 * PARKING_COST * 12 / 4000
+            UnbundleParkingCostFractionReduction = 0.34 * PARKING_COST * 12 / 4000
         End If
 
         If STREET_MARKET = 0 Then
-            VehicleMilesTraveled_SuburbanAdjustment_Industrial = 0
+            OnStreetMarketPricingPriceFractionReduction = 0
         Else
             ' Example: a 25% price increase gives 0.11*25/100 = 0.0275.
-            VehicleMilesTraveled_SuburbanAdjustment_Industrial = 0.11 * PARKING_COST_EMPLOY / 100
+            OnStreetMarketPricingPriceFractionReduction = 0.11 * PARKING_COST_EMPLOY / 100
         End If
 
         ' The parking measures combine as flag-gated factors, and the result is capped at 0.2
         ' whatever the project setting.
-        AnnualTripVMT = 1 - (1 - -1 * PARKING * SundayTripGen_CNW) * (1 - -1 * PARKING_COST_UNBUND * IndustrialLUCommuteMitigations_PercentReduce) * (1 - -1 * STREET_MARKET * VehicleMilesTraveled_SuburbanAdjustment_Industrial)
-        If AnnualTripVMT > 0.2 Then AnnualTripVMT = 0.2
+        LimitParkingSupplyTotalFractionReduction = 1 - (1 - -1 * PARKING * LimitParkingSupplySpaceFractionReduction) * (1 - -1 * PARKING_COST_UNBUND * UnbundleParkingCostFractionReduction) * (1 - -1 * STREET_MARKET * OnStreetMarketPricingPriceFractionReduction)
+        If LimitParkingSupplyTotalFractionReduction > 0.2 Then LimitParkingSupplyTotalFractionReduction = 0.2
 
         If BRT <> 0 Then
             ' Example: mode 10 and 50% BRT give 0.28*0.1*50*0.67/100 = 0.00938.
-            VMTGen_HW = 0.28 * (mode / 100) * BRT_NETWORK * 0.67 / 100
+            ProvideBRTSystemFractionReduction = 0.28 * (mode / 100) * BRT_NETWORK * 0.67 / 100
         Else
-            VMTGen_HW = 0
+            ProvideBRTSystemFractionReduction = 0
         End If
 
         If NETWORK <> 0 Then
             ' Example: a 20% coverage increase, elasticity 1.0 and mode 10 give 0.2*1.0*0.1*0.67 =
             ' 0.0134.
-            HourlyVMTGen_CC = NETWORK_PERCENTAGE / 100 * ELASTICITY_EXP_NET_1280 * (mode / 100) * 0.67
+            ExpandTransitNetworkFractionReduction = NETWORK_PERCENTAGE / 100 * ELASTICITY_EXP_NET_1280 * (mode / 100) * 0.67
         Else
-            HourlyVMTGen_CC = 0
+            ExpandTransitNetworkFractionReduction = 0
         End If
 
         ' Only the exact texts "< 50%" and ">= 50%" select a level. Anything else, including a
         ' null level read as "", gives 0 and so no frequency reduction, even when the flag is on.
         If FREQUENCY_LEVEL = "< 50%" Then
-            IncTransitFreqPercentIncreaseLevel = 0.5
+            TransitFrequencyLevelFactor = 0.5
         ElseIf FREQUENCY_LEVEL = ">= 50%" Then
-            IncTransitFreqPercentIncreaseLevel = 0.85
+            TransitFrequencyLevelFactor = 0.85
         Else
-            IncTransitFreqPercentIncreaseLevel = 0
+            TransitFrequencyLevelFactor = 0
         End If
 
         If FREQUENCY <> 0 Then
             ' Example: a 20% headway reduction, elasticity 0.5, level 0.85 and mode 10 give
             ' 0.2*0.5*0.85*0.1*0.67 = 0.005695.
-            IncTransitFreqPercentIncrease = FREQUENCY_PERCENT / 100 * ELASTICITY_INC_TRAN_FREQ * IncTransitFreqPercentIncreaseLevel * (mode / 100) * 0.67
+            IncreaseTransitFrequencyFractionReduction = FREQUENCY_PERCENT / 100 * ELASTICITY_INC_TRAN_FREQ * TransitFrequencyLevelFactor * (mode / 100) * 0.67
         Else
-            IncTransitFreqPercentIncrease = 0
+            IncreaseTransitFrequencyFractionReduction = 0
         End If
         ' The three transit measures combine as a product of flag-gated factors, capped at 0.1 for
         ' every setting.
-        AnnualVMT = 1 - (1 - -1 * BRT * VMTGen_HW) * (1 - -1 * NETWORK * HourlyVMTGen_CC) * (1 - -1 * FREQUENCY * IncTransitFreqPercentIncrease)
-        If AnnualVMT > 0.1 Then AnnualVMT = 0.1
+        TransitImprovementTotalFractionReduction = 1 - (1 - -1 * BRT * ProvideBRTSystemFractionReduction) * (1 - -1 * NETWORK * ExpandTransitNetworkFractionReduction) * (1 - -1 * FREQUENCY * IncreaseTransitFrequencyFractionReduction)
+        If TransitImprovementTotalFractionReduction > 0.1 Then TransitImprovementTotalFractionReduction = 0.1
         ' Joins the four groups (land use, walking and calming, parking, transit) as 1 minus the
         ' product of their complements. 0.1 and 0.05 alone would give 1 - 0.9*0.95 = 0.145, which
         ' is then capped by setting.
-        VehicleMilesTraveled_SuburbanAdjustment_Recreational = 1 - (1 - HourlyTripGen_CNW) * (1 - SaturdayTripGen_CNW) * (1 - AnnualTripVMT) * (1 - AnnualVMT)
+        LandUseNSiteEnhancementTotalFractionReduction = 1 - (1 - LandUseTotalFractionReduction) * (1 - ImprovePedestrianNetworkTotalFractionReduction) * (1 - LimitParkingSupplyTotalFractionReduction) * (1 - TransitImprovementTotalFractionReduction)
         Select Case projectsetting
             Case "Low Density Suburban"
-                If VehicleMilesTraveled_SuburbanAdjustment_Recreational > 0.1 Then
-                    VehicleMilesTraveled_SuburbanAdjustment_Recreational = 0.1
+                If LandUseNSiteEnhancementTotalFractionReduction > 0.1 Then
+                    LandUseNSiteEnhancementTotalFractionReduction = 0.1
                 End If
             Case "Suburban Center"
-                If VehicleMilesTraveled_SuburbanAdjustment_Recreational > 0.15 Then
-                    VehicleMilesTraveled_SuburbanAdjustment_Recreational = 0.15
+                If LandUseNSiteEnhancementTotalFractionReduction > 0.15 Then
+                    LandUseNSiteEnhancementTotalFractionReduction = 0.15
                 End If
             Case "Urban Center"
-                If VehicleMilesTraveled_SuburbanAdjustment_Recreational > 0.35 Then
-                    VehicleMilesTraveled_SuburbanAdjustment_Recreational = 0.35
+                If LandUseNSiteEnhancementTotalFractionReduction > 0.35 Then
+                    LandUseNSiteEnhancementTotalFractionReduction = 0.35
                 End If
             Case "Urban"
-                If VehicleMilesTraveled_SuburbanAdjustment_Recreational > 0.7 Then
-                    VehicleMilesTraveled_SuburbanAdjustment_Recreational = 0.7
+                If LandUseNSiteEnhancementTotalFractionReduction > 0.7 Then
+                    LandUseNSiteEnhancementTotalFractionReduction = 0.7
                 End If
         End Select
 
@@ -1017,16 +1017,16 @@ Public Class clsReporting
         'Market Commute Trip Reduction Option 
         If COMMUTE_MARKET_CHECK <> 0 Then
             ' Example: 50% of employees gives 0.04*50/100 = 0.02.
-            CommuteMitigationVMTReduction = 0.04 * COMMUTE_MARKET_PERCENT / 100
+            MarketCommuteTripReductionOptionFractionReduction = 0.04 * COMMUTE_MARKET_PERCENT / 100
         Else
-            CommuteMitigationVMTReduction = 0
+            MarketCommuteTripReductionOptionFractionReduction = 0
         End If
         'employee vanpool/vanshare and shuttle
         If COMMUTE_EMPLOY_CHECK <> 0 Then
             ' Example: a 10% mode share and 50% of employees give 0.1*0.5*0.67 = 0.0335.
-            SingleFamilyDetachedVMTReduction = COMMUTE_MODE_PERCENT / 100 * (COMMUTE_EMPLOY_PERCENT / 100) * 0.67
+            EmployeeVanpoolFractionReduction = COMMUTE_MODE_PERCENT / 100 * (COMMUTE_EMPLOY_PERCENT / 100) * 0.67
         Else
-            SingleFamilyDetachedVMTReduction = 0
+            EmployeeVanpoolFractionReduction = 0
         End If
         'ridesharing
         If COMMUTE_RIDE_CHECK = 0 Then COMMUTE_RIDE_REDUCTION_PERCENT = 0
@@ -1035,90 +1035,90 @@ Public Class clsReporting
         ' Eight commute measures as flag-gated factors. Percentage inputs are divided by 100 here,
         ' while the market and vanpool terms are already fractions. The result is capped at 0.25
         ' for every setting.
-        AnnualTripWork = 1 - (1 - -1 * TRIP_REDUCTION_CHECK * TRIP_REDUCTION_STRENGTH / 100) * (1 - -1 * TRANSIT_SUB_CHECK * TRANSIT_SUB_PERCENT_REDUCTION / 100) * (1 - -1 * PARKING_CASHOUT_CHECK * PARKING_CASHOUT_PERCENT_REDUCTION / 100) * (1 - -1 * PARKING_CHARGE_CHECK * PARKING_CHARGE_PERCENT_REDUCTION / 100) * (1 - -1 * TELECOM_CHECK * TELECOM_PERCENT_REDUCTION / 100) * (1 - -1 * COMMUTE_MARKET_CHECK * CommuteMitigationVMTReduction) * (1 - -1 * COMMUTE_EMPLOY_CHECK * SingleFamilyDetachedVMTReduction) * (1 - -1 * COMMUTE_RIDE_CHECK * COMMUTE_RIDE_REDUCTION_PERCENT / 100)
-        If AnnualTripWork > 0.25 Then AnnualTripWork = 0.25
+        CommuteVMTReduction = 1 - (1 - -1 * TRIP_REDUCTION_CHECK * TRIP_REDUCTION_STRENGTH / 100) * (1 - -1 * TRANSIT_SUB_CHECK * TRANSIT_SUB_PERCENT_REDUCTION / 100) * (1 - -1 * PARKING_CASHOUT_CHECK * PARKING_CASHOUT_PERCENT_REDUCTION / 100) * (1 - -1 * PARKING_CHARGE_CHECK * PARKING_CHARGE_PERCENT_REDUCTION / 100) * (1 - -1 * TELECOM_CHECK * TELECOM_PERCENT_REDUCTION / 100) * (1 - -1 * COMMUTE_MARKET_CHECK * MarketCommuteTripReductionOptionFractionReduction) * (1 - -1 * COMMUTE_EMPLOY_CHECK * EmployeeVanpoolFractionReduction) * (1 - -1 * COMMUTE_RIDE_CHECK * COMMUTE_RIDE_REDUCTION_PERCENT / 100)
+        If CommuteVMTReduction > 0.25 Then CommuteVMTReduction = 0.25
 
         'school bus
         If COMMUTE_SCHOOL_CHECK <> 0 Then
             ' Example: 40% of families using the bus gives 0.75*40/100 = 0.3.
-            HourlyTripGen_HS = 0.75 * COMMUTE_SCHOOL_PERCENT_FAM_USING / 100
+            ImplementSchoolBusProgramFractionReduction = 0.75 * COMMUTE_SCHOOL_PERCENT_FAM_USING / 100
         Else
-            HourlyTripGen_HS = 0
+            ImplementSchoolBusProgramFractionReduction = 0
         End If
 
-        AnnualVMT_SchoolBus = 1 - (1 - VehicleMilesTraveled_SuburbanAdjustment_Recreational) * (1 - HourlyTripGen_HS)
+        LandUseAndSchoolBusVMTReduction = 1 - (1 - LandUseNSiteEnhancementTotalFractionReduction) * (1 - ImplementSchoolBusProgramFractionReduction)
         Select Case projectsetting
             Case "Low Density Suburban"
-                If AnnualVMT_SchoolBus > 0.15 Then
-                    AnnualVMT_SchoolBus = 0.15
+                If LandUseAndSchoolBusVMTReduction > 0.15 Then
+                    LandUseAndSchoolBusVMTReduction = 0.15
                 End If
             Case "Suburban Center"
-                If AnnualVMT_SchoolBus > 0.2 Then
-                    AnnualVMT_SchoolBus = 0.2
+                If LandUseAndSchoolBusVMTReduction > 0.2 Then
+                    LandUseAndSchoolBusVMTReduction = 0.2
                 End If
             Case "Urban Center"
-                If AnnualVMT_SchoolBus > 0.4 Then
-                    AnnualVMT_SchoolBus = 0.4
+                If LandUseAndSchoolBusVMTReduction > 0.4 Then
+                    LandUseAndSchoolBusVMTReduction = 0.4
                 End If
             Case "Urban"
-                If AnnualVMT_SchoolBus > 0.75 Then
-                    AnnualVMT_SchoolBus = 0.75
+                If LandUseAndSchoolBusVMTReduction > 0.75 Then
+                    LandUseAndSchoolBusVMTReduction = 0.75
                 End If
         End Select
 
 
         ' Joins the combined land-use value with the commute value: 0.1 and 0.2 give 1 - 0.9*0.8 =
         ' 0.28, which is then capped by setting.
-        AnnualVMT_Commercial = 1 - (1 - VehicleMilesTraveled_SuburbanAdjustment_Recreational) * (1 - AnnualTripWork)
+        TotalVMTReduction = 1 - (1 - LandUseNSiteEnhancementTotalFractionReduction) * (1 - CommuteVMTReduction)
         Select Case projectsetting
             Case "Low Density Suburban"
-                If AnnualVMT_Commercial > 0.15 Then
-                    AnnualVMT_Commercial = 0.15
+                If TotalVMTReduction > 0.15 Then
+                    TotalVMTReduction = 0.15
                 End If
             Case "Suburban Center"
-                If AnnualVMT_Commercial > 0.2 Then
-                    AnnualVMT_Commercial = 0.2
+                If TotalVMTReduction > 0.2 Then
+                    TotalVMTReduction = 0.2
                 End If
             Case "Urban Center"
-                If AnnualVMT_Commercial > 0.4 Then
-                    AnnualVMT_Commercial = 0.4
+                If TotalVMTReduction > 0.4 Then
+                    TotalVMTReduction = 0.4
                 End If
             Case "Urban"
-                If AnnualVMT_Commercial > 0.75 Then
-                    AnnualVMT_Commercial = 0.75
+                If TotalVMTReduction > 0.75 Then
+                    TotalVMTReduction = 0.75
                 End If
         End Select
 
         ' Also brings in the school bus term and has no setting cap. It applies only to CC trips
         ' of Educational land uses in the mitigated VMT.
-        AnnualVMT_Institutional = 1 - (1 - VehicleMilesTraveled_SuburbanAdjustment_Recreational) * (1 - AnnualTripWork) * (1 - HourlyTripGen_HS)
+        EducationalTotalVMTReduction = 1 - (1 - LandUseNSiteEnhancementTotalFractionReduction) * (1 - CommuteVMTReduction) * (1 - ImplementSchoolBusProgramFractionReduction)
 
         ' The mitigation report shows these reductions as its parameters.
-        gIncreaseDensityFractionReduction = LUMaxPercentIncrease
-        gIncreaseDiversityFractionReduction = InstitutionalTripPercentReduceHigh
-        gImproveWalkabilityDesignFractionReduction = LUPercentReduceCombined
-        gImproveDestinationAccessibilityFractionReduction = LUPercentReduceCombinedMaxAllowed
-        gIncreaseTransitAccessibilityFractionReduction = TransitCoveragePercentIncrease
-        gIntegrateBelowMarketRateHousingFractionReduction = IncTransitFreqPercentReduction
-        gLandUseTotalFractionReduction = HourlyTripGen_CNW
-        gImplementNEVNetworkFractionReduction = SingleFamilyDetached_CommuteMitigations_PercentReduce
-        gImprovePedestrianNetworkTotalFractionReduction = SaturdayTripGen_CNW
-        gLimitParkingSupplySpaceFractionReduction = SundayTripGen_CNW
-        gUnbundleParkingCostFractionReduction = IndustrialLUCommuteMitigations_PercentReduce
-        gOnStreetMarketPricingPriceFractionReduction = VehicleMilesTraveled_SuburbanAdjustment_Industrial
-        gLimitParkingSupplyTotalFractionReduction = AnnualTripVMT
-        gProvideBRTSystemFractionReduction = VMTGen_HW
-        gExpandTransitNetworkFractionReduction = HourlyVMTGen_CC
-        gIncreaseTransitFrequencyFractionReduction = IncTransitFreqPercentIncrease
-        gTransitImprovementTotalFractionReduction = AnnualVMT
-        gLandUseNSiteEnhancementTotalFractionReduction = VehicleMilesTraveled_SuburbanAdjustment_Recreational
+        gIncreaseDensityFractionReduction = IncreaseDensityFractionReduction
+        gIncreaseDiversityFractionReduction = IncreaseDiversityFractionReduction
+        gImproveWalkabilityDesignFractionReduction = ImproveWalkabilityDesignFractionReduction
+        gImproveDestinationAccessibilityFractionReduction = ImproveDestinationAccessibilityFractionReduction
+        gIncreaseTransitAccessibilityFractionReduction = IncreaseTransitAccessibilityFractionReduction
+        gIntegrateBelowMarketRateHousingFractionReduction = IntegrateBelowMarketRateHousingFractionReduction
+        gLandUseTotalFractionReduction = LandUseTotalFractionReduction
+        gImplementNEVNetworkFractionReduction = ImplementNEVNetworkFractionReduction
+        gImprovePedestrianNetworkTotalFractionReduction = ImprovePedestrianNetworkTotalFractionReduction
+        gLimitParkingSupplySpaceFractionReduction = LimitParkingSupplySpaceFractionReduction
+        gUnbundleParkingCostFractionReduction = UnbundleParkingCostFractionReduction
+        gOnStreetMarketPricingPriceFractionReduction = OnStreetMarketPricingPriceFractionReduction
+        gLimitParkingSupplyTotalFractionReduction = LimitParkingSupplyTotalFractionReduction
+        gProvideBRTSystemFractionReduction = ProvideBRTSystemFractionReduction
+        gExpandTransitNetworkFractionReduction = ExpandTransitNetworkFractionReduction
+        gIncreaseTransitFrequencyFractionReduction = IncreaseTransitFrequencyFractionReduction
+        gTransitImprovementTotalFractionReduction = TransitImprovementTotalFractionReduction
+        gLandUseNSiteEnhancementTotalFractionReduction = LandUseNSiteEnhancementTotalFractionReduction
         gEncourageTelecommutingPercentReduction = TELECOM_PERCENT_REDUCTION
-        gMarketCommuteTripReductionOptionFractionReduction = CommuteMitigationVMTReduction
-        gEmployeeVanpoolFractionReduction = SingleFamilyDetachedVMTReduction
-        gCommuteVMTReduction = AnnualTripWork
-        gImplementSchoolBusProgramFractionReduction = HourlyTripGen_HS
-        gTotalVMTReduction = AnnualVMT_Commercial
-        gLandUseIndex = VehicleMilesTraveled_SuburbanAdjustment
+        gMarketCommuteTripReductionOptionFractionReduction = MarketCommuteTripReductionOptionFractionReduction
+        gEmployeeVanpoolFractionReduction = EmployeeVanpoolFractionReduction
+        gCommuteVMTReduction = CommuteVMTReduction
+        gImplementSchoolBusProgramFractionReduction = ImplementSchoolBusProgramFractionReduction
+        gTotalVMTReduction = TotalVMTReduction
+        gLandUseIndex = LandUseIndex
 
         'clear out scratch table
         strQuery = "DELETE FROM clcEmissionsScratchTable"
@@ -1203,35 +1203,35 @@ Public Class clsReporting
 
 
         'weekday mitigated VMT
-        strQuery = strQuery & ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HW_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HS_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HO_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(case when y.LandUseType = 'Educational' then (1 - " & AnnualVMT_Institutional.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") else (1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") end)*((coalesce(d.PR_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CC_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CW_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CNW_TTP,0)*0.1))/10000 "
+        strQuery = strQuery & ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HW_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HS_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HO_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(case when y.LandUseType = 'Educational' then (1 - " & EducationalTotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") else (1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") end)*((coalesce(d.PR_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CC_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CW_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.WD_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CNW_TTP,0)*0.1))/10000 "
 
         'saturday mitigated VMT
-        strQuery = strQuery & ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HW_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HS_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HO_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(case when y.LandUseType = 'Educational' then (1 - " & AnnualVMT_Institutional.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") else (1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") end)*((coalesce(d.PR_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CC_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CW_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CNW_TTP,0)*0.1))/10000 "
+        strQuery = strQuery & ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HW_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HS_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HO_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(case when y.LandUseType = 'Educational' then (1 - " & EducationalTotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") else (1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") end)*((coalesce(d.PR_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CC_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CW_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.ST_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CNW_TTP,0)*0.1))/10000 "
 
         'sunday mitigated VMT
-        strQuery = strQuery & ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HW_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HS_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HO_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(case when y.LandUseType = 'Educational' then (1 - " & AnnualVMT_Institutional.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") else (1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") end)*((coalesce(d.PR_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CC_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & AnnualVMT_Commercial.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CW_TTP,0)*0.1))/10000 " & _
-        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & VehicleMilesTraveled_SuburbanAdjustment_Recreational.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CNW_TTP,0)*0.1))/10000 " & _
+        strQuery = strQuery & ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HW_TTP,0)*coalesce(HW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HW_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HS_TTP,0)*coalesce(HS_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HS_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.HO_TTP,0)*coalesce(HO_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.HO_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(case when y.LandUseType = 'Educational' then (1 - " & EducationalTotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") else (1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ") end)*((coalesce(d.PR_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CC_TTP,0)*coalesce(CC_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CC_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & TotalVMTReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CW_TTP,0)*coalesce(CW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CW_TTP,0)*0.1))/10000 " & _
+        ",CAST(1 as float)*coalesce(y.LandUseUnitAmount,0)*coalesce(d.SU_TR,0)*(1 - " & LandUseNSiteEnhancementTotalFractionReduction.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")*((coalesce(d.PR_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*1)+(coalesce(d.DV_TP,0)*coalesce(d.CNW_TTP,0)*coalesce(CNW_TL,0)*0.25)+(coalesce(d.PB_TP,0)*coalesce(d.CNW_TTP,0)*0.1))/10000 " & _
         "FROM tblVehicleTrips as d LEFT JOIN tblLandUse as y ON d.VehicleTripsLandUseSubType = y.LandUseSubType"
 
-        ' Mitigated VMT scales each purpose by (1 - reduction). HW and CW use the commercial
-        ' value; HS, HO and CNW use the recreational value; CC uses the institutional value for
-        ' Educational land uses and the commercial value otherwise. The reductions are spliced
-        ' into the SQL as text in the invariant culture, so they always use a period as the
-        ' decimal separator.
+        ' Mitigated VMT scales each purpose by (1 - reduction). HW and CW use the total VMT
+        ' reduction; HS, HO and CNW use the land-use and site-enhancement total; CC uses the
+        ' educational total for Educational land uses and the total VMT reduction otherwise. The
+        ' reductions are spliced into the SQL as text in the invariant culture, so they always use a
+        ' period as the decimal separator.
         queries.RunQuery(strQuery)
 
 
