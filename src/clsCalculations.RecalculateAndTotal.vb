@@ -10,7 +10,7 @@ Partial Public Class clsCalculations
         Dim ChemList() As String
         Dim ChemListAlias() As String
         Dim strChemList As String
-        Dim strFilterNoYear As String
+        Dim strFilterNoPhase As String
         Dim PhaseFilter As String
         Dim SeasonFilter As String
 
@@ -36,19 +36,19 @@ Partial Public Class clsCalculations
         If SeasonFilter <> "" Then strWhere = strWhere & "and season=" & SeasonFilter & " "
         ' Taken before the phase condition is added, because clcEmissionsTotals has no phase
         ' column and is cleared by submodule and season only.
-        strFilterNoYear = strWhere
+        strFilterNoPhase = strWhere
         If PhaseFilter <> "" Then strWhere = strWhere & "and phasename=" & PhaseFilter & " "
         ' Mid from 5 drops the leading "and ", so "and submoduleid=3 and season=x " becomes "where
         ' (submoduleid=3 and season=x) ".
         If strWhere <> "" Then strWhere = "where (" & Mid(strWhere, 5) & ") "
-        If strFilterNoYear <> "" Then strFilterNoYear = "where (" & Mid(strFilterNoYear, 5) & ") "
+        If strFilterNoPhase <> "" Then strFilterNoPhase = "where (" & Mid(strFilterNoPhase, 5) & ") "
 
         MyQuery = "delete from clcEmissionsByPhase " & strWhere
         queries.RunQuery(MyQuery)
 
         ' Grand total rows (SubModuleID 0) are always removed too, since they are rebuilt from all
         ' remaining rows. With no filter the whole table is cleared.
-        MyQuery = "delete from clcEmissionsTotals " & IIf(strFilterNoYear = "", "", strFilterNoYear & "or SubModuleID=0")
+        MyQuery = "delete from clcEmissionsTotals " & IIf(strFilterNoPhase = "", "", strFilterNoPhase & "or SubModuleID=0")
         queries.RunQuery(MyQuery)
 
         GetFullChemList(ChemList, ChemListAlias)
@@ -75,7 +75,7 @@ Partial Public Class clsCalculations
         MyQuery = "insert into clcEmissionsTotals (SubModuleID,Season,EmissionsYear," & strChemList & _
                                     ") select SubModuleID,Season,EmissionsYear," & _
                                         Replace(Replace(strChemList, "[", "sum([", , , CompareMethod.Binary), "]", "])", , , CompareMethod.Binary) & _
-                                    " from clcEmissionsByPhase " & strFilterNoYear & _
+                                    " from clcEmissionsByPhase " & strFilterNoPhase & _
                                     "group by SubModuleID,Season,EmissionsYear"
         queries.RunQuery(MyQuery)
 
