@@ -264,7 +264,7 @@ Module Globals
     End Sub
     Friend Sub InitializeDB()
         Dim engine As New SqlServerCe.SqlCeEngine
-        Dim dbfound As Boolean
+        Dim RebuildDatabase As Boolean
 
         Dim i As Long
         Dim tmpconnstr As String
@@ -308,18 +308,18 @@ Module Globals
             'if it does exist open and check if default recalcs have been done
             If Not File.Exists(gDataDirectory & "\CalEEMod.sdf") Then
                 'rebuild db
-                dbfound = True
+                RebuildDatabase = True
             Else
                 Try
                     conn.Open()
-                    ' dbfound set True means the database must be rebuilt. With no success row >=
-                    ' 1 creation never finished. With none >= 3 only the default calculations are
-                    ' redone, and a row = 2 also sets gImportingDataFromFile.
+                    ' With no success row >= 1 creation never finished, and the database is rebuilt.
+                    ' With none >= 3 only the default calculations are redone, and a row = 2 also sets
+                    ' gImportingDataFromFile.
                     tmpsql = "select success from sysSuccessfullyCreated where success>=1"
                     queries.RunQuery(tmpsql, chk)
                     If chk.Rows.Count = 0 Then
                         'rebuild db - something failed with install process
-                        dbfound = True
+                        RebuildDatabase = True
                     Else
                         tmpsql = "select success from sysSuccessfullyCreated where success>=3"
                         queries.RunQuery(tmpsql, chk)
@@ -335,9 +335,9 @@ Module Globals
                     ' Any failure opening or querying the file also forces a rebuild; the
                     ' connection is closed first so the file can be deleted.
                     conn.Close()
-                    dbfound = True
+                    RebuildDatabase = True
                 End Try
-                If dbfound = True Then
+                If RebuildDatabase = True Then
                     'file is probably locked because it is in use.  try to delete it first just to make sure.
                     Try
                         ' The old file must be gone before CreateDatabase runs; if it can't be
@@ -349,7 +349,7 @@ Module Globals
                     End Try
                 End If
             End If
-            If dbfound = True Then
+            If RebuildDatabase = True Then
                 ' Uses the same connection string so conn opens the file just created.
                 engine.LocalConnectionString = conn.ConnectionString
                 engine.CreateDatabase()
@@ -382,7 +382,7 @@ Module Globals
         Dim rw As DataRow
         Dim tmparr() As String
         Dim tmpsub As String
-        Dim smersp As String
+        Dim TableNameWithoutPrefix As String
         Dim sidx As Long
         gProjectFileName = ""
 
@@ -470,14 +470,14 @@ Module Globals
         For i = 1 To UBound(gSubModule)
             'figure out lists of which sub grids are to be on the mitigation tab
             tmpsub = "," & Replace(gSubModule(i).DataTableName, "tbl", "")
-            smersp = Replace(gSubModule(i).DataTableName, "tbl", "")
-            If smersp = "ProjectCharacteristics" Then
+            TableNameWithoutPrefix = Replace(gSubModule(i).DataTableName, "tbl", "")
+            If TableNameWithoutPrefix = "ProjectCharacteristics" Then
                 tmpsub = tmpsub & ",Pollutants"
                 gSubModule(i).NotActuallyShowingList = ",TotalPopulation,TotalEmployment,TotalLotAcreage,WorkerTripFactor,UsingHistoricalEnergyUseData"
-            ElseIf smersp = "Pollutants" Then
+            ElseIf TableNameWithoutPrefix = "Pollutants" Then
                 tmpsub = ",ProjectCharacteristics" & tmpsub
                 gSubModule(i).NotActuallyShowingList = ",TotalPopulation,TotalEmployment,TotalLotAcreage,WorkerTripFactor,UsingHistoricalEnergyUseData"
-            ElseIf smersp = "LandUse" Then
+            ElseIf TableNameWithoutPrefix = "LandUse" Then
                 ' LandUse lists every ProjectCharacteristics field except the four it uses, in the
                 ' same ",a,b" form.
                 tmpsql = "select * from sysSubModuleFields inner join sysSubModule on sysSubModuleFields.SubModuleID=sysSubModule.SubModuleID where datatablename='tblProjectCharacteristics'"
@@ -490,7 +490,7 @@ Module Globals
                     End Select
                 Next
                 tmpsub = ",ProjectCharacteristics" & tmpsub
-            ElseIf smersp = "EnergyUse" Then
+            ElseIf TableNameWithoutPrefix = "EnergyUse" Then
                 ' EnergyUse lists every ProjectCharacteristics field except
                 ' UsingHistoricalEnergyUseData.
                 tmpsql = "select * from sysSubModuleFields inner join sysSubModule on sysSubModuleFields.SubModuleID=sysSubModule.SubModuleID where datatablename='tblProjectCharacteristics'"
@@ -503,11 +503,11 @@ Module Globals
                     End Select
                 Next
                 tmpsub = ",ProjectCharacteristics" & tmpsub
-            ElseIf smersp = "Woodstoves" Then
+            ElseIf TableNameWithoutPrefix = "Woodstoves" Then
                 tmpsub = tmpsub & ",Fireplaces"
-            ElseIf smersp = "ConstEquipMitigation" Then
+            ElseIf TableNameWithoutPrefix = "ConstEquipMitigation" Then
                 tmpsub = tmpsub & ",ConstDustMitigation"
-            ElseIf smersp = "EnergyMitigation" Then
+            ElseIf TableNameWithoutPrefix = "EnergyMitigation" Then
                 tmpsub = tmpsub & ",ApplianceMitigation"
             End If
 

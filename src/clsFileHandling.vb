@@ -306,7 +306,7 @@ Public Class clsFileHandling
   Friend Function CreateDBFromDesignDocument() As Boolean
     Dim tempstring As String
     Dim DesignBookArray() As String
-    Dim DefaultValueGrouping(), AddDefaultValueGrouping() As String
+    Dim PollutantNames(), PollutantDisplayNames() As String
     Dim FieldDefinitions() As udtFieldDef
     Dim MySQLTable As New System.Data.DataTable, MySQLTable2 As New DataTable
     Dim i, j, k As Long, count As Integer
@@ -314,13 +314,13 @@ Public Class clsFileHandling
     Dim MySQLRow, MySQLRow2 As DataRow
     Dim calceemfac As Boolean
     Dim TableLink As udtSubModuleInfo
-    Dim EMFACSubModules() As udtSubModuleInfo
+    Dim SubModulesByID() As udtSubModuleInfo
     Dim DesignTableNames() As String
     Dim DesignTables() As DataTable
-    Dim retvalue, tempstring2 As Boolean
+    Dim retvalue, BuildingDefaultTables As Boolean
     Dim SQLString As String = Nothing
     Dim SystemTables(5) As String
-    tempstring2 = False
+    BuildingDefaultTables = False
     retvalue = False
     Try
       If PickFileOpen(frmMain.OpenFileDialog, DesignBookArray, , "Select File") Then
@@ -373,13 +373,13 @@ Public Class clsFileHandling
                       queries.RunQuery(SQLString, Nothing)
                     Next
                   Case "sysSubModule"
-                    ReDim EMFACSubModules(DesignTables(j).Rows.Count)
+                    ReDim SubModulesByID(DesignTables(j).Rows.Count)
                     For Each r As DataRow In DesignTables(j).Rows
                       i = Val(r.Item("SubModuleID") & "")
                       ' Indexed by SubModuleID, and grown when an ID exceeds the row count.
-                      If i > UBound(EMFACSubModules) Then ReDim Preserve EMFACSubModules(i)
-                      EMFACSubModules(i).DataTableName = Trim(r.Item("DataTableName") & "")
-                      EMFACSubModules(i).SubModuleID = i
+                      If i > UBound(SubModulesByID) Then ReDim Preserve SubModulesByID(i)
+                      SubModulesByID(i).DataTableName = Trim(r.Item("DataTableName") & "")
+                      SubModulesByID(i).SubModuleID = i
                     Next
                   Case "sysSubModuleFields"
                     tempstring = ""
@@ -388,19 +388,19 @@ Public Class clsFileHandling
                       i += 1
                       ' Calculated fields get no column.
                       If Not ForceBoolean(r.Item("IsCalculatedField")) Then
-                        If tempstring <> EMFACSubModules(CInt(Val(r.Item("SubModuleID") & ""))).DataTableName Then
+                        If tempstring <> SubModulesByID(CInt(Val(r.Item("SubModuleID") & ""))).DataTableName Then
                           If tempstring <> "" Then
-                            SQLString = queries.GetCreateTableQueryString(CStr(IIf(tempstring2, Replace(tempstring, "tbl", "def"), tempstring)), FieldDefinitions)
+                            SQLString = queries.GetCreateTableQueryString(CStr(IIf(BuildingDefaultTables, Replace(tempstring, "tbl", "def"), tempstring)), FieldDefinitions)
                             queries.RunQuery(SQLString, Nothing)
                           End If
                           k = 0
                           ReDim FieldDefinitions(k)
-                          tempstring = EMFACSubModules(CInt(Val(r.Item("SubModuleID") & ""))).DataTableName
+                          tempstring = SubModulesByID(CInt(Val(r.Item("SubModuleID") & ""))).DataTableName
                         End If
-                        If Not tempstring2 Or Trim(r.Item("DefaultMethodName") & "") <> "" Or Trim(r.Item("DataFieldName") & "") = "LineID" Then
+                        If Not BuildingDefaultTables Or Trim(r.Item("DefaultMethodName") & "") <> "" Or Trim(r.Item("DataFieldName") & "") = "LineID" Then
                           k += 1
                           ReDim Preserve FieldDefinitions(k)
-                          FieldDefinitions(k).fieldname = IIf(tempstring2 And r.Item("DataFieldName") & "" <> "LineID", "Default", "") & Trim(r.Item("DataFieldName") & "")
+                          FieldDefinitions(k).fieldname = IIf(BuildingDefaultTables And r.Item("DataFieldName") & "" <> "LineID", "Default", "") & Trim(r.Item("DataFieldName") & "")
                           FieldDefinitions(k).fielddatatype = Trim(r.Item("DataType") & "")
                           ' LineID is the key; every other column is nullable.
                           If FieldDefinitions(k).fieldname = "LineID" Then
@@ -426,14 +426,14 @@ Public Class clsFileHandling
                       End If
                     Next
                     If tempstring <> "" Then
-                      SQLString = queries.GetCreateTableQueryString(CStr(IIf(tempstring2, Replace(tempstring, "tbl", "def"), tempstring)), FieldDefinitions)
+                      SQLString = queries.GetCreateTableQueryString(CStr(IIf(BuildingDefaultTables, Replace(tempstring, "tbl", "def"), tempstring)), FieldDefinitions)
                       queries.RunQuery(SQLString, Nothing)
                     End If
                     ' Every later sysSubModuleFields pass builds def tables. "tbl" in the name
                     ' becomes "def", and only LineID and fields with a default method are kept,
                     ' prefixed "Default". For example, field Acres in tblLand becomes DefaultAcres
                     ' in defLand.
-                    tempstring2 = True
+                    BuildingDefaultTables = True
                 End Select
                 Exit For
               End If
@@ -446,9 +446,9 @@ Public Class clsFileHandling
           If Not calceemfac Or InStr(1, DesignTableNames(j), "EMFAC") = 0 Then
             If DesignTableNames(j) <> "SystemTableDefinition" Then
               TableLink = Nothing
-              For k = 1 To UBound(EMFACSubModules)
-                If EMFACSubModules(k).DataTableName = DesignTableNames(j) Then
-                  TableLink = EMFACSubModules(k)
+              For k = 1 To UBound(SubModulesByID)
+                If SubModulesByID(k).DataTableName = DesignTableNames(j) Then
+                  TableLink = SubModulesByID(k)
                   Exit For
                 End If
               Next
@@ -488,12 +488,12 @@ Public Class clsFileHandling
         Next
         SQLString = "select SubModuleID from sysSubModule where HasChemicalCalculations=1"
         queries.RunQuery(SQLString, MySQLTable)
-        GetFullChemList(DefaultValueGrouping, AddDefaultValueGrouping)
+        GetFullChemList(PollutantNames, PollutantDisplayNames)
         For Each r As DataRow In MySQLTable.Rows
-          For i = 1 To UBound(DefaultValueGrouping)
+          For i = 1 To UBound(PollutantNames)
             ' Adds one calculated numeric column per chemical, at GridFieldOrder 1 to n, for each
             ' submodule with chemical calculations.
-            SQLString = "insert into sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,UserCanOverride,DefaultMethodName,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) select " & r.Item("submoduleid") & ",'" & Replace(DefaultValueGrouping(i), "'", "''") & "','" & Replace(AddDefaultValueGrouping(i), "'", "''") & "'," & i & ",50,'N','S4',NULL,0,NULL,0,0,NULL,1,1"
+            SQLString = "insert into sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,UserCanOverride,DefaultMethodName,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) select " & r.Item("submoduleid") & ",'" & Replace(PollutantNames(i), "'", "''") & "','" & Replace(PollutantDisplayNames(i), "'", "''") & "'," & i & ",50,'N','S4',NULL,0,NULL,0,0,NULL,1,1"
             queries.RunQuery(SQLString, Nothing)
           Next
         Next

@@ -241,23 +241,23 @@ Partial Public Class clsQueries
         Dim FieldDataString As String = ""
         Dim fieldnamesString As String = ""
         Dim index As Integer
-        Dim NonBlankData As Boolean
+        Dim BlankRow As Boolean
 
         GetFillTableRowFromRowQueryString = ""
         EncounteredDataTypeErrorFieldList = ""
         'creating a list of field vlaues and names based on the row1/2, the default
         'value if the field is not found or a null field, and text if too short/long, number with a
-        NonBlankData = True
+        BlankRow = True
         ' Index 0 of fieldnames and fielddatatype is skipped; field data starts at element 1.
         For index = 1 To UBound(fielddatatype)
             ' Appending "" turns a DBNull field into an empty string, which FormatForDBEntry then
             ' writes as null, '' or 0 according to the format.
             fieldvalue = FormatForDBEntry(row(fieldnames(index)) & "", fielddatatype(index), fieldnames(index), EncounteredDataTypeErrorFieldList)
-            ' Despite its name, NonBlankData stays True only while every value is null, '' or 0,
+            ' BlankRow stays True only while every value is null, '' or 0,
             ' so a row of all zeros or false flags counts as blank.
-            If LCase(fieldvalue) <> "null" And LCase(fieldvalue) <> "''" And LCase(fieldvalue) <> "0" Then NonBlankData = False
+            If LCase(fieldvalue) <> "null" And LCase(fieldvalue) <> "''" And LCase(fieldvalue) <> "0" Then BlankRow = False
             ' Rows of this table are always inserted, even when every value is blank.
-            If tablename = "tblConstDustMitigation" Then NonBlankData = False
+            If tablename = "tblConstDustMitigation" Then BlankRow = False
             FieldDataString = FieldDataString & "," & fieldvalue
             fieldnamesString = fieldnamesString & ",[" & fieldnames(index) & "]"
         Next index
@@ -267,7 +267,7 @@ Partial Public Class clsQueries
         End If
         ' A blank row returns an empty string and replaces any type errors gathered above with
         ' this single marker.
-        If NonBlankData Then
+        If BlankRow Then
             EncounteredDataTypeErrorFieldList = "All (Blank Line)"
         Else
             ' Mid drops the leading comma each loop pass adds to both lists.

@@ -18,7 +18,7 @@ Partial Public Class clsQueries
 
         Dim TableName As String
 
-        Dim DoingUpdate As Boolean
+        Dim BlankLine As Boolean
         Dim WriteInsFldList As String
         Dim WriteInsList As String
         Dim WriteUpdateList As String
@@ -40,7 +40,7 @@ Partial Public Class clsQueries
             ' table.
             TableName = IIf(DoingDefaults, Replace(SubModule.DataTableName, "tbl", "def"), SubModule.DataTableName)
             With row
-                DoingUpdate = True
+                BlankLine = True
                 WriteInsFldList = ""
                 WriteInsList = ""
                 WriteUpdateList = ""
@@ -72,8 +72,8 @@ Partial Public Class clsQueries
                                     WriteInsFldList += ",LineID"
                                 Else
                                     ' this just allows blank lines when doing defaults where we already have blank lines at the moment
-                                    DoingUpdate = True
-                                    ' Leaving here with DoingUpdate True reports the row as "All
+                                    BlankLine = True
+                                    ' Leaving here with BlankLine True reports the row as "All
                                     ' (Blank Line)" and returns no statement, even if earlier
                                     ' fields held data.
                                     Exit For
@@ -102,7 +102,7 @@ Partial Public Class clsQueries
                         If Not fieldnames(ReAllocIndex) = "PhaseNumber" Then ' if we are dealing with phase need to check for phasenumber because this is the one key that
                             ' tells the code if this is a new row or not
                             If Not LCase(WriteThisDataField) = "" And Not LCase(WriteThisDataField) = "''" And Not LCase(WriteThisDataField) = "null" And Not LCase(WriteThisDataField) = "0" Or Not Val(WriteThisDataField) = 0 Then
-                                DoingUpdate = False ' if any other fields other than phasenumber have data then it can't be a blank line so go to update the data
+                                BlankLine = False ' if any other fields other than phasenumber have data then it can't be a blank line so go to update the data
                             End If
                         End If
 
@@ -112,10 +112,10 @@ Partial Public Class clsQueries
                         WriteUpdateList &= (",[" & fieldnames(ReAllocIndex) & "]=" & IIf(WriteThisDataField = "", "NULL", WriteThisDataField))
                     End If
                 Next
-                ' DoingUpdate True here means every field apart from LineID and PhaseNumber was
+                ' BlankLine True here means every field apart from LineID and PhaseNumber was
                 ' blank. The caller gets "All (Blank Line)" in place of any type errors, and no
                 ' statement.
-                If DoingUpdate Then
+                If BlankLine Then
                     EncounteredDataTypeErrorFieldList = "All (Blank Line)"
                 Else
                     If WriteUpdateList <> "" Then
@@ -150,7 +150,7 @@ Partial Public Class clsQueries
         Dim WriteInsList As String
         Dim WriteUpdateList As String
         Dim WhereClauseExists As Boolean
-        Dim DoingInsert As Boolean
+        Dim AllBlank As Boolean
         Dim reallocindex As Integer
         Dim WhereClause As String
         Dim WriteStatement As String
@@ -165,7 +165,7 @@ Partial Public Class clsQueries
             ' Any existing row means the values overwrite it. WhereClause stays empty, so the
             ' UPDATE rewrites every row of the table.
             WhereClauseExists = IIf(TESTTABLE.Rows.Count > 0, True, False)
-            DoingInsert = True
+            AllBlank = True
             WriteInsFldList = ""
             WriteInsList = ""
             WriteUpdateList = ""
@@ -177,7 +177,7 @@ Partial Public Class clsQueries
                     EncounteredDataTypeErrorFieldList = EncounteredDataTypeErrorFieldList & DataTypeError & ":(" & fieldvalues(reallocindex) & ") "
                 End If
                 If Not LCase(WriteThisDataField) = "" And Not LCase(WriteThisDataField) = "''" And Not LCase(WriteThisDataField) = "null" And Not LCase(WriteThisDataField) = "0" Or Not Val(WriteThisDataField) = 0 Then
-                    DoingInsert = False
+                    AllBlank = False
                 End If
                 WriteInsList &= "," & IIf(WriteThisDataField = "", "NULL", WriteThisDataField)
                 WriteInsFldList &= ",[" & fieldnames(reallocindex) & "]"
@@ -185,7 +185,7 @@ Partial Public Class clsQueries
             Next
             ' When every value is blank, the table's rows are deleted rather than a blank row
             ' being saved.
-            If DoingInsert Then
+            If AllBlank Then
                 WriteStatement = "delete from " & TableName
             Else
                 If Not WriteUpdateList = "" Then

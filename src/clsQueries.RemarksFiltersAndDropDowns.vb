@@ -12,7 +12,7 @@ Partial Public Class clsQueries
         '  in the table for the same SubModule and filtering fields in the remarks table.  A warning will be given
         '  to the user that there are non-numeric data....they can stop the process or just continue. But regardless,
         '  the values stored in the remarks table must be numeric, even if they reflect something like "NBP" for OBEF LHS.
-        Dim DoInsert As Boolean, DoUpdate As Boolean, retlen As Integer
+        Dim AllBlank As Boolean, DoUpdate As Boolean, retlen As Integer
         Dim ThisFieldType As String, ThisLabel As String, ErrMsg As String, tempstr As String
         Dim RecordExists As Boolean
         Dim RowsAffected As Integer, index As Integer, warnuser As Integer
@@ -37,7 +37,7 @@ Partial Public Class clsQueries
         Globals.queries.RunQuery(querystring, RemarksDT)
         RecordExists = RemarksDT.Rows.Count > 0
 
-        DoInsert = True 'this is the default
+        AllBlank = True 'this is the default
         For index = 1 To UBound(fieldnames) 'go through each column
             'ignore enforced Filter fields for Remarks tables, not to be used
             If fieldnames(index) = "SubModuleID" Then
@@ -54,7 +54,7 @@ Partial Public Class clsQueries
                 ThisValue = FormatForDBEntry(ThisLabel, CStr(fielddatatypes(index)), CStr(fieldnames(index)), tempstr, False) 'format the string value for inclusion into the SQL statement
                 If tempstr <> "" Then ErrMsg = ErrMsg & tempstr & ":(" & ThisLabel & ") "
                 'look for non-empty, non-zero field
-                If LCase(ThisValue) <> "" And LCase(ThisValue) <> "''" And LCase(ThisValue) <> "null" And LCase(ThisValue) <> "0" Or Val(ThisValue) <> 0 Then DoInsert = False
+                If LCase(ThisValue) <> "" And LCase(ThisValue) <> "''" And LCase(ThisValue) <> "null" And LCase(ThisValue) <> "0" Or Val(ThisValue) <> 0 Then AllBlank = False
                 values = values & "," & IIf(ThisValue = "", "NULL", ThisValue) 'don't use Null.  Need to use NULL without quotes.
                 fields = fields & ",[" & fieldnames(index) & "]"
                 sets = sets & ",[" & fieldnames(index) & "]" & "=" & IIf(ThisValue = "", "NULL", ThisValue)
@@ -62,7 +62,7 @@ Partial Public Class clsQueries
         Next
 
         'make sure it's ok to continue before getting on with it
-        If DoInsert Then
+        If AllBlank Then
             querystring = "delete from " & TableName & " " & sql
         Else 'else can't insert because there are non-empty values, and no values exist yet, give an error
             If ErrMsg <> "" Then 'warn if there are invalid values
@@ -76,7 +76,7 @@ Partial Public Class clsQueries
             End If
         End If
 
-        If sets <> "" And Not DoInsert Then
+        If sets <> "" And Not AllBlank Then
             If RecordExists Then
                 querystring = "UPDATE " & TableName & " " & "SET " & Mid(sets, 2) & " " & sql
             Else

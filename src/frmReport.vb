@@ -44,7 +44,7 @@ Public Class frmReport
         Dim rptParam(5) As Microsoft.Reporting.WinForms.ReportParameter
         Dim strReader As IO.FileStream
         Dim hasDemolition As Boolean
-        Dim PaintTransfer As String
+        Dim ArchitecturalCoatingText As String
 
         Try
             'the report is posted in pieces because the paper report is too wide to fit on a print page.  display all of pieces together in the report viewer.
@@ -212,7 +212,7 @@ Public Class frmReport
             Dim NonResidentialInterior As Double = 0
             Dim NonResidentialExterior As Double = 0
 
-            PaintTransfer = String.Empty
+            ArchitecturalCoatingText = String.Empty
 
             ' With no coating row all four areas stay 0 and the text shows 0 for each. The n0
             ' format rounds and adds thousands separators, e.g. 12345.6 as 12,346.
@@ -224,7 +224,7 @@ Public Class frmReport
             End If
 
             'this is the text created at end of worksheet in xls.  same text needs to show below chart G3 (Construction Phases - Detail (Unmitigated)) in pdf format
-            PaintTransfer = String.Format("Residential Indoor: {0:n0}; Residential Outdoor: {1:n0}; Non-Residential Indoor: {2:n0}; Non-Residential Outdoor: {3:n0} (Architectural Coating – sqft)", ResidentialInterior, ResidentialExterior, NonResidentialInterior, NonResidentialExterior)
+            ArchitecturalCoatingText = String.Format("Residential Indoor: {0:n0}; Residential Outdoor: {1:n0}; Non-Residential Indoor: {2:n0}; Non-Residential Outdoor: {3:n0} (Architectural Coating – sqft)", ResidentialInterior, ResidentialExterior, NonResidentialInterior, NonResidentialExterior)
 
             'rptReportGenericEmissions - view name = viewRptReportGenericEmissions
             strQuery = "select * from rptReportGenericEmissions"
@@ -258,7 +258,7 @@ Public Class frmReport
             rptParam(1) = New Microsoft.Reporting.WinForms.ReportParameter("pSitePrepAcres", sitePrepAcres.ToString)
             rptParam(2) = New Microsoft.Reporting.WinForms.ReportParameter("pGradingAcres", gradingAcres.ToString)
             rptParam(3) = New Microsoft.Reporting.WinForms.ReportParameter("pParkingLotAcres", paving.ToString)
-            rptParam(4) = New Microsoft.Reporting.WinForms.ReportParameter("pArchitecturalCoating", PaintTransfer)
+            rptParam(4) = New Microsoft.Reporting.WinForms.ReportParameter("pArchitecturalCoating", ArchitecturalCoatingText)
             ' Boolean.ToString gives "True" or "False".
             rptParam(5) = New Microsoft.Reporting.WinForms.ReportParameter("pHasDemolition", hasDemolition.ToString)
 
@@ -629,7 +629,7 @@ Public Class frmReport
     ''' </summary>
     Friend Sub CreatePercentReductionRow(ByVal reportNumber As String)
 
-        Dim rowReportName As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
+        Dim GenericEmissionsTable As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
         Dim row As DataRow
         Dim columnPM10_FUG As Double
         Dim columnPM10_EX As Double
@@ -649,7 +649,7 @@ Public Class frmReport
         Dim columnCO2E As Double
 
         'add row to datatable
-        row = rowReportName.NewRow
+        row = GenericEmissionsTable.NewRow
 
         'add in row description similar to other rows (workbook column AA) 
         Select Case reportNumber
@@ -717,7 +717,7 @@ Public Class frmReport
             row.Item("FilteringInfo") = "OperationReductionSummary"
         End If
         'add new row to datatable
-        rowReportName.Rows.Add(row)
+        GenericEmissionsTable.Rows.Add(row)
 
     End Sub
 
@@ -727,7 +727,7 @@ Public Class frmReport
     ''' empty string.
     ''' </summary>
     Friend Sub CreatePercentReductionRowByRowDescription(ByVal reportNumber As String, ByVal filterString As String)
-        Dim rowReportName As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
+        Dim GenericEmissionsTable As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
         Dim tempRows() As DataRow
         Dim row As DataRow
 
@@ -736,7 +736,7 @@ Public Class frmReport
         For x As Integer = 0 To tempRows.Length - 1
 
             'add row to datatable
-            row = rowReportName.NewRow
+            row = GenericEmissionsTable.NewRow
 
             row.Item("SectionHeader") = tempRows(x).Item("SectionHeader")
             row.Item("RowDescription") = tempRows(x).Item("RowDescription")
@@ -780,7 +780,7 @@ Public Class frmReport
             tempRows(x).Item("RowDescription").ToString), If(tempRows(x).Item("CO2E") Is DBNull.Value, 0, Convert.ToDouble(tempRows(x).Item("CO2E"))))
 
             'add new row to datatable
-            rowReportName.Rows.Add(row)
+            GenericEmissionsTable.Rows.Add(row)
 
         Next x
     End Sub
@@ -794,14 +794,14 @@ Public Class frmReport
         Dim tempRows() As DataRow
         Dim rowToInsertAt As Integer
 
-        Dim rowReportName As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
+        Dim GenericEmissionsTable As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
 
         ' Only the current season's Offroad rows of report 22 are copied. Select returns a fixed
         ' array, so rows inserted below are not visited.
         tempRows = dsReportDataSet.Tables("rptReportGenericEmissions").Select("FilteringInfo = '22" & gSeason & "' AND RowDescription = 'Offroad'")
         For x As Integer = 0 To tempRows.Length - 1
             'add row to datatable
-            row = rowReportName.NewRow
+            row = GenericEmissionsTable.NewRow
 
             row("SectionHeader") = tempRows(x).Item("SectionHeader")
             row("RowDescription") = tempRows(x).Item("RowDescription")
@@ -834,17 +834,17 @@ Public Class frmReport
             row("CO2E") = tempRows(x).Item("CO2E")
 
             'find the position of the source row, the mitigated row goes right after it
-            For y As Integer = 0 To rowReportName.Rows.Count - 1
+            For y As Integer = 0 To GenericEmissionsTable.Rows.Count - 1
                 ' DataRow.Equals compares references, so this finds the exact row that Select
                 ' returned.
-                If rowReportName.Rows(y).Equals(tempRows(x)) Then
+                If GenericEmissionsTable.Rows(y).Equals(tempRows(x)) Then
                     rowToInsertAt = y
                     Exit For
                 End If
             Next y
             ' The copy goes directly beneath its source row. The index is searched again on each
             ' pass because every insert shifts the rows after it.
-            rowReportName.Rows.InsertAt(row, rowToInsertAt + 1)
+            GenericEmissionsTable.Rows.InsertAt(row, rowToInsertAt + 1)
 
         Next x
     End Sub
@@ -975,7 +975,7 @@ Public Class frmReport
         Dim row As DataRow
         Dim tempPRRows() As DataRow
         Dim rowDescriptionToExtractDataFrom As New List(Of String)
-        Dim rowReportName As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
+        Dim GenericEmissionsTable As DataTable = dsReportDataSet.Tables("rptReportGenericEmissions")
         Dim rowROG As Double
         Dim rowNOX As Double
         Dim rowCO As Double
@@ -1035,7 +1035,7 @@ Public Class frmReport
                 rowN2O = 0.0
                 rowCO2E = 0.0
 
-                row = rowReportName.NewRow
+                row = GenericEmissionsTable.NewRow
 
                 row("SectionHeader") = tempPRRows(x).Item("SectionHeader")
                 row("RowDescription") = tempPRRows(x).Item("RowDescription")
@@ -1087,17 +1087,17 @@ Public Class frmReport
                 row("CH4") = CalculatePercentReduction(rowCH4, rowCH4_unmitigated)
                 row("N2O") = CalculatePercentReduction(rowN2O, rowN2O_unmitigated)
                 row("CO2E") = CalculatePercentReduction(rowCO2E, rowCO2E_unmitigated)
-                rowReportName.Rows.Add(row)
+                GenericEmissionsTable.Rows.Add(row)
             End If
         Next x
 
     End Sub
     Friend Function CalculatePercentReduction(ByVal columnName As String, ByVal reportNumber As String) As Double
         Try
-            Dim PR_Emissions As Double
+            Dim Mitigated_Emission As Double
             Dim Unmitigated_Emission As Double
 
-            PR_Emissions = Convert.ToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "M'"))
+            Mitigated_Emission = Convert.ToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "M'"))
             Unmitigated_Emission = Convert.ToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "'"))
 
             ' No unmitigated emissions means no reduction to show, so return 0 instead of the
@@ -1106,7 +1106,7 @@ Public Class frmReport
             ' Percent scale: mitigated 75 against unmitigated 100 gives (1 - 0.75) * 100 = 25, and
             ' mitigated 120 gives -20. The other two overloads return the fraction 0.25 for the
             ' same inputs, so a value moved between overloads changes scale.
-            Return (1 - (PR_Emissions / Unmitigated_Emission)) * 100
+            Return (1 - (Mitigated_Emission / Unmitigated_Emission)) * 100
         Catch ex As Exception
             Return 0
         End Try
@@ -1114,15 +1114,15 @@ Public Class frmReport
 
     Friend Function CalculatePercentReduction(ByVal columnName As String, ByVal reportNumber As String, ByVal rowDescription As String, ByVal mitigatedValue As Double) As Double
         Try
-            Dim PR_Emissions As Double
+            Dim Unmitigated_Emission As Double
             ' The unmitigated total comes from the table and the mitigated value comes from the
             ' caller. With gSeason "A", report 133 and phase P, the filter is FilteringInfo =
             ' '133A' AND RowDescription = 'P'.
-            PR_Emissions = Convert.ToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "' AND RowDescription = '" & rowDescription & "'"))
-            If PR_Emissions = 0 Then Return 0
+            Unmitigated_Emission = Convert.ToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "' AND RowDescription = '" & rowDescription & "'"))
+            If Unmitigated_Emission = 0 Then Return 0
             ' Fraction: mitigated 3 against unmitigated 4 gives 0.25. With no matching rows the
             ' sum is DBNull, Convert throws and the catch returns 0.
-            Return 1 - (mitigatedValue / PR_Emissions)
+            Return 1 - (mitigatedValue / Unmitigated_Emission)
         Catch ex As Exception
             Return 0
         End Try
