@@ -14,7 +14,7 @@ Public Class clsExcelFileHandling
     Friend Function CreateExcelFile(ByVal filename As String, ByVal tablenames() As String, ByVal tables() As DataTable) As Boolean
         Dim mycreatetablequery As New OleDbCommand
         Dim rowstring As String
-        Dim rowdatatypes(), datatypeschema() As String
+        Dim rowdatatypes(), fieldnames() As String
         Dim prowcountcolumns() As Long
         Dim pi, pi2, prowcountcolumn As Long
         Dim pobjrow As DataRow
@@ -43,7 +43,7 @@ Public Class clsExcelFileHandling
                 .Connection = connxl
             End With
             For pi = 1 To UBound(tablenames)
-                Call queries.GetInternalDataTypesForTable(tablenames(pi), datatypeschema, rowdatatypes)
+                Call queries.GetInternalDataTypesForTable(tablenames(pi), fieldnames, rowdatatypes)
 
                 mycreatetablequery.CommandText = ""
                 prowcountcolumn = 0
@@ -52,8 +52,8 @@ Public Class clsExcelFileHandling
                 ReDim prowcountcolumns(tables(pi).Columns.Count)
                 For Each pobjcolumn In tables(pi).Columns
                     prowcountcolumn = prowcountcolumn + 1
-                    For pi2 = 1 To UBound(datatypeschema)
-                        If datatypeschema(pi2) = pobjcolumn.ColumnName Then
+                    For pi2 = 1 To UBound(fieldnames)
+                        If fieldnames(pi2) = pobjcolumn.ColumnName Then
                             prowcountcolumns(prowcountcolumn) = pi2 : Exit For
                         End If
                     Next
@@ -90,7 +90,7 @@ Public Class clsExcelFileHandling
                         rowstring = rowstring & ", [" & pobjcolumn.ColumnName & "] "
                         ' Appending "" turns a DBNull cell into an empty string before it is
                         ' formatted.
-                        mycreatetablequery.CommandText = mycreatetablequery.CommandText & ", " & queries.FormatForDBEntry(CStr(pobjrow.Item(pobjcolumn.Ordinal) & ""), rowdatatypes(prowcountcolumns(pi2)), datatypeschema(prowcountcolumns(pi2)), ptempstring, False)
+                        mycreatetablequery.CommandText = mycreatetablequery.CommandText & ", " & queries.FormatForDBEntry(CStr(pobjrow.Item(pobjcolumn.Ordinal) & ""), rowdatatypes(prowcountcolumns(pi2)), fieldnames(prowcountcolumns(pi2)), ptempstring, False)
                     Next
                     With mycreatetablequery
                         ' CREATE TABLE names the sheet without "$", but rows are inserted through
@@ -124,7 +124,7 @@ Public Class clsExcelFileHandling
         Dim acm As New OleDbCommand
         Dim myDataAdapter As OleDbDataAdapter
         Dim mydatatable As DataTable
-        Dim itempstring As Object
+        Dim sheetRow As Object
         Dim irow As Long
         mydatatable = New DataTable
         GetExcelTables = False
@@ -144,14 +144,14 @@ Public Class clsExcelFileHandling
             ReDim tablenames(mydatatable.Rows.Count)
             ReDim tables(mydatatable.Rows.Count)
             irow = 0
-            For Each itempstring In mydatatable.Rows
+            For Each sheetRow In mydatatable.Rows
                 If specifictable = "" Or _
-                    specifictable = Left(itempstring("TABLE_NAME"), Len(itempstring("TABLE_NAME")) - 1) Then
+                    specifictable = Left(sheetRow("TABLE_NAME"), Len(sheetRow("TABLE_NAME")) - 1) Then
                     ' Only names whose first "$" is the last character are taken as worksheets;
                     ' any other entry in the schema list is skipped.
-                    If InStr(1, itempstring("table_name"), "$") = Len(itempstring("table_name")) Then
+                    If InStr(1, sheetRow("table_name"), "$") = Len(sheetRow("table_name")) Then
                         irow = irow + 1
-                        tablenames(irow) = Left(itempstring("TABLE_NAME"), Len(itempstring("TABLE_NAME")) - 1)
+                        tablenames(irow) = Left(sheetRow("TABLE_NAME"), Len(sheetRow("TABLE_NAME")) - 1)
                         myDataAdapter = New OleDbDataAdapter("SELECT * FROM [" & tablenames(irow) & "$]", connxl)
                         Dim columncount As Integer = mydatatable.Columns.Count
                         tables(irow) = New DataTable
@@ -244,7 +244,7 @@ Public Class clsExcelFileHandling
     ''' Returns the result of CreateExcelFile.
     ''' </summary>
     Friend Function PutAllTablesIntoExcel(ByVal filename As String) As Boolean
-        Dim mydatatable As New DataTable, datatypeSchema(), datatypes(), TableName(), SQL, FromFields As String
+        Dim mydatatable As New DataTable, fieldnames(), datatypes(), TableName(), SQL, FromFields As String
         Dim i2, i As Long
         Dim objrow As DataRow
         Dim tables() As DataTable
@@ -256,12 +256,12 @@ Public Class clsExcelFileHandling
                 If TableName(i) = "tblPaving" Then Exit For
                 If i = UBound(gSubModule) + 1 Then
                     TableName(i) = "tblRemarks"
-                    Call queries.GetInternalDataTypesForTable(TableName(i), datatypeSchema, datatypes)
+                    Call queries.GetInternalDataTypesForTable(TableName(i), fieldnames, datatypes)
                     SQL = ""
-                    For i2 = 1 To UBound(datatypeSchema)
+                    For i2 = 1 To UBound(fieldnames)
                         ' Remark fields typed "N" are formatted as integers in the query.
                         If datatypes(i2) = "N" Then datatypes(i2) = "I"
-                        SQL = SQL & "," & queries.FormatForSQLQuery(TableName(i) & ".[" & datatypeSchema(i2) & "]", datatypes(i2)) & " as [" & datatypeSchema(i2) & "]"
+                        SQL = SQL & "," & queries.FormatForSQLQuery(TableName(i) & ".[" & fieldnames(i2) & "]", datatypes(i2)) & " as [" & fieldnames(i2) & "]"
                     Next
                     SQL = "select " & Mid(SQL, 2) & " from " & TableName(i) & " order by SubModuleID,PhaseName,Season"
                     tables(i) = New DataTable

@@ -16,7 +16,7 @@ Partial Public Class clsQueries
         Dim dtWhatToLookup As New DataTable
         Dim iParameter As Long
         Dim cascadesubmodule As Globals.udtSubModuleInfo
-        Dim strForcedFieldList As String
+        Dim strLineIDList As String
         Dim iLineIDStarter As Long
         Dim strDeleteQueries() As String
 
@@ -58,15 +58,15 @@ Partial Public Class clsQueries
                     strSQL = "select LineID from " & Replace(deflookupstrings(iGrouping).destsourcejoinstring, "left join", "right join") & _
                              Replace(deflookupstrings(iGrouping).destsourcejoinfieldsnull, "clcDefaultLookupDestScratchTable", "clcDefaultLookupSourceScratchTable")
                     queries.RunQuery(strSQL, dtDefatultLookupSchema)
-                    strForcedFieldList = ""
+                    strLineIDList = ""
                     Dim r As DataRow
                     For Each r In dtDefatultLookupSchema.Rows
-                        strForcedFieldList = strForcedFieldList & "," & r("lineid")
+                        strLineIDList = strLineIDList & "," & r("lineid")
                     Next
 
                     ' Where users cannot add rows, lines with no reference match are deleted along
                     ' with their dependents.
-                    GetDeleteLinesQueryStrings(deflookupstrings(iGrouping).destSubModule, Mid(strForcedFieldList, 2), strDeleteQueries)
+                    GetDeleteLinesQueryStrings(deflookupstrings(iGrouping).destSubModule, Mid(strLineIDList, 2), strDeleteQueries)
                     For iLineIDStarter = 1 To UBound(strDeleteQueries)
                         queries.RunQuery(strDeleteQueries(iLineIDStarter))
                     Next
@@ -76,10 +76,10 @@ Partial Public Class clsQueries
                     strSQL = "select LineID from " & Replace(deflookupstrings(iGrouping).destsourcejoinstring, "left join", "right join") & _
                              Replace(deflookupstrings(iGrouping).destsourcejoinfieldsnull, "clcDefaultLookupDestScratchTable", "clcDefaultLookupSourceScratchTable")
                     queries.RunQuery(strSQL, dtDefatultLookupSchema)
-                    strForcedFieldList = ""
+                    strLineIDList = ""
                     Dim r As DataRow
                     For Each r In dtDefatultLookupSchema.Rows
-                        strForcedFieldList = strForcedFieldList & "," & r("lineid")
+                        strLineIDList = strLineIDList & "," & r("lineid")
                     Next
 
 
@@ -100,10 +100,10 @@ Partial Public Class clsQueries
                     Next
 
                     ' Both lists must be non-empty; an empty LineID list would produce "in()".
-                    If strFieldNullFields <> "" And strForcedFieldList <> "" Then
+                    If strFieldNullFields <> "" And strLineIDList <> "" Then
                         ' Replacing "tbl" with "def" gives the matching default table, e.g. tblX
                         ' becomes defX. Every "tbl" in the name is replaced.
-                        strSQL = "update " & Replace(deflookupstrings(iGrouping).desttablename, "tbl", "def") & " set " & Mid(strFieldNullFields, 2) & " where lineid in(" & Mid(strForcedFieldList, 2) & ")"
+                        strSQL = "update " & Replace(deflookupstrings(iGrouping).desttablename, "tbl", "def") & " set " & Mid(strFieldNullFields, 2) & " where lineid in(" & Mid(strLineIDList, 2) & ")"
                         queries.RunQuery(strSQL)
                     End If
                 End If
