@@ -357,14 +357,14 @@ Partial Public Class clsDataGridHandling
                 Select Case SubModule.DataTableName
                     Case "tblConstEquipMitigation"
                         ColumnCount = 0
-                        Dim PhaseFraction As Integer = -1
-                        Dim days As Integer = -1
+                        Dim colMitigated As Integer = -1
+                        Dim colTotal As Integer = -1
                         For Each col As DataGridViewColumn In SubModule.DataGrid(DataGridViewIdx).Columns
                             If col.Tag = "NumberOfEquipmentMitigated" Then
-                                PhaseFraction = ColumnCount
+                                colMitigated = ColumnCount
                             End If
                             If col.Tag = "TotalNumberOfEquipmentMitigated" Then
-                                days = ColumnCount
+                                colTotal = ColumnCount
                             End If
                             If col.Tag = "ConstMitigationEquipmentType" Then
                                 Phase_Name = ColumnCount
@@ -372,62 +372,62 @@ Partial Public Class clsDataGridHandling
                             ColumnCount += 1
                         Next col
                         For Each row As DataGridViewRow In SubModule.DataGrid(DataGridViewIdx).Rows
-                            If Val(row.Cells(PhaseFraction).Value & "") < 0 Or Val(row.Cells(PhaseFraction).Value & "") > Val(row.Cells(days).Value & "") Then
+                            If Val(row.Cells(colMitigated).Value & "") < 0 Or Val(row.Cells(colMitigated).Value & "") > Val(row.Cells(colTotal).Value & "") Then
                                 MsgBox("Invalid Mitigated Count for " & row.Cells(Phase_Name).Value)
                                 Exit Function
                             End If
                         Next row
                     Case "tblVehicleTrips"
                         ColumnCount = 0
-                        Dim PhaseFraction As Integer = -1
-                        Dim days As Integer = -1
-                        Dim Phaselength As Integer = -1
-                        Dim usecolonoff As Integer = -1
-                        Dim comm As Integer = -1
-                        Dim comn As Integer = -1
-                        Dim HWColonoff As Integer = -1
-                        Dim HScolonoff As Integer = -1
-                        Dim HOPcolonoff As Integer = -1
+                        Dim colHW_TTP As Integer = -1
+                        Dim colHS_TTP As Integer = -1
+                        Dim colHO_TTP As Integer = -1
+                        Dim colCC_TTP As Integer = -1
+                        Dim colCW_TTP As Integer = -1
+                        Dim colCNW_TTP As Integer = -1
+                        Dim colPR_TP As Integer = -1
+                        Dim colDV_TP As Integer = -1
+                        Dim colPB_TP As Integer = -1
 
                         For Each col As DataGridViewColumn In SubModule.DataGrid(DataGridViewIdx).Columns
                             If col.Tag = "HW_TTP" Then
-                                PhaseFraction = ColumnCount
+                                colHW_TTP = ColumnCount
                             End If
                             If col.Tag = "HS_TTP" Then
-                                days = ColumnCount
+                                colHS_TTP = ColumnCount
                             End If
                             If col.Tag = "HO_TTP" Then
-                                Phaselength = ColumnCount
+                                colHO_TTP = ColumnCount
                             End If
                             If col.Tag = "CC_TTP" Then
-                                usecolonoff = ColumnCount
+                                colCC_TTP = ColumnCount
                             End If
                             If col.Tag = "CW_TTP" Then
-                                comm = ColumnCount
+                                colCW_TTP = ColumnCount
                             End If
                             If col.Tag = "CNW_TTP" Then
-                                comn = ColumnCount
+                                colCNW_TTP = ColumnCount
                             End If
                             If col.Tag = "PR_TP" Then
-                                HWColonoff = ColumnCount
+                                colPR_TP = ColumnCount
                             End If
                             If col.Tag = "DV_TP" Then
-                                HScolonoff = ColumnCount
+                                colDV_TP = ColumnCount
                             End If
                             If col.Tag = "PB_TP" Then
-                                HOPcolonoff = ColumnCount
+                                colPB_TP = ColumnCount
                             End If
                             ColumnCount += 1
                         Next col
 
                         For Each row As DataGridViewRow In SubModule.DataGrid(DataGridViewIdx).Rows
-                            If Val(row.Cells(PhaseFraction).Value & "") < 0 Or Val(row.Cells(days).Value & "") < 0 Or Val(row.Cells(Phaselength).Value & "") < 0 Or Val(row.Cells(PhaseFraction).Value & "") + Val(row.Cells(days).Value & "") + Val(row.Cells(Phaselength).Value & "") <> 100 And Val(row.Cells(PhaseFraction).Value & "") + Val(row.Cells(days).Value & "") + Val(row.Cells(Phaselength).Value & "") > 0 Then
+                            If Val(row.Cells(colHW_TTP).Value & "") < 0 Or Val(row.Cells(colHS_TTP).Value & "") < 0 Or Val(row.Cells(colHO_TTP).Value & "") < 0 Or Val(row.Cells(colHW_TTP).Value & "") + Val(row.Cells(colHS_TTP).Value & "") + Val(row.Cells(colHO_TTP).Value & "") <> 100 And Val(row.Cells(colHW_TTP).Value & "") + Val(row.Cells(colHS_TTP).Value & "") + Val(row.Cells(colHO_TTP).Value & "") > 0 Then
                                 MsgBox("Invalid % trips for residential landuse type")
                                 Exit Function
-                            ElseIf Val(row.Cells(usecolonoff).Value & "") < 0 Or Val(row.Cells(comm).Value & "") < 0 Or Val(row.Cells(comn).Value & "") < 0 Or Val(row.Cells(usecolonoff).Value & "") + Val(row.Cells(comm).Value & "") + Val(row.Cells(comn).Value & "") <> 100 And Val(row.Cells(usecolonoff).Value & "") + Val(row.Cells(comm).Value & "") + Val(row.Cells(comn).Value & "") > 0 Then
+                            ElseIf Val(row.Cells(colCC_TTP).Value & "") < 0 Or Val(row.Cells(colCW_TTP).Value & "") < 0 Or Val(row.Cells(colCNW_TTP).Value & "") < 0 Or Val(row.Cells(colCC_TTP).Value & "") + Val(row.Cells(colCW_TTP).Value & "") + Val(row.Cells(colCNW_TTP).Value & "") <> 100 And Val(row.Cells(colCC_TTP).Value & "") + Val(row.Cells(colCW_TTP).Value & "") + Val(row.Cells(colCNW_TTP).Value & "") > 0 Then
                                 MsgBox("Invalid % trips for non-residential landuse type")
                                 Exit Function
-                            ElseIf Val(row.Cells(HWColonoff).Value & "") < 0 Or Val(row.Cells(HScolonoff).Value & "") < 0 Or Val(row.Cells(HOPcolonoff).Value & "") < 0 Or Val(row.Cells(HWColonoff).Value & "") + Val(row.Cells(HScolonoff).Value & "") + Val(row.Cells(HOPcolonoff).Value & "") <> 100 And Val(row.Cells(HWColonoff).Value & "") + Val(row.Cells(HScolonoff).Value & "") + Val(row.Cells(HOPcolonoff).Value & "") > 0 Then
+                            ElseIf Val(row.Cells(colPR_TP).Value & "") < 0 Or Val(row.Cells(colDV_TP).Value & "") < 0 Or Val(row.Cells(colPB_TP).Value & "") < 0 Or Val(row.Cells(colPR_TP).Value & "") + Val(row.Cells(colDV_TP).Value & "") + Val(row.Cells(colPB_TP).Value & "") <> 100 And Val(row.Cells(colPR_TP).Value & "") + Val(row.Cells(colDV_TP).Value & "") + Val(row.Cells(colPB_TP).Value & "") > 0 Then
                                 MsgBox("Invalid % trip purpose")
                                 Exit Function
                             End If
@@ -435,27 +435,27 @@ Partial Public Class clsDataGridHandling
 
                     Case "tblWater"
                         ColumnCount = 0
-                        Dim PhaseFraction As Integer = -1
-                        Dim days As Integer = -1
-                        Dim Phaselength As Integer = -1
-                        Dim usecolonoff As Integer = -1
-                        Dim comm As Integer = -1
+                        Dim colSeptic As Integer = -1
+                        Dim colAerobic As Integer = -1
+                        Dim colLagoons As Integer = -1
+                        Dim colDigestGas As Integer = -1
+                        Dim colDigestCogen As Integer = -1
 
                         For Each col As DataGridViewColumn In SubModule.DataGrid(DataGridViewIdx).Columns
                             If col.Tag = "SepticTankPercent" Then
-                                PhaseFraction = ColumnCount
+                                colSeptic = ColumnCount
                             End If
                             If col.Tag = "AerobicPercent" Then
-                                days = ColumnCount
+                                colAerobic = ColumnCount
                             End If
                             If col.Tag = "AnaerobicandFacultativeLagoonsPercent" Then
-                                Phaselength = ColumnCount
+                                colLagoons = ColumnCount
                             End If
                             If col.Tag = "AnaDigestCombDigestGasPercent" Then
-                                usecolonoff = ColumnCount
+                                colDigestGas = ColumnCount
                             End If
                             If col.Tag = "AnaDigestCogenCombDigestGasPercent" Then
-                                comm = ColumnCount
+                                colDigestCogen = ColumnCount
                             End If
                             ColumnCount += 1
                         Next col
@@ -471,13 +471,13 @@ Partial Public Class clsDataGridHandling
                         For Each row As DataGridViewRow In SubModule.DataGrid(DataGridViewIdx).Rows
                             If row.IsNewRow Then Continue For 'the empty row for adding one is no treatment row
 
-                            If Not IsDBNull(row.Cells(PhaseFraction).Value) And Not IsDBNull(row.Cells(days).Value) And Not IsDBNull(row.Cells(Phaselength).Value) And Not IsDBNull(row.Cells(usecolonoff).Value) And Not IsDBNull(row.Cells(comm).Value) Then
+                            If Not IsDBNull(row.Cells(colSeptic).Value) And Not IsDBNull(row.Cells(colAerobic).Value) And Not IsDBNull(row.Cells(colLagoons).Value) And Not IsDBNull(row.Cells(colDigestGas).Value) And Not IsDBNull(row.Cells(colDigestCogen).Value) Then
 
-                                Decimal.TryParse(row.Cells(PhaseFraction).Value, tempdecimal1)
-                                Decimal.TryParse(row.Cells(days).Value, tempdecimal2)
-                                Decimal.TryParse(row.Cells(Phaselength).Value, tempdecimal3)
-                                Decimal.TryParse(row.Cells(usecolonoff).Value, tempdecimal4)
-                                Decimal.TryParse(row.Cells(comm).Value, tempdecimal5)
+                                Decimal.TryParse(row.Cells(colSeptic).Value, tempdecimal1)
+                                Decimal.TryParse(row.Cells(colAerobic).Value, tempdecimal2)
+                                Decimal.TryParse(row.Cells(colLagoons).Value, tempdecimal3)
+                                Decimal.TryParse(row.Cells(colDigestGas).Value, tempdecimal4)
+                                Decimal.TryParse(row.Cells(colDigestCogen).Value, tempdecimal5)
 
                                 intSum1 = tempdecimal1 + tempdecimal2 + tempdecimal3
 
