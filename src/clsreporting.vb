@@ -1282,7 +1282,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetReportEmissionsQueryStringPart1(ByVal chemliststring As String, ByVal insertchemstring As String) As String
         Dim retvalue As String = ""
-        Dim max As Long
+        Dim SectionNumber As Long
 
         Dim s1 As String = "case " 'sectionheader
         Dim s2 As String = "case " 'rowdescription
@@ -1297,7 +1297,7 @@ Public Class clsReporting
         Dim s10 As String 'column visibility
         Dim s11 As String 'filtering info
 
-        Dim projectTypeMitigationFlag As String
+        Dim BlockCondition As String
 
         s10 = "case "
         s11 = "case "
@@ -1313,52 +1313,52 @@ Public Class clsReporting
         ' daily rows for 4 to 11, are still inserted, with null headers.
         Dim filterstring As String = "where SubModuleID between 4 and 24 or SubModuleID=99 or SubModuleID=34 "
 
-        max = 21
+        SectionNumber = 21
         ' Overall construction takes daily figures only from SubModuleID 99 and annual figures
         ' only from SubModuleIDs 4 to 11, so each season reports from one source. The nested case
         ' turns this into a 1/0 test so that it fits the same WHEN form as the other blocks.
-        projectTypeMitigationFlag = "when case when substring(coalesce(Season,''),1,1) in ('W','S') and SubModuleID=99 then 1 when substring(coalesce(Season,''),1,1) = 'A' and SubModuleID between 4 and 11 then 1 else 0 end = 1 then "
-        s1 = s1 & projectTypeMitigationFlag & "'2.1 Overall Construction'+case when substring(coalesce(Season,''),1,1) in ('W','S') then ' (Maximum Daily Emission)' else '' end "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction' "
-        s4 = s4 & projectTypeMitigationFlag & "'Year' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(cast(EmissionsYear as nvarchar),'') "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
+        BlockCondition = "when case when substring(coalesce(Season,''),1,1) in ('W','S') and SubModuleID=99 then 1 when substring(coalesce(Season,''),1,1) = 'A' and SubModuleID between 4 and 11 then 1 else 0 end = 1 then "
+        s1 = s1 & BlockCondition & "'2.1 Overall Construction'+case when substring(coalesce(Season,''),1,1) in ('W','S') then ' (Maximum Daily Emission)' else '' end "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction' "
+        s4 = s4 & BlockCondition & "'Year' "
+        s2 = s2 & BlockCondition & "coalesce(cast(EmissionsYear as nvarchar),'') "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
         ' The visibility mask gets a trailing '0' in blocks whose RowUsage is blank and '1' where
         ' it is filled, here and in every builder.
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        ' FilteringInfo is two digits of max, then the first letter of Season, then the
-        ' upper-cased MitigationFlag, with a space for each missing value. Max 21, Season 'A' and
-        ' flag 'm' give '21AM'. substring('0021',3,2) keeps the last two digits, so a max of 100
-        ' or more would be cut to its last two.
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        ' FilteringInfo is two digits of SectionNumber, then the first letter of Season, then the
+        ' upper-cased MitigationFlag, with a space for each missing value. SectionNumber 21, Season
+        ' 'A' and flag 'm' give '21AM'. substring('0021',3,2) keeps the last two digits, so a
+        ' SectionNumber of 100 or more would be cut to its last two.
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 22
-        projectTypeMitigationFlag = "when SubModuleID between 12 and 22 or SubModuleID=34 then "
-        s1 = s1 & projectTypeMitigationFlag & "'2.2 Overall Operational' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Operational' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
+        SectionNumber = 22
+        BlockCondition = "when SubModuleID between 12 and 22 or SubModuleID=34 then "
+        s1 = s1 & BlockCondition & "'2.2 Overall Operational' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Operational' "
+        s4 = s4 & BlockCondition & "'Category' "
         ' SubModuleIDs 12 to 14 are Mobile, 15 to 19 Area, 20 Energy, 21 Water and 34 Offroad. The
         ' final else covers only 22, since this block's condition admits nothing else.
-        s2 = s2 & projectTypeMitigationFlag & "case when SubModuleID between 12 and 14 then 'Mobile' when SubModuleID between 15 and 19 then 'Area' when SubModuleID=34 then 'Offroad' when SubModuleID=20 then 'Energy' when SubModuleID=21 then 'Water' else 'Waste' end "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        s2 = s2 & BlockCondition & "case when SubModuleID between 12 and 14 then 'Mobile' when SubModuleID between 15 and 19 then 'Area' when SubModuleID=34 then 'Offroad' when SubModuleID=20 then 'Energy' when SubModuleID=21 then 'Water' else 'Waste' end "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 23
-        projectTypeMitigationFlag = "when SubModuleID between 23 and 24 then "
-        s1 = s1 & projectTypeMitigationFlag & "'2.3 Vegetation' "
-        s3 = s3 & projectTypeMitigationFlag & "'Vegetation' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "case when SubModuleID=23 then 'Vegetation Land Change' else 'New Trees' end "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2E") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 23
+        BlockCondition = "when SubModuleID between 23 and 24 then "
+        s1 = s1 & BlockCondition & "'2.3 Vegetation' "
+        s3 = s3 & BlockCondition & "'Vegetation' "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "case when SubModuleID=23 then 'Vegetation Land Change' else 'New Trees' end "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2E") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         s1 = s1 & "else null end"
         s3 = s3 & "else null end"
@@ -1402,7 +1402,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetReportEmissionsQueryStringPart2(ByVal chemliststring As String, ByVal insertchemstring As String) As String
         Dim retvalue As String = ""
-        Dim max As Long
+        Dim SectionNumber As Long
 
         Dim s1 As String = "case " 'sectionheader
         Dim s2 As String = "case " 'rowdescription
@@ -1417,7 +1417,7 @@ Public Class clsReporting
         Dim s10 As String 'column visibility
         Dim s11 As String 'filtering info
 
-        Dim projectTypeMitigationFlag As String
+        Dim BlockCondition As String
 
         s10 = "case "
         s11 = "case "
@@ -1429,98 +1429,98 @@ Public Class clsReporting
         ' SubModuleIDs 34 and 99 fall outside this filter.
         Dim filterstring As String = "where SubModuleID between 4 and 24"
 
-        max = 30
-        projectTypeMitigationFlag = "when SubModuleID between 4 and 11 then "
+        SectionNumber = 30
+        BlockCondition = "when SubModuleID between 4 and 11 then "
         ' PhaseNumber is shown one higher, so phase 0 heads '3.1'. A null phase name or year makes
         ' the whole header null, because + with null yields null; a null PhaseNumber only drops
         ' the number.
-        s1 = s1 & projectTypeMitigationFlag & "'3.'+coalesce(cast(PhaseNumber+1 as nvarchar),'')+' '+clcEmissionsDetail.PhaseName+' - '+cast(EmissionsYear as nvarchar)"
+        s1 = s1 & BlockCondition & "'3.'+coalesce(cast(PhaseNumber+1 as nvarchar),'')+' '+clcEmissionsDetail.PhaseName+' - '+cast(EmissionsYear as nvarchar)"
         ' SubModuleIDs 6 and 7 are labelled Off-Site and the rest of 4 to 11 On-Site. The same
         ' split sets the last key letter.
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction '+case when SubModuleID between 6 and 7 then 'Off-Site' else 'On-Site' end "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "case when SubModuleID=5 then 'Off-Road' when SubModuleID between 8 and 9 then 'Fugitive Dust' when SubModuleID=10 then 'Archit. Coating' when SubModuleID=11 then 'Paving' else coalesce(TripType,'') end  "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction '+case when SubModuleID between 6 and 7 then 'Off-Site' else 'On-Site' end "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "case when SubModuleID=5 then 'Off-Road' when SubModuleID between 8 and 9 then 'Fugitive Dust' when SubModuleID=10 then 'Archit. Coating' when SubModuleID=11 then 'Paving' else coalesce(TripType,'') end  "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
         ' Key layout: '30', the season letter, a two-digit PhaseNumber ('00' when null), the first
         ' four characters of the year padded right with '0', the mitigation flag, then 'Z' for
         ' SubModuleIDs 6 and 7 and 'Y' otherwise. Phase 3, annual, mitigated, on-site reads
         ' '30A03', then the year, then 'MY'.
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring('00'+coalesce(cast(PhaseNumber as nvarchar),''),len('00'+coalesce(cast(PhaseNumber as nvarchar),''))-1,2)+substring(cast(EmissionsYear as nvarchar)+'0000',1,4)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1)+case when SubModuleID between 6 and 7 then 'Z' else 'Y' end "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring('00'+coalesce(cast(PhaseNumber as nvarchar),''),len('00'+coalesce(cast(PhaseNumber as nvarchar),''))-1,2)+substring(cast(EmissionsYear as nvarchar)+'0000',1,4)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1)+case when SubModuleID between 6 and 7 then 'Z' else 'Y' end "
 
-        max = 40
-        projectTypeMitigationFlag = "when SubModuleID between 12 and 14 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
+        SectionNumber = 40
+        BlockCondition = "when SubModuleID between 12 and 14 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'' "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
 
-        max = 50
-        projectTypeMitigationFlag = "when SubModuleID between 20 and 20 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(EnergyUseType,'')+' '+case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
+        SectionNumber = 50
+        BlockCondition = "when SubModuleID between 20 and 20 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'' "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "coalesce(EnergyUseType,'')+' '+case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
 
-        max = 60
-        projectTypeMitigationFlag = "when SubModuleID between 15 and 19 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
+        SectionNumber = 60
+        BlockCondition = "when SubModuleID between 15 and 19 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'' "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
 
-        max = 70
-        projectTypeMitigationFlag = "when SubModuleID between 21 and 21 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
+        SectionNumber = 70
+        BlockCondition = "when SubModuleID between 21 and 21 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'' "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
 
-        max = 80
-        projectTypeMitigationFlag = "when SubModuleID between 22 and 22 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'Category/Year' "
-        s4 = s4 & projectTypeMitigationFlag & "'' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(cast(EmissionsYear as nvarchar),'')+' '+case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
+        SectionNumber = 80
+        BlockCondition = "when SubModuleID between 22 and 22 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'Category/Year' "
+        s4 = s4 & BlockCondition & "'' "
+        s2 = s2 & BlockCondition & "coalesce(cast(EmissionsYear as nvarchar),'')+' '+case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
 
-        max = 10
-        projectTypeMitigationFlag = "when SubModuleID between 23 and 24 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'' "
-        s4 = s4 & projectTypeMitigationFlag & "'Category' "
-        s2 = s2 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
+        SectionNumber = 10
+        BlockCondition = "when SubModuleID between 23 and 24 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'' "
+        s4 = s4 & BlockCondition & "'Category' "
+        s2 = s2 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1) "
 
         s1 = s1 & "else null end"
         s3 = s3 & "else null end"
@@ -1560,7 +1560,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetReportEmissionsQueryStringPart3(ByVal chemliststring As String, ByVal insertchemstring As String) As String
         Dim retvalue As String = ""
-        Dim max As Long
+        Dim SectionNumber As Long
 
         Dim s1 As String = "case " 'sectionheader
         Dim s2 As String = "case " 'rowdescription
@@ -1575,7 +1575,7 @@ Public Class clsReporting
         Dim s10 As String 'column visibility
         Dim s11 As String 'filtering info
 
-        Dim projectTypeMitigationFlag As String
+        Dim BlockCondition As String
 
         s10 = "case "
         s11 = "case "
@@ -1587,109 +1587,109 @@ Public Class clsReporting
         ' The mobile SubModuleIDs 12 to 14 are excluded here.
         Dim filterstring As String = "where (SubModuleID between 15 and 24) or (SubModuleID = 34)"
 
-        max = 52
+        SectionNumber = 52
         ' Energy rows split by EnergyUseType into 5.2 and 5.3. An energy row with any other type,
         ' including null, matches no block and gets null headers.
-        projectTypeMitigationFlag = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'NaturalGas') then "
-        s1 = s1 & projectTypeMitigationFlag & "'5.2 Energy by Land Use - '+coalesce(EnergyUseType,'') "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(LandUseSubType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "coalesce(EnergyUseType,'')+' Use' "
+        BlockCondition = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'NaturalGas') then "
+        s1 = s1 & BlockCondition & "'5.2 Energy by Land Use - '+coalesce(EnergyUseType,'') "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "coalesce(LandUseSubType,'') "
+        s5 = s5 & BlockCondition & "coalesce(EnergyUseType,'')+' Use' "
         ' RowUsage is text cast from ElectricityUse or NaturalGasUse, so a null usage gives a null
         ' RowUsage.
-        s6 = s6 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
-        s8 = s8 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
-        s10 = s10 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        s6 = s6 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
+        s8 = s8 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
+        s10 = s10 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 53
-        projectTypeMitigationFlag = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'Electricity') then "
-        s1 = s1 & projectTypeMitigationFlag & "'5.3 Energy by Land Use - '+coalesce(EnergyUseType,'') "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(LandUseSubType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "coalesce(EnergyUseType,'')+' Use' "
-        s6 = s6 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
-        s8 = s8 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
-        s10 = s10 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 53
+        BlockCondition = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'Electricity') then "
+        s1 = s1 & BlockCondition & "'5.3 Energy by Land Use - '+coalesce(EnergyUseType,'') "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "coalesce(LandUseSubType,'') "
+        s5 = s5 & BlockCondition & "coalesce(EnergyUseType,'')+' Use' "
+        s6 = s6 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
+        s8 = s8 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
+        s10 = s10 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 62
-        projectTypeMitigationFlag = "when SubModuleID between 15 and 19 then "
-        s1 = s1 & projectTypeMitigationFlag & "'6.2 Area by SubCategory' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'SubCategory' "
-        s2 = s2 & projectTypeMitigationFlag & "case when SubModuleID=15 or SubModuleID=16 then 'Hearth' when SubModuleID=17 then 'Consumer Products' when SubModuleID=18 then 'Architectural Coating' when SubModuleID=19 then 'Landscaping' else '' end "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 62
+        BlockCondition = "when SubModuleID between 15 and 19 then "
+        s1 = s1 & BlockCondition & "'6.2 Area by SubCategory' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'SubCategory' "
+        s2 = s2 & BlockCondition & "case when SubModuleID=15 or SubModuleID=16 then 'Hearth' when SubModuleID=17 then 'Consumer Products' when SubModuleID=18 then 'Architectural Coating' when SubModuleID=19 then 'Landscaping' else '' end "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 72
-        projectTypeMitigationFlag = "when SubModuleID between 21 and 21 then "
-        s1 = s1 & projectTypeMitigationFlag & "'7.2 Water by Land Use' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(LandUseSubType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "'Indoor/Outdoor Use' "
+        SectionNumber = 72
+        BlockCondition = "when SubModuleID between 21 and 21 then "
+        s1 = s1 & BlockCondition & "'7.2 Water by Land Use' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "coalesce(LandUseSubType,'') "
+        s5 = s5 & BlockCondition & "'Indoor/Outdoor Use' "
         ' Water use is divided by 1,000,000 to match the 'Mgal' label. A null on either side
         ' blanks only that side of the indoor / outdoor text.
-        s6 = s6 & projectTypeMitigationFlag & "coalesce(cast(IndoorWaterUse/1000000 as nvarchar),'')+' / '+coalesce(cast(OutdoorWaterUse/1000000 as nvarchar),'') "
-        s8 = s8 & projectTypeMitigationFlag & "'Mgal' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        s6 = s6 & BlockCondition & "coalesce(cast(IndoorWaterUse/1000000 as nvarchar),'')+' / '+coalesce(cast(OutdoorWaterUse/1000000 as nvarchar),'') "
+        s8 = s8 & BlockCondition & "'Mgal' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 82
-        projectTypeMitigationFlag = "when SubModuleID between 22 and 22 then "
-        s1 = s1 & projectTypeMitigationFlag & "'8.2 Waste by Land Use' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(LandUseSubType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "'Waste Disposed' "
-        s6 = s6 & projectTypeMitigationFlag & "cast(SolidWasteGenerationRate as nvarchar) "
-        s8 = s8 & projectTypeMitigationFlag & "'tons' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 82
+        BlockCondition = "when SubModuleID between 22 and 22 then "
+        s1 = s1 & BlockCondition & "'8.2 Waste by Land Use' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "coalesce(LandUseSubType,'') "
+        s5 = s5 & BlockCondition & "'Waste Disposed' "
+        s6 = s6 & BlockCondition & "cast(SolidWasteGenerationRate as nvarchar) "
+        s8 = s8 & BlockCondition & "'tons' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 95
-        projectTypeMitigationFlag = "when SubModuleID between 34 and 34 then "
-        s1 = s1 & projectTypeMitigationFlag & "'' "
-        s3 = s3 & projectTypeMitigationFlag & "'UnMitigated/Mitigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Equipment Type' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(EquipmentType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 95
+        BlockCondition = "when SubModuleID between 34 and 34 then "
+        s1 = s1 & BlockCondition & "'' "
+        s3 = s3 & BlockCondition & "'UnMitigated/Mitigated' "
+        s4 = s4 & BlockCondition & "'Equipment Type' "
+        s2 = s2 & BlockCondition & "coalesce(EquipmentType,'') "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 11
-        projectTypeMitigationFlag = "when SubModuleID between 23 and 23 then "
-        s1 = s1 & projectTypeMitigationFlag & "'10.1 Vegetation Land Change' "
-        s3 = s3 & projectTypeMitigationFlag & "'Vegetation Type' "
-        s4 = s4 & projectTypeMitigationFlag & "'' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(VegetationLandUseSubType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "'Initial/Final' "
-        s6 = s6 & projectTypeMitigationFlag & "coalesce(cast(AcresBegin as nvarchar),'')+' / '+coalesce(cast(AcresEnd as nvarchar),'') "
-        s8 = s8 & projectTypeMitigationFlag & "'Acres' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        SectionNumber = 11
+        BlockCondition = "when SubModuleID between 23 and 23 then "
+        s1 = s1 & BlockCondition & "'10.1 Vegetation Land Change' "
+        s3 = s3 & BlockCondition & "'Vegetation Type' "
+        s4 = s4 & BlockCondition & "'' "
+        s2 = s2 & BlockCondition & "coalesce(VegetationLandUseSubType,'') "
+        s5 = s5 & BlockCondition & "'Initial/Final' "
+        s6 = s6 & BlockCondition & "coalesce(cast(AcresBegin as nvarchar),'')+' / '+coalesce(cast(AcresEnd as nvarchar),'') "
+        s8 = s8 & BlockCondition & "'Acres' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
         ' Vegetation keys end with a space in place of the mitigation flag, so mitigated and
         ' unmitigated rows share one key.
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+' ' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+' ' "
 
-        max = 12
-        projectTypeMitigationFlag = "when SubModuleID between 24 and 24 then "
-        s1 = s1 & projectTypeMitigationFlag & "'10.2 Net New Trees' "
-        s3 = s3 & projectTypeMitigationFlag & "'Species Class' "
-        s4 = s4 & projectTypeMitigationFlag & "'' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(BroadSpeciesClass,'') "
-        s5 = s5 & projectTypeMitigationFlag & "'Number of Trees' "
-        s6 = s6 & projectTypeMitigationFlag & "cast(NumberOfNewTrees as nvarchar) "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+' ' "
+        SectionNumber = 12
+        BlockCondition = "when SubModuleID between 24 and 24 then "
+        s1 = s1 & BlockCondition & "'10.2 Net New Trees' "
+        s3 = s3 & BlockCondition & "'Species Class' "
+        s4 = s4 & BlockCondition & "'' "
+        s2 = s2 & BlockCondition & "coalesce(BroadSpeciesClass,'') "
+        s5 = s5 & BlockCondition & "'Number of Trees' "
+        s6 = s6 & BlockCondition & "cast(NumberOfNewTrees as nvarchar) "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-1,2)+substring(coalesce(Season,'')+' ',1,1)+' ' "
 
         s1 = s1 & "else null end"
         s3 = s3 & "else null end"
@@ -1728,7 +1728,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetOffRoadEquipmentMitigation(ByVal chemliststring As String, ByVal insertchemstring As String) As String
         Dim retvalue As String = ""
-        Dim max As Long
+        Dim SectionNumber As Long
 
         Dim s1 As String = "case " 'sectionheader
         Dim s2 As String = "case " 'rowdescription
@@ -1743,7 +1743,7 @@ Public Class clsReporting
         Dim s10 As String 'column visibility
         Dim s11 As String 'filtering info
 
-        Dim projectTypeMitigationFlag As String
+        Dim BlockCondition As String
 
         s10 = "case "
         s11 = "case "
@@ -1754,19 +1754,19 @@ Public Class clsReporting
 
         Dim filterstring As String = "where (SubModuleID = 5) and (Season = 'A') "
 
-        max = 133
-        projectTypeMitigationFlag = "when SubModuleID = 5 then "
-        s1 = s1 & projectTypeMitigationFlag & "'OffRoad Equipment Mitigation'"
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction ' "
-        s4 = s4 & projectTypeMitigationFlag & "'Equipment Type' "
-        s2 = s2 & projectTypeMitigationFlag & "coalesce(EquipmentType,'') "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        SectionNumber = 133
+        BlockCondition = "when SubModuleID = 5 then "
+        s1 = s1 & BlockCondition & "'OffRoad Equipment Mitigation'"
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction ' "
+        s4 = s4 & BlockCondition & "'Equipment Type' "
+        s2 = s2 & BlockCondition & "coalesce(EquipmentType,'') "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
         ' Three-digit key: substring('00133',3,3) gives '133', followed by season and flag, as in
         ' '133AM'.
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         s1 = s1 & "else null end"
         s3 = s3 & "else null end"
@@ -1805,7 +1805,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetConstructionMitigationSummary(ByVal chemliststring As String, ByVal insertchemstring As String) As String
         Dim retvalue As String = ""
-        Dim max As Long
+        Dim SectionNumber As Long
 
         Dim s1 As String = "case " 'sectionheader
         Dim s2 As String = "case " 'rowdescription
@@ -1820,7 +1820,7 @@ Public Class clsReporting
         Dim s10 As String 'column visibility
         Dim s11 As String 'filtering info
 
-        Dim projectTypeMitigationFlag As String
+        Dim BlockCondition As String
 
         s10 = "case "
         s11 = "case "
@@ -1832,17 +1832,17 @@ Public Class clsReporting
         Dim filterstring As String = "where (SubModuleID between 4 and 11) and (Season = 'A') "
 
 
-        max = 144
-        projectTypeMitigationFlag = "when SubModuleID between 4 and 11 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Construction Mitigation Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction '+case when SubModuleID between 6 and 7 then 'Off-Site' else 'On-Site' end "
-        s4 = s4 & projectTypeMitigationFlag & "case when SubModuleID=5 then 'Off-Road' when SubModuleID between 8 and 9 then 'Fugitive Dust' when SubModuleID=10 then 'Archit. Coating' when SubModuleID=11 then 'Paving' else coalesce(TripType,'') end  "
-        s2 = s2 & projectTypeMitigationFlag & "clcEmissionsDetail.PhaseName "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 144
+        BlockCondition = "when SubModuleID between 4 and 11 then "
+        s1 = s1 & BlockCondition & "'Construction Mitigation Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated Construction '+case when SubModuleID between 6 and 7 then 'Off-Site' else 'On-Site' end "
+        s4 = s4 & BlockCondition & "case when SubModuleID=5 then 'Off-Road' when SubModuleID between 8 and 9 then 'Fugitive Dust' when SubModuleID=10 then 'Archit. Coating' when SubModuleID=11 then 'Paving' else coalesce(TripType,'') end  "
+        s2 = s2 & BlockCondition & "clcEmissionsDetail.PhaseName "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         s1 = s1 & "else null end"
         s3 = s3 & "else null end"
@@ -1881,7 +1881,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetOperationalSummary(ByVal chemliststring As String, ByVal insertchemstring As String) As String
         Dim retvalue As String = ""
-        Dim max As Long
+        Dim SectionNumber As Long
 
         Dim s1 As String = "case " 'sectionheader
         Dim s2 As String = "case " 'rowdescription
@@ -1896,7 +1896,7 @@ Public Class clsReporting
         Dim s10 As String 'column visibility
         Dim s11 As String 'filtering info
 
-        Dim projectTypeMitigationFlag As String
+        Dim BlockCondition As String
 
         s10 = "case "
         s11 = "case "
@@ -1907,127 +1907,127 @@ Public Class clsReporting
 
         Dim filterstring As String = "where (SubModuleID between 12 and 22) and (Season = 'A') "
 
-        max = 155
-        projectTypeMitigationFlag = "when SubModuleID between 12 and 14 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'' "
-        s2 = s2 & projectTypeMitigationFlag & "'Mobile' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 155
+        BlockCondition = "when SubModuleID between 12 and 14 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'' "
+        s2 = s2 & BlockCondition & "'Mobile' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 156
-        projectTypeMitigationFlag = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'NaturalGas') then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "'Energy Natural Gas' "
-        s5 = s5 & projectTypeMitigationFlag & "coalesce(EnergyUseType,'')+' Use' "
-        s6 = s6 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
-        s8 = s8 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
-        s10 = s10 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 156
+        BlockCondition = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'NaturalGas') then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "'Energy Natural Gas' "
+        s5 = s5 & BlockCondition & "coalesce(EnergyUseType,'')+' Use' "
+        s6 = s6 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
+        s8 = s8 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
+        s10 = s10 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 157
-        projectTypeMitigationFlag = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'Electricity') then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "'Energy Electricity' "
-        s5 = s5 & projectTypeMitigationFlag & "coalesce(EnergyUseType,'')+' Use' "
-        s6 = s6 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
-        s8 = s8 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
-        s10 = s10 & projectTypeMitigationFlag & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 157
+        BlockCondition = "when (SubModuleID between 20 and 20) and (coalesce(EnergyUseType,'')= 'Electricity') then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "'Energy Electricity' "
+        s5 = s5 & BlockCondition & "coalesce(EnergyUseType,'')+' Use' "
+        s6 = s6 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then cast(ElectricityUse as nvarchar) else cast(NaturalGasUse as nvarchar) end "
+        s8 = s8 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then 'kWh/yr' else 'kBTU/yr' end "
+        s10 = s10 & BlockCondition & "case when coalesce(EnergyUseType,'')='Electricity' then " & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & " else " & ConvertChemsToFieldVisibility("ALL") & " end + '1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 158
+        SectionNumber = 158
         ' Hearth covers SubModuleIDs 15 and 16 together.
-        projectTypeMitigationFlag = "when (SubModuleID = 15) or (SubModuleID = 16) then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'SubCategory' "
-        s2 = s2 & projectTypeMitigationFlag & "'Hearth' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        BlockCondition = "when (SubModuleID = 15) or (SubModuleID = 16) then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'SubCategory' "
+        s2 = s2 & BlockCondition & "'Hearth' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 159
-        projectTypeMitigationFlag = "when SubModuleID = 17 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'SubCategory' "
-        s2 = s2 & projectTypeMitigationFlag & "'Consumer Products' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 159
+        BlockCondition = "when SubModuleID = 17 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'SubCategory' "
+        s2 = s2 & BlockCondition & "'Consumer Products' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 190
-        projectTypeMitigationFlag = "when SubModuleID = 18 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'SubCategory' "
-        s2 = s2 & projectTypeMitigationFlag & "'Architectural Coating' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 190
+        BlockCondition = "when SubModuleID = 18 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'SubCategory' "
+        s2 = s2 & BlockCondition & "'Architectural Coating' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
 
-        max = 191
-        projectTypeMitigationFlag = "when SubModuleID = 19 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'SubCategory' "
-        s2 = s2 & projectTypeMitigationFlag & "'Lanscaping' "
-        s5 = s5 & projectTypeMitigationFlag & "'' "
-        s6 = s6 & projectTypeMitigationFlag & "'' "
-        s8 = s8 & projectTypeMitigationFlag & "'' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 191
+        BlockCondition = "when SubModuleID = 19 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'SubCategory' "
+        s2 = s2 & BlockCondition & "'Lanscaping' "
+        s5 = s5 & BlockCondition & "'' "
+        s6 = s6 & BlockCondition & "'' "
+        s8 = s8 & BlockCondition & "'' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("ALL") & "+'0' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 192
-        projectTypeMitigationFlag = "when SubModuleID between 21 and 21 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "'Water Indoor' "
-        s5 = s5 & projectTypeMitigationFlag & "'Indoor/Outdoor Use' "
-        s6 = s6 & projectTypeMitigationFlag & "coalesce(cast(IndoorWaterUse/1000000 as nvarchar),'') "
-        s8 = s8 & projectTypeMitigationFlag & "'Mgal' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 192
+        BlockCondition = "when SubModuleID between 21 and 21 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "'Water Indoor' "
+        s5 = s5 & BlockCondition & "'Indoor/Outdoor Use' "
+        s6 = s6 & BlockCondition & "coalesce(cast(IndoorWaterUse/1000000 as nvarchar),'') "
+        s8 = s8 & BlockCondition & "'Mgal' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 193
-        projectTypeMitigationFlag = "when SubModuleID between 21 and 21 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "'Water Outdoor' "
-        s5 = s5 & projectTypeMitigationFlag & "'Indoor/Outdoor Use' "
-        s6 = s6 & projectTypeMitigationFlag & "coalesce(cast(OutdoorWaterUse/1000000 as nvarchar),'') "
-        s8 = s8 & projectTypeMitigationFlag & "'Mgal' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 193
+        BlockCondition = "when SubModuleID between 21 and 21 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "'Water Outdoor' "
+        s5 = s5 & BlockCondition & "'Indoor/Outdoor Use' "
+        s6 = s6 & BlockCondition & "coalesce(cast(OutdoorWaterUse/1000000 as nvarchar),'') "
+        s8 = s8 & BlockCondition & "'Mgal' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
-        max = 194
-        projectTypeMitigationFlag = "when SubModuleID between 22 and 22 then "
-        s1 = s1 & projectTypeMitigationFlag & "'Operational Percent Reduction Summary' "
-        s3 = s3 & projectTypeMitigationFlag & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
-        s4 = s4 & projectTypeMitigationFlag & "'Land Use' "
-        s2 = s2 & projectTypeMitigationFlag & "'Solid Waste' "
-        s5 = s5 & projectTypeMitigationFlag & "'Waste Disposed' "
-        s6 = s6 & projectTypeMitigationFlag & "cast(SolidWasteGenerationRate as nvarchar) "
-        s8 = s8 & projectTypeMitigationFlag & "'tons' "
-        s10 = s10 & projectTypeMitigationFlag & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
-        s11 = s11 & projectTypeMitigationFlag & "substring('00" & max & "',len('00" & max & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
+        SectionNumber = 194
+        BlockCondition = "when SubModuleID between 22 and 22 then "
+        s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
+        s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
+        s4 = s4 & BlockCondition & "'Land Use' "
+        s2 = s2 & BlockCondition & "'Solid Waste' "
+        s5 = s5 & BlockCondition & "'Waste Disposed' "
+        s6 = s6 & BlockCondition & "cast(SolidWasteGenerationRate as nvarchar) "
+        s8 = s8 & BlockCondition & "'tons' "
+        s10 = s10 & BlockCondition & ConvertChemsToFieldVisibility("CO2,CH4,N2O,CO2E") & "+'1' "
+        s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         s1 = s1 & "else null end"
         s3 = s3 & "else null end"
