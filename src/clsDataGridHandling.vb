@@ -267,15 +267,15 @@ Partial Public Class clsDataGridHandling
         Dim Phase_StartDate As Integer
         Dim Phase_EndDate As Integer
         Dim Phase_Type As Integer
-        Dim SendTable() As Long
-        Dim Inserting As Boolean
+        Dim KeptLineIDs() As Long
+        Dim IsDeleted As Boolean
         Dim J As Long
         Dim H As Long
         Dim I As Long
         Dim K As Integer
         Dim ExistingPhaseNames() As String
         Dim ExistingPhaseNumbers() As String
-        Dim NewLineID() As String
+        Dim DeletedLineIDs() As String
         Dim CheckCount As Long
         Dim sSQL As String
         Dim DataGridViewIdx As Long = IIf(SubModule.RequiresSeason = True, IIf(gSeason = "A", 1, IIf(gSeason = "S", 2, 3)), 1)
@@ -285,8 +285,8 @@ Partial Public Class clsDataGridHandling
 
             If SubModule.DataGrid(DataGridViewIdx) IsNot Nothing Then
                 Dim PrevPhaseName As String = ""
-                Dim EquipType As String = ""
-                Dim PhaseDate As String = ""
+                Dim BlankPhaseTypeLine As String = ""
+                Dim BlankDatePhaseName As String = ""
 
                 If SubModule.DataTableName = "tblConstructionPhase" Or SubModule.FiltersByPhase = True Then
                     ColumnCount = 0
@@ -338,16 +338,16 @@ Partial Public Class clsDataGridHandling
                                 PrevPhaseName = "Line " & CheckCount
                             End If
                             If (row.Cells(Phase_Type).Value & "") = "" And Not row.IsNewRow Then
-                                EquipType = "Line " & CheckCount
+                                BlankPhaseTypeLine = "Line " & CheckCount
                             End If
 
-                            If PrevPhaseName <> "" Or EquipType <> "" Then
+                            If PrevPhaseName <> "" Or BlankPhaseTypeLine <> "" Then
                                 Exit For
                             End If
                             row.Cells(Phase_Number).Value = CheckCount
                             row.Cells(Phase_Number).DataGridView.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
                             If (row.Cells(Phase_StartDate).Value & "") = "" Or Not IsDate(row.Cells(Phase_StartDate).Value & "") Or (row.Cells(Phase_EndDate).Value & "") = "" Or Not IsDate(row.Cells(Phase_EndDate).Value & "") Then
-                                PhaseDate = ExistingPhaseNames(CheckCount)
+                                BlankDatePhaseName = ExistingPhaseNames(CheckCount)
                                 Exit For
                             End If
                         End If
@@ -508,7 +508,7 @@ Partial Public Class clsDataGridHandling
                 End Select
 
 
-                If queries.GetGridReadToTableQueryStrings(SubModule, sSQLArray, SendTable) = True Then
+                If queries.GetGridReadToTableQueryStrings(SubModule, sSQLArray, KeptLineIDs) = True Then
                     If SubModule.DataGrid(DataGridViewIdx).Rows.Count = 1 And SubModule.DataTableName = "tblConstructionPhase" Then
                         MsgBox("CalEEMod requires you to have at least one construction phase. It can have a phase length of 0 days.", MsgBoxStyle.Critical)
                         Exit Function
@@ -518,12 +518,12 @@ Partial Public Class clsDataGridHandling
                         MsgBox("Duplicate or Blank Phase Names are not allowed (" & PrevPhaseName & ").")
                         Exit Function
                     End If
-                    If EquipType <> "" And Not (EquipType = "Line " & SubModule.DataGrid(DataGridViewIdx).Rows.Count And sSQLArray(SubModule.DataGrid(DataGridViewIdx).Rows.Count) = "") Then
-                        MsgBox("Blank Phase Types are not allowed (" & EquipType & ").")
+                    If BlankPhaseTypeLine <> "" And Not (BlankPhaseTypeLine = "Line " & SubModule.DataGrid(DataGridViewIdx).Rows.Count And sSQLArray(SubModule.DataGrid(DataGridViewIdx).Rows.Count) = "") Then
+                        MsgBox("Blank Phase Types are not allowed (" & BlankPhaseTypeLine & ").")
                         Exit Function
                     End If
-                    If PhaseDate <> "" Then
-                        MsgBox("Blank Dates are not allowed (" & PhaseDate & ") since Emissions are totalled by year.")
+                    If BlankDatePhaseName <> "" Then
+                        MsgBox("Blank Dates are not allowed (" & BlankDatePhaseName & ") since Emissions are totalled by year.")
                         Exit Function
                     End If
                     For I = 1 To UBound(sSQLArray)
@@ -533,14 +533,14 @@ Partial Public Class clsDataGridHandling
                     RowCount = 0
                     J = 1
 
-                    ReDim NewLineID(UBound(SubModule.OriginalLineIDs))
-                    Do While J <= UBound(SubModule.OriginalLineIDs) 'for each original record check whether there is a SendTable record
-                        Inserting = True
-                        For K = 1 To UBound(SendTable)
-                            If SendTable(K) = SubModule.OriginalLineIDs(J) Then
-                                Inserting = False
-                                Do While J <= UBound(SubModule.OriginalLineIDs) And K <= UBound(SendTable)
-                                    If SendTable(K) <> SubModule.OriginalLineIDs(J) Then
+                    ReDim DeletedLineIDs(UBound(SubModule.OriginalLineIDs))
+                    Do While J <= UBound(SubModule.OriginalLineIDs) 'for each original record check whether there is a KeptLineIDs record
+                        IsDeleted = True
+                        For K = 1 To UBound(KeptLineIDs)
+                            If KeptLineIDs(K) = SubModule.OriginalLineIDs(J) Then
+                                IsDeleted = False
+                                Do While J <= UBound(SubModule.OriginalLineIDs) And K <= UBound(KeptLineIDs)
+                                    If KeptLineIDs(K) <> SubModule.OriginalLineIDs(J) Then
                                         Exit Do
                                     End If
                                     K = K + 1
@@ -549,14 +549,14 @@ Partial Public Class clsDataGridHandling
                                 Exit For
                             End If
                         Next K
-                        If Inserting = True Then 'add to the delete list
+                        If IsDeleted = True Then 'add to the delete list
                             RowCount += 1
-                            NewLineID(RowCount) = SubModule.OriginalLineIDs(J)
+                            DeletedLineIDs(RowCount) = SubModule.OriginalLineIDs(J)
                             J += 1
                         End If
                     Loop
-                    ReDim Preserve NewLineID(RowCount)
-                    SortString = Mid(Join(NewLineID, ","), 2)
+                    ReDim Preserve DeletedLineIDs(RowCount)
+                    SortString = Mid(Join(DeletedLineIDs, ","), 2)
                     queries.GetDeleteLinesQueryStrings(SubModule, SortString, sSQLArray)
                     For I = 1 To UBound(sSQLArray)
                         queries.RunQuery(sSQLArray(I))

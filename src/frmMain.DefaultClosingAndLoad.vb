@@ -28,7 +28,7 @@ Partial Public Class frmMain
         Dim sql As String
         Dim ColumnIndex As Integer
         Dim ColumnHeader As String
-        Dim maxColumnIndex As Integer
+        Dim defaultColumnIndex As Integer
         Dim lookupvalues() As String
         Dim sTable As DataTable = New DataTable
         Dim thisctl As Control
@@ -36,7 +36,7 @@ Partial Public Class frmMain
         Dim btn As Button
         Dim colValue As String
         Dim curDataRow As DataRow
-        Dim estimatedAllControls() As String
+        Dim defaultControlNames() As String
         Dim rowIndex As Integer
         Dim dgv As DataGridView
         Dim lastCell As DataGridViewCell
@@ -81,7 +81,7 @@ Partial Public Class frmMain
                 'loop through all columns of table to find the column index of the default column
                 For Each DataGridColumn In dgv.Columns
                     If DataGridColumn.Tag = "Default" & ColumnHeader Then
-                        maxColumnIndex = DataGridColumn.Index
+                        defaultColumnIndex = DataGridColumn.Index
                         SelectionChanged = True
                         Exit For
                     End If
@@ -198,15 +198,15 @@ Partial Public Class frmMain
                                         ' the default column that had focus, in the matched
                                         ' submodule, on all rows. A single-field reset also needs
                                         ' the focused row.
-                                        If (bPromptColumns Or (ChangeAllColumns And maxColumnIndex = DataGridColumn.Index And curSubModule = LastModuleSet)) Or (bCurColumnOnly And maxColumnIndex = DataGridColumn.Index And rowIndex = newRow.Index And curSubModule = LastModuleSet) Then
+                                        If (bPromptColumns Or (ChangeAllColumns And defaultColumnIndex = DataGridColumn.Index And curSubModule = LastModuleSet)) Or (bCurColumnOnly And defaultColumnIndex = DataGridColumn.Index And rowIndex = newRow.Index And curSubModule = LastModuleSet) Then
                                             ' In the column and single-field modes this already
                                             ' holds the same value. In a full reset it follows
                                             ' each default column in turn.
-                                            maxColumnIndex = DataGridColumn.Index
+                                            defaultColumnIndex = DataGridColumn.Index
                                             ColumnIndex = dgvColumn.Index
                                             ' Reads the default column's value. Appending "" turns
                                             ' an empty cell into "" instead of Nothing.
-                                            colValue = newRow.Cells(maxColumnIndex).Value & ""
+                                            colValue = newRow.Cells(defaultColumnIndex).Value & ""
                                             sql = queries.GetFieldsAffectedByDropDownQueryString(gSubModule(gActiveSubModules(curSubModule)), dgvColumn.Tag, "", True)
                                             'populate sTable with the properties to set this value
                                             queries.RunQuery(sql, sTable)
@@ -246,14 +246,14 @@ Partial Public Class frmMain
                 'handle no grid situation (text fields and calendars mostly but also named columns)
                 'handle all controls on this tab that are not grids (for this sub module only)
 
-                queries.GetListOfDefaultControlNames(gSubModule(gActiveSubModules(curSubModule)).DataTableName, estimatedAllControls)
-                For ColumnIndex = 1 To UBound(estimatedAllControls) 'range through all controls on the form
+                queries.GetListOfDefaultControlNames(gSubModule(gActiveSubModules(curSubModule)).DataTableName, defaultControlNames)
+                For ColumnIndex = 1 To UBound(defaultControlNames) 'range through all controls on the form
 
 
                     ' Stripping "Default" gives the value control, e.g. "txtDefaultAcres" gives
                     ' "txtAcres".
-                    thisctl = GetControlByName(Replace(estimatedAllControls(ColumnIndex), "Default", "")) 'PPP ctlname gets set here
-                    ctl = GetControlByName(Replace(estimatedAllControls(ColumnIndex), "cbx", "txt"))
+                    thisctl = GetControlByName(Replace(defaultControlNames(ColumnIndex), "Default", "")) 'PPP ctlname gets set here
+                    ctl = GetControlByName(Replace(defaultControlNames(ColumnIndex), "cbx", "txt"))
                     ' In single-field mode ColumnHeader still holds the name taken from the
                     ' focused text box, so only that control matches. Every name in the list must
                     ' resolve to a control on the form.
