@@ -55,33 +55,33 @@ Partial Public Class clsCalculations
             Dim dr As DataRow
             sql = "select distinct [Date] from clcDates order by [Date]"
             queries.RunQuery(sql, dtUniqueChems)
-            Dim InactiveDays() As String
+            Dim BoundaryDates() As String
             Dim j As Long = 0
             ' Sized to Rows.Count and filled from index 1, so slot 0 stays unused and j ends equal
             ' to the row count.
-            ReDim InactiveDays(dtUniqueChems.Rows.Count)
+            ReDim BoundaryDates(dtUniqueChems.Rows.Count)
             For Each dr In dtUniqueChems.Rows
                 j += 1
-                InactiveDays(j) = CDate(dr("Date")).ToString("yyyy/MM/dd")
+                BoundaryDates(j) = CDate(dr("Date")).ToString("yyyy/MM/dd")
             Next
             Dim i3 As Long
             ' Runs from 2 to j-1 so that i3-1 and i3+1 always exist. The first and last dates are
             ' always Jan 1 of the first year and Dec 31 of the last year.
             For i3 = 2 To j - 1
                 'at the start of the IDOF period are weekend days, add the start week date
-                If DateDiff(DateInterval.Day, CDate(InactiveDays(i3)), CDate(InactiveDays(i3 + 1))) = 1 And DateDiff(DateInterval.Day, CDate(InactiveDays(i3 - 1)), CDate(InactiveDays(i3))) = 1 Then
+                If DateDiff(DateInterval.Day, CDate(BoundaryDates(i3)), CDate(BoundaryDates(i3 + 1))) = 1 And DateDiff(DateInterval.Day, CDate(BoundaryDates(i3 - 1)), CDate(BoundaryDates(i3))) = 1 Then
                     sql = "insert into clcPhaseDateBreakdown (PhaseName,StartDate,EndDate) " & _
-                       "select distinct PhaseName,'" & InactiveDays(i3) & "','" & InactiveDays(i3) & "' " & _
-                       "from tblConstructionPhase where cast('" & InactiveDays(i3) & "' as datetime) between PhaseStartDate and PhaseEndDate and PhaseEndDate is not null and PhaseStartDate is not null and coalesce(PhaseName,'')<>''"
+                       "select distinct PhaseName,'" & BoundaryDates(i3) & "','" & BoundaryDates(i3) & "' " & _
+                       "from tblConstructionPhase where cast('" & BoundaryDates(i3) & "' as datetime) between PhaseStartDate and PhaseEndDate and PhaseEndDate is not null and PhaseStartDate is not null and coalesce(PhaseName,'')<>''"
                     queries.RunQuery(sql, Nothing)
-                ElseIf DateDiff(DateInterval.Day, CDate(InactiveDays(i3)), CDate(InactiveDays(i3 + 1))) = 1 Then
+                ElseIf DateDiff(DateInterval.Day, CDate(BoundaryDates(i3)), CDate(BoundaryDates(i3 + 1))) = 1 Then
                     'at the edge of the weekend no action is needed
                 Else
                     ' Requiring both ends inside the phase keeps only phases active for the whole
                     ' window. The sums below then total the phases running at the same time.
                     sql = "insert into clcPhaseDateBreakdown (PhaseName,StartDate,EndDate) " & _
-                       "select distinct PhaseName,'" & InactiveDays(i3) & "','" & InactiveDays(i3 + 1) & "' " & _
-                       "from tblConstructionPhase where cast('" & InactiveDays(i3) & "' as datetime) between PhaseStartDate and PhaseEndDate and cast('" & InactiveDays(i3 + 1) & "' as datetime) between PhaseStartDate and PhaseEndDate and PhaseEndDate is not null and PhaseStartDate is not null and coalesce(PhaseName,'')<>''"
+                       "select distinct PhaseName,'" & BoundaryDates(i3) & "','" & BoundaryDates(i3 + 1) & "' " & _
+                       "from tblConstructionPhase where cast('" & BoundaryDates(i3) & "' as datetime) between PhaseStartDate and PhaseEndDate and cast('" & BoundaryDates(i3 + 1) & "' as datetime) between PhaseStartDate and PhaseEndDate and PhaseEndDate is not null and PhaseStartDate is not null and coalesce(PhaseName,'')<>''"
                     queries.RunQuery(sql, Nothing)
                 End If
             Next

@@ -882,7 +882,7 @@ Partial Public Class clsDataGridHandling
         Dim LookupValuesForChangedRows() As String
         Dim TextField As String
         Dim ValueField As String
-        Dim cbxText As String
+        Dim triggerFieldName As String
         Dim sSQL As String
         Dim TempDt As New DataTable
         Dim tblLookupsWithNamesToFill As New DataTable
@@ -911,20 +911,20 @@ Partial Public Class clsDataGridHandling
             gForcingAllDefaultsSourceTable = "" 'we start at the appropriate place that has either changed for the given user input field or we force all defaults globally
             gForcingTripCountDefaultsSourceTable = ""
             If gImportingDataFromFile = False Then
-                Dim VMTCalcCount As Long
+                Dim activeIndex As Long
                 Select Case gSubModule(gMainSubmoduleOnPage).DataTableName
                     Case "tblProjectCharacteristics", "tblLandUse"
-                        For VMTCalcCount = 1 To UBound(gActiveSubModules)
-                            If onScreenOnly = True Or subModule.DataTableName = gSubModule(gActiveSubModules(VMTCalcCount)).DataTableName Then
-                                gForcingAllDefaultsSourceTable = gSubModule(gActiveSubModules(VMTCalcCount)).DataTableName
+                        For activeIndex = 1 To UBound(gActiveSubModules)
+                            If onScreenOnly = True Or subModule.DataTableName = gSubModule(gActiveSubModules(activeIndex)).DataTableName Then
+                                gForcingAllDefaultsSourceTable = gSubModule(gActiveSubModules(activeIndex)).DataTableName
                             End If
-                        Next VMTCalcCount
+                        Next activeIndex
                     Case "tblOffRoadEquipment", "tblDemolition", "tblGrading"
-                        For VMTCalcCount = 1 To UBound(gActiveSubModules)
-                            If subModule.DataTableName = gSubModule(gActiveSubModules(VMTCalcCount)).DataTableName Then
-                                gForcingTripCountDefaultsSourceTable = gSubModule(gActiveSubModules(VMTCalcCount)).DataTableName
+                        For activeIndex = 1 To UBound(gActiveSubModules)
+                            If subModule.DataTableName = gSubModule(gActiveSubModules(activeIndex)).DataTableName Then
+                                gForcingTripCountDefaultsSourceTable = gSubModule(gActiveSubModules(activeIndex)).DataTableName
                             End If
-                        Next VMTCalcCount
+                        Next activeIndex
                 End Select
                 gForcingNoNewEquipmentRecords = (gSubModule(gMainSubmoduleOnPage).DataTableName = "tblOffRoadEquipment")
             Else
@@ -948,21 +948,21 @@ Partial Public Class clsDataGridHandling
         End If
 
         If cascadingFieldName <> "" Then
-            cbxText = cascadingFieldName
+            triggerFieldName = cascadingFieldName
         Else
             If dataGridViewCell IsNot Nothing Then
-                cbxText = DataGridRow.Cells(dataGridViewCell.ColumnIndex).OwningColumn.Tag
+                triggerFieldName = DataGridRow.Cells(dataGridViewCell.ColumnIndex).OwningColumn.Tag
             Else
                 If control Is Nothing = False Then
-                    cbxText = Mid(control.Name, 4)
+                    triggerFieldName = Mid(control.Name, 4)
                 Else
-                    cbxText = ""
+                    triggerFieldName = ""
                 End If
             End If
         End If
 
-        If gFieldsWithDependents.Contains(cbxText) Or cbxText = "" Or cbxText = "ConstantsOnly" Then 'only cascade when there is something to cascade to
-            sSQL = queries.GetFieldsAffectedByDropDownQueryString(subModule, cbxText, "", False)
+        If gFieldsWithDependents.Contains(triggerFieldName) Or triggerFieldName = "" Or triggerFieldName = "ConstantsOnly" Then 'only cascade when there is something to cascade to
+            sSQL = queries.GetFieldsAffectedByDropDownQueryString(subModule, triggerFieldName, "", False)
             queries.RunQuery(sSQL, TempDt)
         Else
             sSQL = ""
@@ -976,8 +976,8 @@ Partial Public Class clsDataGridHandling
         For Each MyRow In TempDt.Rows
             If DataGridRow IsNot Nothing Then dataGridViewCell = DataGridRow.Cells(ColIndex)
             Dim LookupValues() As String
-            queries.GetLookupValuesForDefaultOrDropDown(MyRow, dataGridViewCell, DataGridRow, (cbxText = "") Or Not (onScreenOnly), LookupValues)
-            If cbxText <> "" And onScreenOnly = True Then 'get all the field's dropdowns and defaults
+            queries.GetLookupValuesForDefaultOrDropDown(MyRow, dataGridViewCell, DataGridRow, (triggerFieldName = "") Or Not (onScreenOnly), LookupValues)
+            If triggerFieldName <> "" And onScreenOnly = True Then 'get all the field's dropdowns and defaults
                 sSQL = queries.GetOnScreenDropDownsAndDefaultsQueryString(MyRow("dropdowntypename"))
                 queries.RunQuery(sSQL, tblLookupsWithNamesToFill)
                 For Each lookupcolumn In tblLookupsWithNamesToFill.Rows
@@ -1064,8 +1064,8 @@ Partial Public Class clsDataGridHandling
                     If NothingPerformedAtThisGroupingYet = True Then  'need to perform the LookupValuesTable update
                         frmMain.lblWaitMessage.Text = "Cascading Defaults to " & MyRow("DataFieldName") & IIf(DefaultValueSourceCells(J)("defaultvaluegrouping") & "" <> "", " and related", "")
                         frmMain.lblWaitMessage.Refresh()
-                        queries.GetOffScreenDefaultValueLookupStrings(Not (onScreenOnly) Or subModule.SubModuleID = 0 And cbxText = "", DefaultValueSourceCells, LookupValuesForChangedRows, DefaultValueLookupStrings)
-                        queries.PerformOffScreenDefaultValueLookups(Not (onScreenOnly) Or Not (subModule.SubModuleID = 0 And cbxText = ""), dataGridViewCell, control, DefaultValueLookupStrings)
+                        queries.GetOffScreenDefaultValueLookupStrings(Not (onScreenOnly) Or subModule.SubModuleID = 0 And triggerFieldName = "", DefaultValueSourceCells, LookupValuesForChangedRows, DefaultValueLookupStrings)
+                        queries.PerformOffScreenDefaultValueLookups(Not (onScreenOnly) Or Not (subModule.SubModuleID = 0 And triggerFieldName = ""), dataGridViewCell, control, DefaultValueLookupStrings)
                     End If
                     HighestLookupValuesUpperBound = 0
                     ReDim DefaultValueSourceCells(HighestLookupValuesUpperBound)
@@ -1090,8 +1090,8 @@ Partial Public Class clsDataGridHandling
             If NothingPerformedAtThisGroupingYet = True Then  'need to perform the LookupValuesTable update
                 frmMain.lblWaitMessage.Text = "Cascading Defaults to " & MyRow("DataFieldName") & IIf(DefaultValueSourceCells(J)("defaultvaluegrouping") & "" <> "", " and related", "")
                 frmMain.lblWaitMessage.Refresh()
-                queries.GetOffScreenDefaultValueLookupStrings(Not (onScreenOnly) Or subModule.SubModuleID = 0 And cbxText = "", DefaultValueSourceCells, LookupValuesForChangedRows, DefaultValueLookupStrings)
-                queries.PerformOffScreenDefaultValueLookups(Not (onScreenOnly) Or Not (subModule.SubModuleID = 0 And cbxText = ""), dataGridViewCell, control, DefaultValueLookupStrings)
+                queries.GetOffScreenDefaultValueLookupStrings(Not (onScreenOnly) Or subModule.SubModuleID = 0 And triggerFieldName = "", DefaultValueSourceCells, LookupValuesForChangedRows, DefaultValueLookupStrings)
+                queries.PerformOffScreenDefaultValueLookups(Not (onScreenOnly) Or Not (subModule.SubModuleID = 0 And triggerFieldName = ""), dataGridViewCell, control, DefaultValueLookupStrings)
             End If
         End If
         If onScreenOnly = True And OwningGridView IsNot Nothing Then

@@ -24,7 +24,7 @@ Partial Public Class clsQueries
         Dim foundcount As Long
         Dim srcrow As DataRow
         Dim fldsall As String
-        Dim skipfields As String
+        Dim joinkeyfields As String
         Dim t As String
         Dim n As String
         Dim cid As Long
@@ -37,7 +37,7 @@ Partial Public Class clsQueries
 
         ' The leading and trailing commas let lookups test ",Name," for whole names. Key columns
         ' named here get a join to their data table even without an index field.
-        skipfields = ",PhaseNumber,Season,AreaCoatingYear,TotalLotAcreage,WorkerTripFactor,DemolitionTons,PhaseStartDate,PhaseType,LandUseType,LandUseSubType,ProjectSetting,FireplacesLandUseSubType,WoodstovesLandUseSubType,EMFAC_ID,VehicleTripsLandUseSubType,WaterLandUseSubType,EnergyUseLandUseSubType,SolidWasteLandUseSubType,OffRoadEquipmentType,ConstMitigationEquipmentType,DemolitionSizeMetric,MaterialImported,OffRoadEquipmentUnitAmount,"
+        joinkeyfields = ",PhaseNumber,Season,AreaCoatingYear,TotalLotAcreage,WorkerTripFactor,DemolitionTons,PhaseStartDate,PhaseType,LandUseType,LandUseSubType,ProjectSetting,FireplacesLandUseSubType,WoodstovesLandUseSubType,EMFAC_ID,VehicleTripsLandUseSubType,WaterLandUseSubType,EnergyUseLandUseSubType,SolidWasteLandUseSubType,OffRoadEquipmentType,ConstMitigationEquipmentType,DemolitionSizeMetric,MaterialImported,OffRoadEquipmentUnitAmount,"
 
         ' Starting with 0 keeps the "not in" list valid when nothing else is added. When
         ' DoAllSubModules is False, fields of the active submodules are excluded.
@@ -342,12 +342,12 @@ Partial Public Class clsQueries
 
                         ' A table is joined only if it is a submodule table listed in sourcetables
                         ' and is not the lookup itself. Only key slots with an index field, or
-                        ' with a name in skipfields, qualify.
+                        ' with a name in joinkeyfields, qualify.
                         If InStr(1, deflookupstrings(varnum).sourcetables & ",", "," & gSubModule(kkkk).DataTableName & ",") <> 0 Then
                             If gSubModule(kkkk).DataTableName <> ddinforow(i).Item("sourcetablename") Then
                                 ci = ""
                                 For cid = 1 To 7
-                                    If gSubModule(kkkk).DataTableName = ddinforow(i).Item("datatablename" & cid) & "" And (ddinforow(i).Item("IndexFieldName" & cid) & "" <> "" Or InStr(1, skipfields, "," & ddinforow(i).Item("DataFieldName" & cid) & ",") <> 0) Then
+                                    If gSubModule(kkkk).DataTableName = ddinforow(i).Item("datatablename" & cid) & "" And (ddinforow(i).Item("IndexFieldName" & cid) & "" <> "" Or InStr(1, joinkeyfields, "," & ddinforow(i).Item("DataFieldName" & cid) & ",") <> 0) Then
                                         If ci = "" Then
                                             If ddinforow(i).Item("IndexFieldName" & cid) & "" = "" Then
                                                 ' Each join wraps the joins built so far in
@@ -454,13 +454,13 @@ Partial Public Class clsQueries
                             If gSubModule(kkkk).DataTableName <> srcrow.Item("datatablename") Then
                                 ci = ""
                                 For cid = 1 To 7
-                                    If gSubModule(kkkk).DataTableName = ddinforow(i).Item("datatablename" & cid) & "" And (ddinforow(i).Item("IndexFieldName" & cid) & "" <> "" Or InStr(1, skipfields, "," & ddinforow(i).Item("DataFieldName" & cid) & ",") <> 0) Then
+                                    If gSubModule(kkkk).DataTableName = ddinforow(i).Item("datatablename" & cid) & "" And (ddinforow(i).Item("IndexFieldName" & cid) & "" <> "" Or InStr(1, joinkeyfields, "," & ddinforow(i).Item("DataFieldName" & cid) & ",") <> 0) Then
                                         If ci = "" Then
                                             deflookupstrings(varnum).destjoinstring = "(" & deflookupstrings(varnum).destjoinstring & " left join " & ddinforow(i).Item("datatablename" & cid) & " on 1=1 "
                                             ' The subtype column name is built from the table name
                                             ' minus "tbl". A table tblX is joined on
                                             ' tblX.XLandUseSubType, which matches the pattern of
-                                            ' the subtype names in skipfields.
+                                            ' the subtype names in joinkeyfields.
                                             If ddinforow(i).Item("datafieldname" & cid) & "" = "LandUseType" And DT3X <> "" Then
                                                 deflookupstrings(varnum).destjoinstring = deflookupstrings(varnum).destjoinstring & "and tblLandUse.LandUseSubType=" & DT3X & "." & Replace(DT3X, "tbl", "", 1) & "LandUseSubType "
                                             End If

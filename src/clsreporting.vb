@@ -2068,7 +2068,7 @@ Public Class clsReporting
     ''' </summary>
     Friend Function GetChemTotalsString(ByRef insertChemStringWithDisplayFormat As String, ByVal displayFormat As String) As String
         Dim activechems() As String
-        Dim tblpolicies As New DataTable
+        Dim tblSelectedPollutants As New DataTable
         Dim subinfo As udtSubModuleInfo
         Dim activechemstring As String
         Dim strquery As String
@@ -2083,10 +2083,10 @@ Public Class clsReporting
 
         'create the string to be included in the main insert script to ensure the chemical sums get added
         strquery = "select PollutantName from tblPollutants where PollutantSelection=1"
-        Call queries.RunQuery(strquery, tblpolicies)
+        Call queries.RunQuery(strquery, tblSelectedPollutants)
         sumstrquery = ""
         insertChemStringWithDisplayFormat = ""
-        For Each dr As DataRow In tblpolicies.Rows
+        For Each dr As DataRow In tblSelectedPollutants.Rows
 
             ' InStr returns a position, which If treats as True when non-zero. Appending "," lets
             ' the last name match the ",[name]," pattern too. Selected pollutants that are not

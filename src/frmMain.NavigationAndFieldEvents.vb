@@ -53,12 +53,12 @@ Partial Public Class frmMain
         Dim dTotalPopulation As Double
         Dim dTotalEmployment As Double
         Dim dTotalAcreage As Double
-        Dim dCummulative As Double
+        Dim dWorkerTripFactor As Double
 
         dTotalPopulation = 0
         dTotalAcreage = 0
         dTotalEmployment = 0
-        dCummulative = 0
+        dWorkerTripFactor = 0
 
 
         'add up population and employment for each Land Use Subtype
@@ -75,14 +75,14 @@ Partial Public Class frmMain
             Select Case Row.Cells(iLandUseTypeColumn).Value & ""
                 Case "Residential"
                     If Row.Cells(iLandUseSubTypeColumn).Value & "" = "Single Family Housing" Then
-                        dCummulative = dCummulative + 0.36 * Val(Row.Cells(iLandUseUnitAmountColumn).Value & "")
+                        dWorkerTripFactor = dWorkerTripFactor + 0.36 * Val(Row.Cells(iLandUseUnitAmountColumn).Value & "")
                     Else
-                        dCummulative = dCummulative + 0.72 * Val(Row.Cells(iLandUseUnitAmountColumn).Value & "")
+                        dWorkerTripFactor = dWorkerTripFactor + 0.72 * Val(Row.Cells(iLandUseUnitAmountColumn).Value & "")
                     End If
                 Case "Commercial", "Retail"
-                    dCummulative = dCummulative + 0.00032 * Val(Row.Cells(iLandUseSquareFeetColumn).Value & "")
+                    dWorkerTripFactor = dWorkerTripFactor + 0.00032 * Val(Row.Cells(iLandUseSquareFeetColumn).Value & "")
                 Case Else
-                    dCummulative = dCummulative + 0.00042 * Val(Row.Cells(iLandUseSquareFeetColumn).Value & "")
+                    dWorkerTripFactor = dWorkerTripFactor + 0.00042 * Val(Row.Cells(iLandUseSquareFeetColumn).Value & "")
 
             End Select
 
@@ -103,7 +103,7 @@ Partial Public Class frmMain
         oAcreageBox = CType(GetControlByName("txtDefaultTotalLotAcreage"), TextBox)
         oAcreageBox.Text = Format(dTotalAcreage, "0.00")
         oTripFactorBox = CType(GetControlByName("txtDefaultWorkerTripFactor"), TextBox)
-        oTripFactorBox.Text = Format(dCummulative, "0.00")
+        oTripFactorBox.Text = Format(dWorkerTripFactor, "0.00")
 
         'changed per email from 12/22/2010
         'updates population and employment summary fields
@@ -116,7 +116,7 @@ Partial Public Class frmMain
         oPopulationBox.Text = Format(dTotalPopulation, "#,##0")
         oEmploymentBox.Text = Format(dTotalEmployment, "#,##0")
         oAcreageBox.Text = Format(dTotalAcreage, "0.00")
-        oTripFactorBox.Text = Format(dCummulative, "0.00")
+        oTripFactorBox.Text = Format(dWorkerTripFactor, "0.00")
 
         ' Highlighting is checked after the new text is set, so it reflects the recalculated
         ' values.

@@ -49,13 +49,13 @@ Partial Public Class frmMain
         For i = 1 To UBound(gActiveSubModules)
             ' Seasonal submodules use slot 1 for "A", 2 for "S" and 3 for any other code.
             ' Non-seasonal ones always use slot 1.
-            Dim Season As Long = IIf(gSubModule(gActiveSubModules(i)).RequiresSeason, IIf(gSeason = "A", 1, IIf(gSeason = "S", 2, 3)), 1)
-            dg = gSubModule(gActiveSubModules(i)).DataGrid(Season)
+            Dim gridIndex As Long = IIf(gSubModule(gActiveSubModules(i)).RequiresSeason, IIf(gSeason = "A", 1, IIf(gSeason = "S", 2, 3)), 1)
+            dg = gSubModule(gActiveSubModules(i)).DataGrid(gridIndex)
 
             ' Each grid and season is scanned once. The flag is set first, so a scan that finishes
             ' without a reload leaves it True.
-            If Not (dg Is Nothing) And (gSubModule(gActiveSubModules(i)).SuccessfullyLoadedGrid(Season) = False) Then
-                gSubModule(gActiveSubModules(i)).SuccessfullyLoadedGrid(Season) = True
+            If Not (dg Is Nothing) And (gSubModule(gActiveSubModules(i)).SuccessfullyLoadedGrid(gridIndex) = False) Then
+                gSubModule(gActiveSubModules(i)).SuccessfullyLoadedGrid(gridIndex) = True
                 For column = 1 To dg.ColumnCount
                     ' ForceComboboxColumns is zero-based, like the grid collections, hence column
                     ' - 1.
@@ -68,7 +68,7 @@ Partial Public Class frmMain
                                 ' handled on a later tick.
                                 If Not TypeOf (dg.Rows(row - 1).Cells(column - 1)) Is DataGridViewComboBoxCell And Not TypeOf (dg.Rows(row - 1).Cells(column - 1)) Is CalendarCell Then
                                     datagridhandling.ReloadGrid(gSubModule(gActiveSubModules(i)), Nothing)
-                                    gSubModule(gActiveSubModules(i)).SuccessfullyLoadedGrid(Season) = False
+                                    gSubModule(gActiveSubModules(i)).SuccessfullyLoadedGrid(gridIndex) = False
                                     Timer1.Enabled = True
                                     Exit Sub
                                 End If
