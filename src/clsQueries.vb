@@ -291,7 +291,7 @@ Partial Public Class clsQueries
         Dim gridcolumnheadings() As String
         Dim datafields() As String
         Dim datatypes() As String
-        Dim numbercolumns() As Integer
+        Dim gridColumnNumbers() As Integer
         Dim dataparams As New DataTable
         Dim LineIdGridColumn As Integer
 
@@ -305,7 +305,7 @@ Partial Public Class clsQueries
         Dim currentseasonindex As Long = IIf(SubModule.RequiresSeason, IIf(gSeason = "A", 1, IIf(gSeason = "S", 2, 3)), 1)
 
         Dim querystringsQuery, debugline As String
-        Dim responseindex, lineidcounter As Long
+        Dim passNumber, fieldIndex As Long
         Dim i As Integer
         Dim response As Integer
         Dim rowcounter, nonBlank_lineidcounter, j As Long
@@ -326,9 +326,9 @@ Partial Public Class clsQueries
 
         ' Pass 1 reads user fields. Pass 2 reads the Default fields plus LineID, left unprefixed
         ' so that each default row is keyed by its LineID. Warnings are shown only in pass 1.
-        For responseindex = 1 To 2
+        For passNumber = 1 To 2
 
-            If responseindex = 1 Then
+            If passNumber = 1 Then
                 querystringsQuery = "select DataFieldName,GridColumnHeader,DataType from sysSubModuleFields left join sysSubModule on sysSubModuleFields.SubModuleID=sysSubModule.SubModuleID where sysSubModuleFields.SubModuleID=" & SubModule.SubModuleID & " and IsCalculatedField=0 order by GridFieldOrder;"
             Else
                 'we're filling some of the new row in the table with default values first
@@ -337,34 +337,34 @@ Partial Public Class clsQueries
             RunQuery(querystringsQuery, dataparams)
 
             'Get the correct Grid columns and grid column indices from the Grid for the columns returned from the sub module parameters table
-            lineidcounter = 1
+            fieldIndex = 1
             ReDim datafields(dataparams.Rows.Count)
             ReDim datatypes(dataparams.Rows.Count)
             ReDim gridcolumnheadings(dataparams.Rows.Count)
-            ReDim numbercolumns(dataparams.Rows.Count)
+            ReDim gridColumnNumbers(dataparams.Rows.Count)
 
             For Each dr In dataparams.Rows
-                datafields(lineidcounter) = CStr(dr("DataFieldName"))
-                datatypes(lineidcounter) = CStr(dr("DataType"))
+                datafields(fieldIndex) = CStr(dr("DataFieldName"))
+                datatypes(fieldIndex) = CStr(dr("DataType"))
                 ' Columns are matched on Tag and stored 1-based, so 0 means no match. Readers
                 ' subtract 1.
                 For i = 1 To SubModule.DataGrid(currentseasonindex).Columns.Count
-                    If SubModule.DataGrid(currentseasonindex).Columns(i - 1).Tag = datafields(lineidcounter) Then
-                        numbercolumns(lineidcounter) = i
-                        gridcolumnheadings(lineidcounter) = SubModule.DataGrid(currentseasonindex).Columns(i - 1).HeaderText
+                    If SubModule.DataGrid(currentseasonindex).Columns(i - 1).Tag = datafields(fieldIndex) Then
+                        gridColumnNumbers(fieldIndex) = i
+                        gridcolumnheadings(fieldIndex) = SubModule.DataGrid(currentseasonindex).Columns(i - 1).HeaderText
                         If SubModule.DataGrid(currentseasonindex).Columns(i - 1).Tag = "LineID" Then
                             LineIdGridColumn = i
                         End If
                         Exit For
                     End If
                 Next
-                If numbercolumns(lineidcounter) = 0 Then
+                If gridColumnNumbers(fieldIndex) = 0 Then
                     MsgBox("error")
                     'no grid column has been mapped to this field from the parameters
                     'This is an error somewhere code-wise or database-wise.
                 End If
 
-                lineidcounter = lineidcounter + 1
+                fieldIndex = fieldIndex + 1
             Next
 
 
@@ -381,15 +381,15 @@ Partial Public Class clsQueries
             For Each row As DataGridViewRow In SubModule.DataGrid(currentseasonindex).Rows
                 If row.IsNewRow = False Then
                     debugline = ""
-                    If responseindex = 1 Then LineIDsBefore(rowcounter) = row.Cells(LineIdGridColumn - 1).Value
-                    querystrings(rowcounter + SubModule.DataGrid(currentseasonindex).Rows.Count * (responseindex - 1)) = GetFillTableRowFromGridQueryString(responseindex = 2, SubModule, row, gridcolumnheadings, datafields, datatypes, numbercolumns, debugline)
+                    If passNumber = 1 Then LineIDsBefore(rowcounter) = row.Cells(LineIdGridColumn - 1).Value
+                    querystrings(rowcounter + SubModule.DataGrid(currentseasonindex).Rows.Count * (passNumber - 1)) = GetFillTableRowFromGridQueryString(passNumber = 2, SubModule, row, gridcolumnheadings, datafields, datatypes, gridColumnNumbers, debugline)
 
                     If debugline = "All (Blank Line)" Then
-                        querystrings(rowcounter + SubModule.DataGrid(currentseasonindex).Rows.Count * (responseindex - 1)) = ""
+                        querystrings(rowcounter + SubModule.DataGrid(currentseasonindex).Rows.Count * (passNumber - 1)) = ""
                         ' Zeroing the LineID here, before the check below, keeps a blank row out
                         ' of lineidstokeep.
-                        If responseindex = 1 Then row.Cells(LineIdGridColumn - 1).Value = 0 'if inserting a blank line make sure the lineid of the row is actually zero
-                    ElseIf Not ignorewarnings And Not debugline = "" And responseindex = 1 Then
+                        If passNumber = 1 Then row.Cells(LineIdGridColumn - 1).Value = 0 'if inserting a blank line make sure the lineid of the row is actually zero
+                    ElseIf Not ignorewarnings And Not debugline = "" And passNumber = 1 Then
                         response = MsgBox("Warning: Invalid data in grid, row " & rowcounter & ", field(s) " & debugline & ".  Continuing will assume these values are blank or truncated.  Hit Cancel to abort, Yes to continue, and No to continue with suppressed warnings.", MsgBoxStyle.YesNoCancel)
                         If response = vbCancel Then
                             ' Cancel leaves one empty slot and returns False, which is the
@@ -404,7 +404,7 @@ Partial Public Class clsQueries
                         End If
                     End If
 
-                    If responseindex = 1 Then
+                    If passNumber = 1 Then
 
                         'lineidstokeep must only be filled with the LineIDs of the ROWS that will be saved.
                         If Val(row.Cells(LineIdGridColumn - 1).Value & "") <> 0 Then
@@ -422,7 +422,7 @@ Partial Public Class clsQueries
                 End If
             Next
 
-            If responseindex = 1 Then
+            If passNumber = 1 Then
                 'reduce array of lineidstokeep to actual number of Rows that will be saved
                 ReDim Preserve lineidstokeep(nonBlank_lineidcounter)
             End If
@@ -446,15 +446,15 @@ Partial Public Class clsQueries
         Dim querystringsQuery, debugline As String
         Dim rowcounter, i As Long
         Dim response As Integer
-        Dim responseindex As Integer
+        Dim passNumber As Integer
 
         GetFormCellsToTableQueryString = False
         ' Slot 1 holds the user-value statement and slot 2 the default-value statement.
         ReDim querystrings(2)
 
-        For responseindex = 1 To 2
+        For passNumber = 1 To 2
 
-            If responseindex = 1 Then
+            If passNumber = 1 Then
                 querystringsQuery = "select DataFieldName,GridColumnHeader,DataType," _
                 & "case when DataType='B' then 1 else 0 end as IsCheckBox," _
                 & "case when coalesce(DropDownTypeName,'')='' then 0 else 1 end as IsDropDown" _
@@ -487,8 +487,8 @@ Partial Public Class clsQueries
             Next
 
             debugline = ""
-            querystrings(responseindex) = GetFillTableRowFromFormQueryString(responseindex = 2, SubModule, gridcolumnheadings, datafields, datatypes, values, debugline)
-            If Not debugline = "" And responseindex = 1 Then
+            querystrings(passNumber) = GetFillTableRowFromFormQueryString(passNumber = 2, SubModule, gridcolumnheadings, datafields, datatypes, values, debugline)
+            If Not debugline = "" And passNumber = 1 Then
 
                 response = MsgBox("Warning: Invalid data in field(s) " & debugline & ".  Continuing will assume these values are blank or truncated.  Hit Cancel to abort, OK to continue.", MsgBoxStyle.OkCancel)
                 ' Cancel in pass 1 returns the False set above, and no statements are used.

@@ -7,11 +7,11 @@ Partial Public Class frmMain
     ''' each column's Tag holds the field name recorded in that submodule's DirtyFieldList.
     ''' </summary>
     Private Sub DataGrid_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridLandUseChange.CellValidating, DataGridSequestration.CellValidating, DataGridConstEquipMitigation.CellValidating, DataGridApplianceMitigation.CellValidating, DataGridPollutants.CellValidating, DataGridLandUse.CellValidating, DataGridOffRoadEquipment.CellValidating, DataGridTripsAndVMT.CellValidating, DataGridOnRoadDust.CellValidating, DataGridDemolition.CellValidating, DataGridGrading.CellValidating, DataGridArchitecturalCoating.CellValidating, DataGridVehicleTrips.CellValidating, DataGridVehicleEFAnnual.CellValidating, DataGridVehicleEFSummer.CellValidating, DataGridVehicleEFWinter.CellValidating, DataGridEnergyUse.CellValidating, DataGridWater.CellValidating, DataGridFireplaces.CellValidating, DataGridWoodstoves.CellValidating, DataGridConstructionPhase.CellValidating, DataGridSolidWaste.CellValidating, DataGridOperationalOffRoadEquipment.CellValidating
-        Dim oRowPointer As System.Windows.Forms.DataGridView
+        Dim oGridPointer As System.Windows.Forms.DataGridView
         Dim oCellPointer As System.Windows.Forms.DataGridViewCell
         Dim oLoopCell As System.Windows.Forms.DataGridViewCell
         Dim oComboCell As System.Windows.Forms.DataGridViewComboBoxCell
-        Dim rowIdx As Long
+        Dim subModuleIdx As Long
         Dim colIdx As Long
         Dim oUpdateStuff As Boolean
         Dim oDummyTable As New DataTable
@@ -26,12 +26,12 @@ Partial Public Class frmMain
         Static bCommittingEdit As Boolean
 
 
-        oRowPointer = DirectCast(sender, System.Windows.Forms.DataGridView)
+        oGridPointer = DirectCast(sender, System.Windows.Forms.DataGridView)
 
-        oCellPointer = oRowPointer.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        oCellPointer = oGridPointer.Rows(e.RowIndex).Cells(e.ColumnIndex)
 
         ' set pointer to whether value changed 
-        oUpdateStuff = oRowPointer.IsCurrentCellDirty Or oRowPointer.IsCurrentCellInEditMode And oCellPointer.Value & "" <> e.FormattedValue & "" 'Mono's grid never reports its current cell dirty
+        oUpdateStuff = oGridPointer.IsCurrentCellDirty Or oGridPointer.IsCurrentCellInEditMode And oCellPointer.Value & "" <> e.FormattedValue & "" 'Mono's grid never reports its current cell dirty
 
         ' apply code to flag columns as edited in the dirty field string
 
@@ -39,7 +39,7 @@ Partial Public Class frmMain
             ' if new value is exact same as old value don't mark it as dirty
             gSubModule(Val(sender.tag)).DirtyFieldList &= "," & oCellPointer.OwningColumn.Tag
         End If
-        If oUpdateStuff And Not oRowPointer.IsCurrentCellDirty Then oCellPointer.Value = e.FormattedValue 'so the triggers below read the new value, as CommitEdit gives it elsewhere
+        If oUpdateStuff And Not oGridPointer.IsCurrentCellDirty Then oCellPointer.Value = e.FormattedValue 'so the triggers below read the new value, as CommitEdit gives it elsewhere
 
         ' catch changes to fields and throw to calc engine
         If Not CBool(gDisableFieldChanges) Then
@@ -48,7 +48,7 @@ Partial Public Class frmMain
             If oCellPointer.OwningColumn.Tag = "NumDays" Or oCellPointer.OwningColumn.Tag = "NumDaysWeek" Or oCellPointer.OwningColumn.Tag = "PhaseEndDate" Or oCellPointer.OwningColumn.Tag = "PhaseStartDate" Then
                 ' EditedFormattedValue is read so the cell being edited contributes its typed
                 ' text, which is not yet committed.
-                For Each oLoopCell In oRowPointer.Rows(e.RowIndex).Cells
+                For Each oLoopCell In oGridPointer.Rows(e.RowIndex).Cells
                     If oLoopCell.OwningColumn.Tag = "PhaseStartDate" Then oPhaseStartDate = CStr(oLoopCell.EditedFormattedValue & "")
                     If oLoopCell.OwningColumn.Tag = "PhaseEndDate" Then oPhaseEndDate = CStr(oLoopCell.EditedFormattedValue & "")
                     If oLoopCell.OwningColumn.Tag = "NumDaysWeek" Then lNumDaysWeek = Val(oLoopCell.EditedFormattedValue & "")
@@ -94,7 +94,7 @@ Partial Public Class frmMain
                     ' that from recursing.
                     If Not bCommittingEdit Then
                         bCommittingEdit = True
-                        oRowPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+                        oGridPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
                         bCommittingEdit = False
                     End If
 
@@ -117,17 +117,17 @@ Partial Public Class frmMain
             If oComboCell.Tag = "UserCanEdit" Then
                 datagridhandling.ExpandComboToIncludeValue(oComboCell, CStr(e.FormattedValue))
 
-                If oRowPointer.IsCurrentCellDirty Then
-                    oRowPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+                If oGridPointer.IsCurrentCellDirty Then
+                    oGridPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
                 End If
-                oRowPointer.CurrentCell.Value = e.FormattedValue
+                oGridPointer.CurrentCell.Value = e.FormattedValue
 
             End If
 
 
         Else
-            If oRowPointer.IsCurrentCellDirty Then
-                oRowPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+            If oGridPointer.IsCurrentCellDirty Then
+                oGridPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
             End If
 
         End If
@@ -138,9 +138,9 @@ Partial Public Class frmMain
         ' along with this flag are flags for specific cells changed
 
         If Not CBool(gDisableFieldChanges) Then
-            For rowIdx = 1 To UBound(gSubModule)
-                If Mid(gSubModule(rowIdx).DataTableName, 4) = Mid(oRowPointer.Name, 9) Then Exit For
-            Next rowIdx
+            For subModuleIdx = 1 To UBound(gSubModule)
+                If Mid(gSubModule(subModuleIdx).DataTableName, 4) = Mid(oGridPointer.Name, 9) Then Exit For
+            Next subModuleIdx
 
             ' The cascade tracking globals are reset so each user edit starts a fresh trigger
             ' cascade.
@@ -151,7 +151,7 @@ Partial Public Class frmMain
             ' The dirty state was captured on entry, so leaving a cell without editing it fires no
             ' triggers.
             If oUpdateStuff And oCellPointer.OwningRow.IsNewRow Then 'Mono's new row reads blank until its edit ends, so its triggers run after that
-                oRowPointer.BeginInvoke(New MethodInvoker(Sub() datagridhandling.CheckForTriggers(oModuleInfo, True, DirectCast(oCellPointer, DataGridViewCell), Nothing, "")))
+                oGridPointer.BeginInvoke(New MethodInvoker(Sub() datagridhandling.CheckForTriggers(oModuleInfo, True, DirectCast(oCellPointer, DataGridViewCell), Nothing, "")))
             ElseIf oUpdateStuff Then
                 datagridhandling.CheckForTriggers(oModuleInfo, True, DirectCast(oCellPointer, DataGridViewCell), Nothing, "")
             End If
@@ -170,11 +170,11 @@ Partial Public Class frmMain
         Dim CellPointer As DataGridViewCell
         Dim oComboCell As DataGridViewComboBoxCell
 
-        Dim oRowPointer As DataGridView
+        Dim oGridPointer As DataGridView
 
-        oRowPointer = sender
+        oGridPointer = sender
 
-        CellPointer = oRowPointer.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        CellPointer = oGridPointer.Rows(e.RowIndex).Cells(e.ColumnIndex)
 
         ' catch changes in dirty fields
         If InStr(1, gSubModule(Val(sender.tag)).DirtyFieldList & ",", "," & CellPointer.OwningColumn.Tag & ",") = 0 And gSubModule(Val(sender.tag)).DirtyFieldList <> "All" Then
@@ -187,15 +187,15 @@ Partial Public Class frmMain
             If (oComboCell.Tag = "UserCanEdit") Then
                 datagridhandling.ExpandComboToIncludeValue(oComboCell, CStr(oComboCell.Value))
             Else
-                oRowPointer.CancelEdit()
+                oGridPointer.CancelEdit()
                 oComboCell.Value = DBNull.Value
             End If
 
         Else
-            oRowPointer.CancelEdit()
+            oGridPointer.CancelEdit()
             CellPointer.Value = DBNull.Value
         End If
-        oRowPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+        oGridPointer.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
 
         e.Cancel = True
 
