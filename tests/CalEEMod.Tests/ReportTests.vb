@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 Public Class ReportTests
     Implements IDisposable
 
-    Private Shared ReadOnly ProjectTables As String() = {"tblLandUse", "tblVehicleTrips", "clcEmissionsDetail", "tblLandUseMitigation", "tblCommuteMitigation", "tblConstEquipMitigation"}
+    Private Shared ReadOnly ProjectTables As String() = {"tblLandUse", "tblVehicleTrips", "clcEmissionsDetail", "tblLandUseMitigation", "tblCommuteMitigation", "tblConstEquipMitigation", "tblWater"}
 
     ' One land use of 10 units with its trips, and the mobile rows a recalculation leaves in
     ' clcEmissionsDetail (annual NOx 1.25 + 0.5 unmitigated, 1.0 mitigated). The shipped layouts go
@@ -50,6 +50,8 @@ Public Class ReportTests
     Public Sub ReportTablesHoldTheProjectTotals()
         SmallProject()
         queries.RunQuery("insert into tblLandUseMitigation (Mode) values (0)") ' the page's constants, no project setting chosen
+        queries.RunQuery("insert into tblWater (LineID, WaterLandUseSubType, IndoorWaterUseRate, OutdoorWaterUseRate) values (1, 'Single Family Housing', 1000000, 2000000)")
+        calcs.CalculateTable(gSubModule(21), "0")
         Dim report As LocalReport = RunReport("NM")
 
         ' 10 units * 9 trips a weekday; VMT per trip (40*(86*10+11*10/4+3*0.1) + 20*(86*5+11*5/4+0.3)
@@ -65,6 +67,10 @@ Public Class ReportTests
         Assert.Equal(1.0, CDbl(emissions.Select("FilteringInfo = '22AM' and RowDescription = 'Mobile'").Single()("NOX")), 6)
         Assert.Equal((1 - 1.0 / 1.75) * 100, CDbl(emissions.Select("FilteringInfo = '22PR'").Single()("NOX")), 6)
         Assert.Equal(1.75, CDbl(emissions.Select("FilteringInfo = '40A' and RowDescription = 'Unmitigated'").Single()("NOX")), 6)
+        ' Indoor and outdoor water each have their own reduction row: a million and two million
+        ' gallons, in metric tons to four places.
+        Assert.Equal(1000000 * 0.00000375 / 2000 * 0.90718474, CDbl(emissions.Select("FilteringInfo = '192A '").Single()("CH4")), 4)
+        Assert.Equal(2000000 * 0.00000125 / 2000 * 0.90718474, CDbl(emissions.Select("FilteringInfo = '193A '").Single()("CH4")), 4)
     End Sub
 
     <Fact>
