@@ -528,8 +528,8 @@ Public Class clsFileHandling
     Dim TempRow, tempRow2 As DataRow
     Dim column As DataColumn
     retvalue = False
-    ' tblPaving is never filled; the function returns False for it.
-    If tablename = "tblPaving" Then Exit Function
+    ' tblPaving is never filled; its sheet is skipped as done.
+    If tablename = "tblPaving" Then Return True
     Try
       suppresswarnings = False
       queries.GetInternalDataTypesForTable(tablename, ColumnNames, ColumnTypes)

@@ -39,5 +39,7 @@ Public Class DesignDocumentTests
             TestDatabase.Answer = AddressOf TestDatabase.DefaultAnswer
         End Try
         Assert.Equal(New String() {warning}, TestDatabase.Messages.ToArray())
+        ' A paving sheet is skipped, and the import goes on to the next sheet.
+        Assert.True(filehandling.FillDBTableFromDataTable(New udtSubModuleInfo, "tblPaving", New DataTable))
     End Sub
 End Class
