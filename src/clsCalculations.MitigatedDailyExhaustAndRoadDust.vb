@@ -78,20 +78,21 @@ Partial Public Class clsCalculations
 
         ' The unpaved factor is 0.18 (or 1.8) * 0.08333 * silt * 0.18257 * sqrt(speed) / (1.1487 *
         ' moisture^0.2), minus 0.00036, times 1 - P/365. For example, with silt 8.5, speed 40,
-        ' moisture 0.5 and P 73: 0.1472 - 0.00036 = 0.1469, and times 0.8 this gives 0.1175.
+        ' moisture 0.5 and P 73: 0.1472 - 0.00036 = 0.1469, and times 0.8 this gives 0.1175. A
+        ' moisture content of 0 or less counts as 1, as in DustRoad_Op; a missing one still gives 0.
         strsql &= ",CAST(1 as float)" & _
-            "*case when ((((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))))>0 " & _
-            "then (((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))) else 0 end"
+            "*case when ((((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))))>0 " & _
+            "then (((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))) else 0 end"
         strsql &= ",CAST(1 as float)" & _
-            "*case when ((((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))))>0 " & _
-            "then (((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))) else 0 end "
+            "*case when ((((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))))>0 " & _
+            "then (((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (c.PrecipitationFrequency/365))) else 0 end "
         ' In this pair 0/91 is 0, so the unpaved factor is not reduced for precipitation.
         strsql &= ",CAST(1 as float)" & _
-            "*case when ((((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (0/91))))>0 " & _
-            "then (((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (0/91))) else 0 end"
+            "*case when ((((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (0/91))))>0 " & _
+            "then (((0.18*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (0/91))) else 0 end"
         strsql &= ",CAST(1 as float)" & _
-            "*case when ((((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (0/91))))>0 " & _
-       "then (((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER(d.MaterialMoistureContent,0.2)))-0.00036)*(1 - (0/91))) else 0 end"
+            "*case when ((((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (0/91))))>0 " & _
+       "then (((1.8*0.08333*POWER(coalesce(d.MaterialSiltContent,0),1)*0.18257*POWER(d.MeanVehicleSpeed,0.5)/(1.1487*POWER((case when d.MaterialMoistureContent<=0 then 1 else d.MaterialMoistureContent end),0.2)))-0.00036)*(1 - (0/91))) else 0 end"
 
 
         ' The comma join pairs every row of tblProjectCharacteristics with every row of the phase
