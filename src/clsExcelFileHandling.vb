@@ -192,10 +192,11 @@ Public Class clsExcelFileHandling
                 For pi = 1 To UBound(tables)
                     If tableName(pi) = "tblPaving" Then Exit For ' if factor is paving, skip to next file
                     If Not filehandling.FillDBTableFromDataTable(SubModule, tableName(pi), tables(pi)) Then Exit Function
-                    If SubModule.HasRemarks And tableName(pi) = "tblRemarks" Then
-                        If Not filehandling.FillDBTableFromDataTable(SubModule, tableName(pi), tables(pi)) Then Exit Function
-                    End If
                 Next
+                ' The submodule's remarks come from the file's tblRemarks sheet, when it has one.
+                If SubModule.HasRemarks AndAlso GetExcelTables(filename, "tblRemarks", tableName, tables) AndAlso UBound(tables) > 0 Then
+                    If Not filehandling.FillDBTableFromDataTable(SubModule, tableName(1), tables(1)) Then Exit Function
+                End If
             Else : MsgBox("Table " & SubModule.DataTableName & " could not be found in the file: " & filename) : Exit Function
             End If
         Else : Exit Function

@@ -36,4 +36,18 @@ Public Class NavigationTests
         Assert.Equal(others, P.Scalar("select count(*) from tblProjectCharacteristics"))
         Assert.Equal("777", StartedProgram.Cell(F.DataGridWater.Rows(0), "IndoorWaterUseRate").Value & "")
     End Sub
+
+    <Fact>
+    Public Sub ImportFromAProjectWorkbookBringsThePagesRemarks()
+        P.Run(Sub() F.Tab.SelectedTab = F.ModuleWater)
+        queries.RunQuery("insert into tblRemarks (SubModuleID, Remarks) values (21, 'Water of the saved project')", Nothing)
+        Dim workbook As String = Path.Combine(gDataDirectory, "project with remarks.xls")
+        Assert.True(xl.PutAllTablesIntoExcel(workbook))
+        queries.RunQuery("delete from tblRemarks", Nothing)
+        TestDatabase.Answering(workbook, Function()
+                                             F.Button110.PerformClick()
+                                             Return True
+                                         End Function)
+        Assert.Equal("Water of the saved project", P.Scalar("select Remarks from tblRemarks where SubModuleID=21"))
+    End Sub
 End Class
