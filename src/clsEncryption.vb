@@ -6,7 +6,7 @@ Imports System.Security.Cryptography
 
 Public Class clsEncryption
     
-    Friend Sub EncryptDefaultData()
+    Friend Function EncryptDefaultData() As String
         Dim TableInfo() As String
         Dim SecurityInfoString As String
         Dim TextToEncrypt As New StringBuilder
@@ -61,7 +61,8 @@ Public Class clsEncryption
         Next
 
         WriteSecurityInfo(TextToEncrypt, SecurityInfoString)
-    End Sub
+        Return SecurityInfoString
+    End Function
     Friend Function EncryptFile(ByVal filename As String) As Boolean
         Dim TextToEncrypt As New StringBuilder
         Dim Value As New UnicodeEncoding

@@ -16,4 +16,10 @@ Public Class FileHandlingTests
         Assert.True(New clsFileHandling().ProcessLine("""Lot A, east"",1.5", fields))
         Assert.Equal(New String() {"Lot A, east", "1.5"}, fields)
     End Sub
+
+    <Fact>
+    Public Sub SigningTheDefaultDataReturnsTheSignatureAndItsKey()
+        TestDatabase.Open()
+        Assert.StartsWith("<DSAKeyValue>", Mid(gEncrypt.EncryptDefaultData(), 21))
+    End Sub
 End Class
