@@ -357,10 +357,10 @@ Partial Public Class clsCalculations
                     ",a.EnergyUseLandUseSubType,'NaturalGas',a.ElectricityUseRate*y.LandUseUnitAmount,a.NaturalGasUseRate*y.LandUseUnitAmount", "tblEnergyMitigation", _
                     PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement"), False, "INNER JOIN tblLandUse as y ON y.LandUseSubType=a.EnergyUseLandUseSubType ")
             Case 21
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Indoor'", "a.IndoorWaterUseRate", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,a.IndoorWaterUseRate,NULL", "tblWaterMitigation", _
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Indoor'", "a.IndoorWaterUseRate", ",LandUseSubType,EnergyUseType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,'Indoor',a.IndoorWaterUseRate,a.OutdoorWaterUseRate", "tblWaterMitigation", _
                     PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionIndoor,UseReclaimedWaterCheck:PercentIndoorReclaimedWaterUse,UseGreyWaterCheck:PercentIndoorGreyWaterUse," & _
                         "InstallLowFlowBathroomFaucetCheck:PercentReductionInFlowBathroomFaucet,InstallLowFlowKitchenFaucetCheck:PercentReductionInFlowKitchenFaucet,InstallLowFlowToiletCheck:PercentReductionInFlowToilet,InstallLowFlowShowerCheck:PercentReductionInFlowShower"))
-                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Outdoor'", "a.OutdoorWaterUseRate", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,NULL,a.OutdoorWaterUseRate", "tblWaterMitigation", _
+                PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Outdoor'", "a.OutdoorWaterUseRate", ",LandUseSubType,EnergyUseType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,'Outdoor',a.IndoorWaterUseRate,a.OutdoorWaterUseRate", "tblWaterMitigation", _
                     PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionOutdoor,UseReclaimedWaterCheck:PercentOutdoorReclaimedWaterUse,UseGreyWaterCheck:PercentOutdoorGreyWaterUse," & _
                         "TurfReductionCheck:TurfReductionPercentReduction,UseWaterEfficientIrrigationSystemCheck:UseWaterEfficientIrrigationSystemPercentReduction"))
             Case 22

@@ -1994,7 +1994,7 @@ Public Class clsReporting
         s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         SectionNumber = 192
-        BlockCondition = "when (SubModuleID between 21 and 21) and (IndoorWaterUse is not null) then "
+        BlockCondition = "when (SubModuleID between 21 and 21) and (coalesce(EnergyUseType,'')= 'Indoor') then "
         s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
         s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
         s4 = s4 & BlockCondition & "'Land Use' "
@@ -2006,7 +2006,7 @@ Public Class clsReporting
         s11 = s11 & BlockCondition & "substring('00" & SectionNumber & "',len('00" & SectionNumber & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         SectionNumber = 193
-        BlockCondition = "when (SubModuleID between 21 and 21) and (OutdoorWaterUse is not null) then "
+        BlockCondition = "when (SubModuleID between 21 and 21) and (coalesce(EnergyUseType,'')= 'Outdoor') then "
         s1 = s1 & BlockCondition & "'Operational Percent Reduction Summary' "
         s3 = s3 & BlockCondition & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
         s4 = s4 & BlockCondition & "'Land Use' "
