@@ -357,6 +357,8 @@ Partial Public Class clsCalculations
                     ",a.EnergyUseLandUseSubType,'NaturalGas',a.ElectricityUseRate*y.LandUseUnitAmount,a.NaturalGasUseRate*y.LandUseUnitAmount", "tblEnergyMitigation", _
                     PercentReductions("ExceedTitle24Check:ExceedTitle24CheckPercentImprovement"), False, "INNER JOIN tblLandUse as y ON y.LandUseSubType=a.EnergyUseLandUseSubType ")
             Case 21
+                ' Each water row names its use, indoor or outdoor, in EnergyUseType, as energy rows
+                ' name theirs; the percent reduction summary splits the two by it.
                 PlainRuleCalcs(SubModule, PhaseFilter, ChemList, "'Indoor'", "a.IndoorWaterUseRate", ",LandUseSubType,EnergyUseType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType,'Indoor',a.IndoorWaterUseRate,a.OutdoorWaterUseRate", "tblWaterMitigation", _
                     PercentReductions("ApplyWaterConservationStrategyCheck:ApplyWaterConservationStrategyPercentReductionIndoor,UseReclaimedWaterCheck:PercentIndoorReclaimedWaterUse,UseGreyWaterCheck:PercentIndoorGreyWaterUse," & _
                         "InstallLowFlowBathroomFaucetCheck:PercentReductionInFlowBathroomFaucet,InstallLowFlowKitchenFaucetCheck:PercentReductionInFlowKitchenFaucet,InstallLowFlowToiletCheck:PercentReductionInFlowToilet,InstallLowFlowShowerCheck:PercentReductionInFlowShower"))
